@@ -1,0 +1,186 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmM_CalJkn
+    Inherits System.Windows.Forms.Form
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Tab_C008 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_P080 As System.Windows.Forms.TabPage
+    Friend WithEvents Pnl_gm0801 As System.Windows.Forms.Panel
+    Friend WithEvents GridofKuiSeko As TALLALOR.AEC_GRID
+    Friend WithEvents Chk_gm0805 As System.Windows.Forms.CheckBox
+    Friend WithEvents Pnl_gm0800 As System.Windows.Forms.Panel
+    Friend WithEvents Cmb_gm0800 As System.Windows.Forms.ComboBox
+    Friend WithEvents Btn_gm0805 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0808 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0806 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0804 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0807 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0800 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0805 As System.Windows.Forms.GroupBox
+    Friend WithEvents Btn_gm0800 As System.Windows.Forms.Button
+    Friend WithEvents Opt_gm0818 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0819 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0826 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0887 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0886 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0885 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0884 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0729 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0883 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0882 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0801 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0802 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0801 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0800 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0802 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0804 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0803 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0803 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0881 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0805 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0806 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0804 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0809 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0808 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0807 As System.Windows.Forms.RadioButton
+    Friend WithEvents Bt_Help0800 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0806 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0811 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0810 As System.Windows.Forms.RadioButton
+    Friend WithEvents Tab_P081 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox36 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0878 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0877 As System.Windows.Forms.RadioButton
+    Friend WithEvents Bt_Help0801 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox18 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox29 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox28 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0864 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0863 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox27 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0866 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0865 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox30 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox35 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0872 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0871 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox34 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0870 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0869 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0868 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0867 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel162 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox24 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0862 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0861 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox22 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0858 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0857 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox23 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0860 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0859 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0825 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0852 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0851 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0819 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0836 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0835 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0834 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0820 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0831 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0830 As System.Windows.Forms.RadioButton
+    Friend WithEvents Chk_gm0810 As System.Windows.Forms.CheckBox
+    Friend WithEvents Gpb_gm0813 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0829 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0828 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0827 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0814 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0826 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0825 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0812 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label310 As System.Windows.Forms.Label
+    Friend WithEvents Cmb_gm0811 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label305 As System.Windows.Forms.Label
+    Friend WithEvents Cmb_gm0810 As System.Windows.Forms.ComboBox
+    Friend WithEvents Gpb_gm0811 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0821 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0820 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0818 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0824 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0823 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0822 As System.Windows.Forms.RadioButton
+    Friend WithEvents Tab_P082 As System.Windows.Forms.TabPage
+    Friend WithEvents Bt_Help0802 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox32 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox33 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0876 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0875 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0817 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0846 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0845 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0823 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0840 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0839 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0850 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0849 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0807 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0813 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0812 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox31 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0874 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0873 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0808 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0810 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0817 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0816 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0809 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0815 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0814 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0824 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0838 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0837 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0848 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0847 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox20 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0856 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0855 As System.Windows.Forms.RadioButton
+    Friend WithEvents Tab_P083 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox37 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel563 As System.Windows.Forms.Panel
+    Friend WithEvents Label260 As System.Windows.Forms.Label
+    Friend WithEvents GridofTKK As TALLALOR.AEC_GRID
+    Friend WithEvents Panel564 As System.Windows.Forms.Panel
+    Friend WithEvents Label725 As System.Windows.Forms.Label
+    Friend WithEvents Opt_gm0880 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0879 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox25 As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_gm0802 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm0801 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm0800 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0853 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0854 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0822 As System.Windows.Forms.GroupBox
+    Friend WithEvents GridofCaseName As TALLALOR.AEC_GRID
+    Friend WithEvents Bt_Help0803 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0821 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0833 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0832 As System.Windows.Forms.RadioButton
+    Private Txt_gm08 As System.Windows.Forms.TextBox()
+    Private Cmb_gm08 As System.Windows.Forms.ComboBox()
+    Private Opt_gm08s As System.Windows.Forms.RadioButton()
+    Private Chk_gm08 As System.Windows.Forms.CheckBox()
+    Private Cmb_gm80 As System.Windows.Forms.ComboBox()
+    Public Chk_KC80() As System.Windows.Forms.CheckBox
+    Public Pnl_KC80() As System.Windows.Forms.Panel
+    Private Cmb_HH As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Public ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+End Class

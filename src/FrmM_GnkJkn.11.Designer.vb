@@ -1,0 +1,4 @@
+Partial Class FrmM_GnkJkn
+    Inherits System.Windows.Forms.Form
+
+End Class

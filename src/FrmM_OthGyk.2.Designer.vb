@@ -1,0 +1,53 @@
+Partial Class FrmM_OthGyk
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tab_C006 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_P060 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox43 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0605 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0610 As System.Windows.Forms.TextBox
+    Friend WithEvents Label247 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0609 As System.Windows.Forms.TextBox
+    Friend WithEvents Label246 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0608 As System.Windows.Forms.TextBox
+    Friend WithEvents Label245 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0607 As System.Windows.Forms.TextBox
+    Friend WithEvents Label244 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0609 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0614 As System.Windows.Forms.TextBox
+    Friend WithEvents Label262 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0613 As System.Windows.Forms.TextBox
+    Friend WithEvents Label271 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0612 As System.Windows.Forms.TextBox
+    Friend WithEvents Label272 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0611 As System.Windows.Forms.TextBox
+    Friend WithEvents Label276 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0602 As System.Windows.Forms.GroupBox
+    Friend WithEvents Pnl_gm0600 As System.Windows.Forms.Panel
+    Friend WithEvents Opt_gm0600 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0601 As System.Windows.Forms.RadioButton
+    Friend WithEvents Btn_gm0600 As System.Windows.Forms.Button
+    Friend WithEvents Opt_gm0604 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0603 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0602 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0603 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label233 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0603 As System.Windows.Forms.TextBox
+    Friend WithEvents Label234 As System.Windows.Forms.Label
+    Friend WithEvents Label236 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0602 As System.Windows.Forms.TextBox
+    Friend WithEvents Label237 As System.Windows.Forms.Label
+    Friend WithEvents Label494 As System.Windows.Forms.Label
+    Friend WithEvents Label178 As System.Windows.Forms.Label
+    Friend WithEvents Label493 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0604 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label242 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0606 As System.Windows.Forms.TextBox
+    Friend WithEvents Label243 As System.Windows.Forms.Label
+    Friend WithEvents Label240 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0605 As System.Windows.Forms.TextBox
+    Friend WithEvents Label241 As System.Windows.Forms.Label
+    Friend WithEvents Label238 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0604 As System.Windows.Forms.TextBox
+    Friend WithEvents Label239 As System.Windows.Forms.Label
+End Class

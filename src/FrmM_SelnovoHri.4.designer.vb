@@ -1,0 +1,50 @@
+Partial Class FrmM_SelnovoHri
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_gm0315 As System.Windows.Forms.TextBox
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0314 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0313 As System.Windows.Forms.TextBox
+    Friend WithEvents Label141 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0312 As System.Windows.Forms.TextBox
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0311 As System.Windows.Forms.TextBox
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0310 As System.Windows.Forms.TextBox
+    Friend WithEvents Tab_P033 As System.Windows.Forms.TabPage
+    Friend WithEvents Gpb_gm0316 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label300 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0348 As System.Windows.Forms.TextBox
+    Friend WithEvents Bt_Help0303 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0314 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label248 As System.Windows.Forms.Label
+    Friend WithEvents Label186 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0357 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0356 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0311 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0312 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0351 As System.Windows.Forms.TextBox
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0352 As System.Windows.Forms.TextBox
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0350 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0313 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0317 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0303 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0302 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0360 As System.Windows.Forms.TextBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0355 As System.Windows.Forms.TextBox
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0354 As System.Windows.Forms.TextBox
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0353 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0315 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+End Class

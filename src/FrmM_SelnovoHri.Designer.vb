@@ -1,0 +1,53 @@
+Partial Class FrmM_SelnovoHri
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tab_C003 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_P030 As System.Windows.Forms.TabPage
+    Friend WithEvents Gpb_gm0301 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label161 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0305 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0304 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0303 As System.Windows.Forms.TextBox
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0302 As System.Windows.Forms.TextBox
+    Friend WithEvents Label164 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0302 As System.Windows.Forms.GroupBox
+    Friend WithEvents Cmb_TK0303 As AEC_ComboBox
+    Friend WithEvents GridofSdn_Hky11 As AEC_GRID
+    Friend WithEvents Bt_Help0300 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0331 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0301 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0300 As System.Windows.Forms.RadioButton
+    Friend WithEvents Pic_gm0300 As System.Windows.Forms.PictureBox
+    Friend WithEvents Gpb_gm0300 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel125 As System.Windows.Forms.Panel
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Cmb_gm0300 As System.Windows.Forms.ComboBox
+    Friend WithEvents Btn_gm0300 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0301 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0323 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0302 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0322 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0303 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0321 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0320 As System.Windows.Forms.Button
+    Friend WithEvents Panel124 As System.Windows.Forms.Panel
+    Friend WithEvents Pnl_gm0300 As System.Windows.Forms.Panel
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents GridofHoro0 As AEC_GRID
+    Friend WithEvents GridofHoro1 As AEC_GRID
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0301 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0300 As System.Windows.Forms.Label
+    Friend WithEvents Pnl_gm0301 As System.Windows.Forms.Panel
+    Friend WithEvents Label465 As System.Windows.Forms.Label
+    Friend WithEvents GridofHoro2 As AEC_GRID
+    Friend WithEvents GridofHoro3 As AEC_GRID
+    Friend WithEvents Label466 As System.Windows.Forms.Label
+    Friend WithEvents Panel123 As System.Windows.Forms.Panel
+    Friend WithEvents Panel122 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,55 @@
+Partial Class FrmM_SelnovoUke
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_gm0227 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel163 As System.Windows.Forms.Panel
+    Friend WithEvents Txt_gm0205 As System.Windows.Forms.TextBox
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0206 As System.Windows.Forms.TextBox
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Pnl_gm0206 As System.Windows.Forms.Panel
+    Friend WithEvents Label583 As System.Windows.Forms.Label
+    Friend WithEvents Label399 As System.Windows.Forms.Label
+    Friend WithEvents Label277 As System.Windows.Forms.Label
+    Friend WithEvents Label275 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0224 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0226 As System.Windows.Forms.TextBox
+    Friend WithEvents GridofGLength As TALLALOR.GARDENIA_GRID
+    Friend WithEvents Pic_gm0200 As System.Windows.Forms.PictureBox
+    Friend WithEvents Tab_P021 As System.Windows.Forms.TabPage
+    Friend WithEvents Gpb_gm0204 As System.Windows.Forms.GroupBox
+    Friend WithEvents GridofUkSKj As TALLALOR.GARDENIA_GRID
+    Friend WithEvents Bt_Help0201 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0205 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox40 As System.Windows.Forms.GroupBox
+    Friend WithEvents Btn_gm0204 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0205 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0206 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0213 As System.Windows.Forms.GroupBox
+    Friend WithEvents Cmb_TK0204 As TALLALOR.GARDENIA_ComboBox
+    Friend WithEvents GridofSdn_Hky01 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label472 As System.Windows.Forms.Label
+    Friend WithEvents Label479 As System.Windows.Forms.Label
+    Friend WithEvents Label491 As System.Windows.Forms.Label
+    Friend WithEvents Label492 As System.Windows.Forms.Label
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Label395 As System.Windows.Forms.Label
+    Friend WithEvents Cmb_TK0202 As TALLALOR.GARDENIA_ComboBox
+    Friend WithEvents GridofTKNum02 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents Cmb_TK0201 As TALLALOR.GARDENIA_ComboBox
+    Friend WithEvents Cmb_TK0200 As TALLALOR.GARDENIA_ComboBox
+    Friend WithEvents GridofTKNum01 As TALLALOR.GARDENIA_GRID
+End Class

@@ -1,0 +1,49 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents F_ToolStripMenuItem00 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_New As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Open As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Save As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_SaveAs As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Print As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem_Import As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem_RecentFile00 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_RecentFile01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_RecentFile02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_RecentFile03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_RecentFile04 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem_End As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents F_ToolStripMenuItem01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input000 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input001 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input002 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input003 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input004 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input005 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input006 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input007 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input008 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input009 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input010 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents F_ToolStripMenuItem02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_RunCal As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_RunDsp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents F_ToolStripMenuItem03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_HelpM As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_HelpN As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem_HelpV As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem_RevRec As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Update As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_NewVer As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents Tool_Bt00 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt02 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt01 As System.Windows.Forms.ToolStripButton
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tool_Bt03 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt04 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt05 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt06 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt07 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt08 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt10 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt11 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton6 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents Tab_C000 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_P000 As System.Windows.Forms.TabPage
+    Friend WithEvents Bt_Help0000 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0003 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0005 As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0004 As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0003 As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0002 As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0001 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0001 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0001 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0000 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0002 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0002 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0003 As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,49 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Gpb_gm0004 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0009 As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0008 As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0007 As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0006 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0000 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0000 As System.Windows.Forms.TextBox
+    Friend WithEvents Pic_gm0000 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_gm0001 As System.Windows.Forms.PictureBox
+    Friend WithEvents Tab_P001 As System.Windows.Forms.TabPage
+    Friend WithEvents Bt_Help0001 As System.Windows.Forms.Button
+    Friend WithEvents Pic_gm0002 As System.Windows.Forms.PictureBox
+    Friend WithEvents Gpb_gm0005 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0011 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0010 As System.Windows.Forms.TextBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0006 As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_gm0001 As System.Windows.Forms.Label
+    Friend WithEvents Chk_gm0001 As System.Windows.Forms.CheckBox
+    Friend WithEvents Lbl_gm0000 As System.Windows.Forms.Label
+    Friend WithEvents Chk_gm0000 As System.Windows.Forms.CheckBox
+    Friend WithEvents Cmb_gm0001 As System.Windows.Forms.ComboBox
+    Friend WithEvents Cmb_gm0000 As System.Windows.Forms.ComboBox
+    Friend WithEvents Tab_P002 As System.Windows.Forms.TabPage
+    Friend WithEvents Txt_gm0014 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0013 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0012 As System.Windows.Forms.TextBox
+    Friend WithEvents Bt_Help0002 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox67 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Cmb_gm0011 As System.Windows.Forms.ComboBox
+    Friend WithEvents Opt_gm0009 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0008 As System.Windows.Forms.RadioButton
+End Class

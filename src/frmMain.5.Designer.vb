@@ -1,0 +1,53 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Gpb_gm0009 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0011 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents Label176 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0020 As System.Windows.Forms.TextBox
+    Friend WithEvents Label177 As System.Windows.Forms.Label
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0019 As System.Windows.Forms.TextBox
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0017 As System.Windows.Forms.TextBox
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0010 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label163 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0018 As System.Windows.Forms.TextBox
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0016 As System.Windows.Forms.TextBox
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0015 As System.Windows.Forms.TextBox
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0007 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0008 As System.Windows.Forms.GroupBox
+    Friend WithEvents Cmb_gm0010 As System.Windows.Forms.ComboBox
+    Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridofPile1 As TALLALOR.AEC_GRID
+    Friend WithEvents GridofPile0 As TALLALOR.AEC_GRID
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label297 As System.Windows.Forms.Label
+    Friend WithEvents Label296 As System.Windows.Forms.Label
+    Friend WithEvents Label299 As System.Windows.Forms.Label
+    Friend WithEvents Label298 As System.Windows.Forms.Label
+    Friend WithEvents Tool_Bt09 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tab_C004 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_P040 As System.Windows.Forms.TabPage
+    Friend WithEvents Bt_Help0400 As System.Windows.Forms.Button
+    Friend WithEvents Tab_C007 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_P070 As System.Windows.Forms.TabPage
+    Friend WithEvents Bt_Help0700 As System.Windows.Forms.Button
+    Friend WithEvents MenuItem_Input011 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_ImportRecentFile00 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_ImportRecentFile01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_ImportRecentFile02 As System.Windows.Forms.ToolStripMenuItem
+End Class

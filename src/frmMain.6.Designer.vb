@@ -1,0 +1,49 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuItem_ImportRecentFile03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_ImportRecentFile04 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Pic_gm0003 As System.Windows.Forms.PictureBox
+    Friend WithEvents MenuItem_Chinka As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_KuiPos As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_KuiPos_00 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_KuiPos_01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_KuiPos_02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_KuiPos_03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_Moshiki As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_Moshiki_00 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_Moshiki_01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_Moshiki_02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_Moshiki_03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label534 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label540 As System.Windows.Forms.Label
+    Friend WithEvents Label539 As System.Windows.Forms.Label
+    Friend WithEvents Label538 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0023 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0022 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0021 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0024 As System.Windows.Forms.TextBox
+    Friend WithEvents Label398 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox38 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0011 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0010 As System.Windows.Forms.RadioButton
+    Friend WithEvents MenuItem_User_Page As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox39 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label319 As System.Windows.Forms.Label
+    Friend WithEvents Label320 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0025 As System.Windows.Forms.TextBox
+    Friend WithEvents Label324 As System.Windows.Forms.Label
+    Friend WithEvents Label323 As System.Windows.Forms.Label
+    Friend WithEvents Label321 As System.Windows.Forms.Label
+    Friend WithEvents Label322 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0026 As System.Windows.Forms.TextBox
+    Friend WithEvents MenuItem_FAQ As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tool_Ds00 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Ds01 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0025 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0024 As System.Windows.Forms.RadioButton
+End Class
