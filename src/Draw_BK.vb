@@ -443,19 +443,19 @@ Module Draw_BK
         ' labels are written.
         If Kui_P(1) > 1 Then
             For i = 1 To Kui_P(1)
-                Pic_bm.DrawLine(Pens.White, P1 + Y_Pos(i) * Scl, Q2 + 7, P1 + Y_Pos(i) * Scl, Q2 + 53)
+                Pic_bm.DrawLine(Pens.White, P1 + CSng(Y_Pos(i) * Scl), Q2 + 7, P1 + CSng(Y_Pos(i) * Scl), Q2 + 53)
                 ' Y_Pos(0) is read on the first pass and is the start of the first gap. A
                 ' left-pointing arrowhead is skipped when the previous position is equal.
                 If Y_Pos(i - 1) <> Y_Pos(i) Then
-                    Pic_bm.DrawLine(Pens.White, P1 + Y_Pos(i) * Scl, Q2 + 47, P1 + Y_Pos(i) * Scl - ay, Q2 + 47 + ax)
-                    Pic_bm.DrawLine(Pens.White, P1 + Y_Pos(i) * Scl, Q2 + 47, P1 + Y_Pos(i) * Scl - ay, Q2 + 47 - ax)
+                    Pic_bm.DrawLine(Pens.White, P1 + CSng(Y_Pos(i) * Scl), Q2 + 47, P1 + CSng(Y_Pos(i) * Scl) - ay, Q2 + 47 + ax)
+                    Pic_bm.DrawLine(Pens.White, P1 + CSng(Y_Pos(i) * Scl), Q2 + 47, P1 + CSng(Y_Pos(i) * Scl) - ay, Q2 + 47 - ax)
                 End If
                 ' Y_Pos(i + 1) is read for the last pile too, which again needs an entry one past
                 ' Kui_P(1). Right-pointing arrowheads appear only where the next position differs,
                 ' so coincident piles share one tick.
                 If Y_Pos(i) <> Y_Pos(i + 1) Then
-                    Pic_bm.DrawLine(Pens.White, P1 + Y_Pos(i) * Scl, Q2 + 47, P1 + Y_Pos(i) * Scl + ay, Q2 + 47 + ax)
-                    Pic_bm.DrawLine(Pens.White, P1 + Y_Pos(i) * Scl, Q2 + 47, P1 + Y_Pos(i) * Scl + ay, Q2 + 47 - ax)
+                    Pic_bm.DrawLine(Pens.White, P1 + CSng(Y_Pos(i) * Scl), Q2 + 47, P1 + CSng(Y_Pos(i) * Scl) + ay, Q2 + 47 + ax)
+                    Pic_bm.DrawLine(Pens.White, P1 + CSng(Y_Pos(i) * Scl), Q2 + 47, P1 + CSng(Y_Pos(i) * Scl) + ay, Q2 + 47 - ax)
                 End If
                 Moji = Format(Y_Pos(i) - Y_Pos(i - 1), "0.000")
                 Longes = Len(Moji)
@@ -514,14 +514,14 @@ Module Draw_BK
 
         If Kui_P(0) > 1 Then
             For i = 1 To Kui_P(0)
-                Pic_bm.DrawLine(Pens.White, P1 - 40, Q1 + T_Pos(i) * Scl, P1 - 7, Q1 + T_Pos(i) * Scl)
+                Pic_bm.DrawLine(Pens.White, P1 - 40, Q1 + CSng(T_Pos(i) * Scl), P1 - 7, Q1 + CSng(T_Pos(i) * Scl))
                 If T_Pos(i - 1) <> T_Pos(i) Then
-                    Pic_bm.DrawLine(Pens.White, P1 - 33, Q1 + T_Pos(i) * Scl, P1 - 33 + ax, Q1 + T_Pos(i) * Scl - ay)
-                    Pic_bm.DrawLine(Pens.White, P1 - 33, Q1 + T_Pos(i) * Scl, P1 - 33 - ax, Q1 + T_Pos(i) * Scl - ay)
+                    Pic_bm.DrawLine(Pens.White, P1 - 33, Q1 + CSng(T_Pos(i) * Scl), P1 - 33 + ax, Q1 + CSng(T_Pos(i) * Scl) - ay)
+                    Pic_bm.DrawLine(Pens.White, P1 - 33, Q1 + CSng(T_Pos(i) * Scl), P1 - 33 - ax, Q1 + CSng(T_Pos(i) * Scl) - ay)
                 End If
                 If T_Pos(i) <> T_Pos(i + 1) Then
-                    Pic_bm.DrawLine(Pens.White, P1 - 33, Q1 + T_Pos(i) * Scl, P1 - 33 + ax, Q1 + T_Pos(i) * Scl + ay)
-                    Pic_bm.DrawLine(Pens.White, P1 - 33, Q1 + T_Pos(i) * Scl, P1 - 33 - ax, Q1 + T_Pos(i) * Scl + ay)
+                    Pic_bm.DrawLine(Pens.White, P1 - 33, Q1 + CSng(T_Pos(i) * Scl), P1 - 33 + ax, Q1 + CSng(T_Pos(i) * Scl) + ay)
+                    Pic_bm.DrawLine(Pens.White, P1 - 33, Q1 + CSng(T_Pos(i) * Scl), P1 - 33 - ax, Q1 + CSng(T_Pos(i) * Scl) + ay)
                 End If
                 Moji = Format(T_Pos(i) - T_Pos(i - 1), "0.000")
                 Longes = Len(Moji)

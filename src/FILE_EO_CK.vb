@@ -1,4 +1,6 @@
 Module FILE_EO_CK
+    Public Dlg_RT_Flg As Integer     '検討結果一覧（frmRTList）表示中 1
+
     ''' <summary>
     ''' Checks the input in a fixed order and stops at the first failure. A failure sets ErrIndex,
     ''' ErNumber, ErMsgMoji, ErMsgMjDt, ErMsgTitl and ErMsgPath, highlights the fields, and marks
@@ -385,10 +387,10 @@ Module FILE_EO_CK
                             FER.Ecd.HighlightError("ホロー桁編集")
 
                             Set_Er_fg(3, "ホロー桁（断面）")
-                            SER.Item(1).Get_Dictionary_Event_Custom_Flg(1)
-                            SER.Item(1).Er_Col = Blgdata.HoroNum
-                            SER.Item(1).Er_Row = 0
-                            SER.Item(1).Er_Flg = 1
+                            SER(1).Get_Dictionary_Event_Custom_Flg(1)
+                            SER(1).Er_Col = Blgdata.HoroNum
+                            SER(1).Er_Row = 0
+                            SER(1).Er_Flg = 1
                             er_set = 1
                             Exit Do
 
@@ -404,10 +406,10 @@ Module FILE_EO_CK
                             FER.Ecd.HighlightError("ホロー桁編集")
 
                             Set_Er_fg(3, "ホロー桁（断面）")
-                            SER.Item(1).Get_Dictionary_Event_Custom_Flg(1)
-                            SER.Item(1).Er_Col = Blgdata.HoroNum
-                            SER.Item(1).Er_Row = 0
-                            SER.Item(1).Er_Flg = 1
+                            SER(1).Get_Dictionary_Event_Custom_Flg(1)
+                            SER(1).Er_Col = Blgdata.HoroNum
+                            SER(1).Er_Row = 0
+                            SER(1).Er_Flg = 1
                             er_set = 1
                             Exit Do
                         End If
@@ -427,10 +429,10 @@ Module FILE_EO_CK
                                 FER.Ecd.HighlightError("支点中空部編集")
 
                                 Set_Er_fg(3, "ホロー桁（断面）")
-                                SER.Item(1).Get_Dictionary_Event_Custom_Flg(1)
-                                SER.Item(1).Er_Col = Blgdata.HoroNum
-                                SER.Item(1).Er_Row = 0
-                                SER.Item(1).Er_Flg = 1
+                                SER(1).Get_Dictionary_Event_Custom_Flg(1)
+                                SER(1).Er_Col = Blgdata.HoroNum
+                                SER(1).Er_Row = 0
+                                SER(1).Er_Flg = 1
                                 er_set = 1
                                 Exit Do
                             End If
@@ -444,10 +446,10 @@ Module FILE_EO_CK
                                 FER.Ecd.HighlightError("支点中空部編集")
 
                                 Set_Er_fg(3, "ホロー桁（断面）")
-                                SER.Item(1).Get_Dictionary_Event_Custom_Flg(1)
-                                SER.Item(1).Er_Col = Blgdata.HoroNum
-                                SER.Item(1).Er_Row = 0
-                                SER.Item(1).Er_Flg = 1
+                                SER(1).Get_Dictionary_Event_Custom_Flg(1)
+                                SER(1).Er_Col = Blgdata.HoroNum
+                                SER(1).Er_Row = 0
+                                SER(1).Er_Flg = 1
                                 er_set = 1
                                 Exit Do
                             End If
@@ -737,10 +739,10 @@ Module FILE_EO_CK
                                         ErMsgPath = HlpPathE + "#page=" + ErNumber.ToString
                                         FER.Egd.Get_Highlight_Grid_Error("杭寸法", pw.ToString + "列目", -1, sw, 0)
                                         FER.Egd.HighlightGridErrorBackColor("杭寸法")
-                                        SER.Item(0).Get_Dictionary_Event_Custom_Flg(1)
-                                        SER.Item(0).Er_Col = sw
-                                        SER.Item(0).Er_Row = pw
-                                        SER.Item(0).Er_Flg = 1
+                                        SER(0).Get_Dictionary_Event_Custom_Flg(1)
+                                        SER(0).Er_Col = sw
+                                        SER(0).Er_Row = pw
+                                        SER(0).Er_Flg = 1
                                         Set_Er_fg(1, "杭寸法")
                                         er_set = 1
                                         Exit Do
@@ -754,10 +756,10 @@ Module FILE_EO_CK
                                         ErMsgPath = HlpPathE + "#page=" + ErNumber.ToString
                                         FER.Egd.Get_Highlight_Grid_Error("杭寸法", pw.ToString + "列目", -1, sw, 0)
                                         FER.Egd.HighlightGridErrorBackColor("杭寸法")
-                                        SER.Item(0).Get_Dictionary_Event_Custom_Flg(1)
-                                        SER.Item(0).Er_Col = sw
-                                        SER.Item(0).Er_Row = pw
-                                        SER.Item(0).Er_Flg = 2
+                                        SER(0).Get_Dictionary_Event_Custom_Flg(1)
+                                        SER(0).Er_Col = sw
+                                        SER(0).Er_Row = pw
+                                        SER(0).Er_Flg = 2
                                         Set_Er_fg(1, "杭寸法")
                                         er_set = 1
                                         Exit Do
@@ -771,10 +773,10 @@ Module FILE_EO_CK
                                         ErMsgPath = HlpPathE + "#page=" + ErNumber.ToString
                                         FER.Egd.Get_Highlight_Grid_Error("杭寸法", pw.ToString + "列目", -1, sw, 0)
                                         FER.Egd.HighlightGridErrorBackColor("杭寸法")
-                                        SER.Item(0).Get_Dictionary_Event_Custom_Flg(1)
-                                        SER.Item(0).Er_Col = sw
-                                        SER.Item(0).Er_Row = pw
-                                        SER.Item(0).Er_Flg = 3
+                                        SER(0).Get_Dictionary_Event_Custom_Flg(1)
+                                        SER(0).Er_Col = sw
+                                        SER(0).Er_Row = pw
+                                        SER(0).Er_Flg = 3
                                         Set_Er_fg(1, "杭寸法")
                                         er_set = 1
                                         Exit Do
@@ -791,10 +793,10 @@ Module FILE_EO_CK
                                                     ErMsgPath = HlpPathE + "#page=" + ErNumber.ToString
                                                     FER.Egd.Get_Highlight_Grid_Error("杭寸法", pw.ToString + "列目", -1, sw, 0)
                                                     FER.Egd.HighlightGridErrorBackColor("杭寸法")
-                                                    SER.Item(0).Get_Dictionary_Event_CGrid_Flg(1)
-                                                    SER.Item(0).Er_Col = sw
-                                                    SER.Item(0).Er_Row = pw
-                                                    SER.Item(0).Er_Flg = 500 + (dn + 1)
+                                                    SER(0).Get_Dictionary_Event_CGrid_Flg(1)
+                                                    SER(0).Er_Col = sw
+                                                    SER(0).Er_Row = pw
+                                                    SER(0).Er_Flg = 500 + (dn + 1)
                                                     Set_Er_fg(1, "杭寸法")
                                                     er_set = 1
                                                     Exit Do
@@ -1473,15 +1475,15 @@ Module FILE_EO_CK
 
                                 FER.Egd.Get_Highlight_Grid_Error("杭寸法", pw.ToString + "列目", -1, sw, 0)
                                 FER.Egd.HighlightGridErrorBackColor("杭寸法")
-                                SER.Item(0).Get_Dictionary_Event_Custom_Flg(1)
-                                SER.Item(0).Er_Col = sw
-                                SER.Item(0).Er_Row = pw
+                                SER(0).Get_Dictionary_Event_Custom_Flg(1)
+                                SER(0).Er_Col = sw
+                                SER(0).Er_Row = pw
                                 ' sp holds ErPg_St_No here. A value of 0 selects pile field flag
                                 ' 3, and any other value selects flag 5.
                                 If sp = 0 Then
-                                    SER.Item(0).Er_Flg = 3
+                                    SER(0).Er_Flg = 3
                                 Else
-                                    SER.Item(0).Er_Flg = 5
+                                    SER(0).Er_Flg = 5
                                 End If
                                 Set_Er_fg(1, "杭寸法")
                                 Return 1
@@ -1496,10 +1498,10 @@ Module FILE_EO_CK
                                 ErMsgPath = HlpPathE + "#page=" + ErNumber.ToString
                                 FER.Egd.Get_Highlight_Grid_Error("杭補強", pw.ToString + "列目", -1, sw, 0)
                                 FER.Egd.HighlightGridErrorBackColor("杭補強")
-                                SER.Item(0).Get_Dictionary_Event_Custom_Flg(2)
-                                SER.Item(0).Er_Col = sw
-                                SER.Item(0).Er_Row = pw
-                                SER.Item(0).Er_Flg = 6
+                                SER(0).Get_Dictionary_Event_Custom_Flg(2)
+                                SER(0).Er_Col = sw
+                                SER(0).Er_Row = pw
+                                SER(0).Er_Flg = 6
                                 Set_Er_fg(1, "補強")
 
                                 If Blgdata.sw_cpy_Fsk(0) = 0 Then
@@ -1582,10 +1584,10 @@ Module FILE_EO_CK
                                 ErMsgPath = HlpPathE + "#page=" + ErNumber.ToString
                                 FER.Egd.Get_Highlight_Grid_Error("杭寸法", pw.ToString + "列目", -1, sw, 0)
                                 FER.Egd.HighlightGridErrorBackColor("杭寸法")
-                                SER.Item(0).Get_Dictionary_Event_Custom_Flg(1)
-                                SER.Item(0).Er_Col = sw
-                                SER.Item(0).Er_Row = pw
-                                SER.Item(0).Er_Flg = 1
+                                SER(0).Get_Dictionary_Event_Custom_Flg(1)
+                                SER(0).Er_Col = sw
+                                SER(0).Er_Row = pw
+                                SER(0).Er_Flg = 1
                                 Set_Er_fg(1, "杭寸法")
 
                                 FER.Egd.Get_Highlight_Grid_Error("土質条件", "層上限標高", dn, sw, pw)
@@ -1682,10 +1684,10 @@ Module FILE_EO_CK
                                 ErMsgPath = HlpPathE + "#page=" + ErNumber.ToString
                                 FER.Egd.Get_Highlight_Grid_Error("杭寸法", pw.ToString + "列目", -1, sw, 0)
                                 FER.Egd.HighlightGridErrorBackColor("杭寸法")
-                                SER.Item(0).Get_Dictionary_Event_Custom_Flg(1)
-                                SER.Item(0).Er_Col = sw
-                                SER.Item(0).Er_Row = pw
-                                SER.Item(0).Er_Flg = 4
+                                SER(0).Get_Dictionary_Event_Custom_Flg(1)
+                                SER(0).Er_Col = sw
+                                SER(0).Er_Row = pw
+                                SER(0).Er_Flg = 4
                                 Set_Er_fg(1, "杭寸法")
                                 Return 1
                             Case 2  '継杭設定－上杭径が正しくない
@@ -1698,10 +1700,10 @@ Module FILE_EO_CK
                                 ErMsgPath = HlpPathE + "#page=" + ErNumber.ToString
                                 FER.Egd.Get_Highlight_Grid_Error("杭寸法", pw.ToString + "列目", -1, sw, 0)
                                 FER.Egd.HighlightGridErrorBackColor("杭寸法")
-                                SER.Item(0).Get_Dictionary_Event_Custom_Flg(1)
-                                SER.Item(0).Er_Col = sw
-                                SER.Item(0).Er_Row = pw
-                                SER.Item(0).Er_Flg = 2
+                                SER(0).Get_Dictionary_Event_Custom_Flg(1)
+                                SER(0).Er_Col = sw
+                                SER(0).Er_Row = pw
+                                SER(0).Er_Flg = 2
                                 Set_Er_fg(1, "杭寸法")
                                 Return 1
                             Case 3  '継杭設定－上杭厚さが正しくない
@@ -1714,10 +1716,10 @@ Module FILE_EO_CK
                                 ErMsgPath = HlpPathE + "#page=" + ErNumber.ToString
                                 FER.Egd.Get_Highlight_Grid_Error("杭寸法", pw.ToString + "列目", -1, sw, 0)
                                 FER.Egd.HighlightGridErrorBackColor("杭寸法")
-                                SER.Item(0).Get_Dictionary_Event_Custom_Flg(1)
-                                SER.Item(0).Er_Col = sw
-                                SER.Item(0).Er_Row = pw
-                                SER.Item(0).Er_Flg = 3
+                                SER(0).Get_Dictionary_Event_Custom_Flg(1)
+                                SER(0).Er_Col = sw
+                                SER(0).Er_Row = pw
+                                SER(0).Er_Flg = 3
                                 Set_Er_fg(1, "杭寸法")
                                 Return 1
                             Case 4  '杭補強－補強材の厚さが正しくない
@@ -1730,10 +1732,10 @@ Module FILE_EO_CK
                                 ErMsgPath = HlpPathE + "#page=" + ErNumber.ToString
                                 FER.Egd.Get_Highlight_Grid_Error("杭補強", pw.ToString + "列目", -1, sw, 0)
                                 FER.Egd.HighlightGridErrorBackColor("杭補強")
-                                SER.Item(0).Get_Dictionary_Event_Custom_Flg(2)
-                                SER.Item(0).Er_Col = sw
-                                SER.Item(0).Er_Row = pw
-                                SER.Item(0).Er_Flg = 6
+                                SER(0).Get_Dictionary_Event_Custom_Flg(2)
+                                SER(0).Er_Col = sw
+                                SER(0).Er_Row = pw
+                                SER(0).Er_Flg = 6
                                 Set_Er_fg(1, "補強")
                                 Return 1
                             Case 5  '杭－充填箇所の標高
@@ -1746,12 +1748,12 @@ Module FILE_EO_CK
                                 ErMsgPath = HlpPathE + "#page=" + ErNumber.ToString
                                 FER.Egd.Get_Highlight_Grid_Error("杭寸法", pw.ToString + "列目", -1, sw, 0)
                                 FER.Egd.HighlightGridErrorBackColor("杭寸法")
-                                SER.Item(0).Get_Dictionary_Event_Custom_Flg(1)
-                                SER.Item(0).Er_Col = sw
-                                SER.Item(0).Er_Row = pw
+                                SER(0).Get_Dictionary_Event_Custom_Flg(1)
+                                SER(0).Er_Col = sw
+                                SER(0).Er_Row = pw
                                 ' dn comes straight from the record, so the flag is 500 plus that
                                 ' number with no offset added.
-                                SER.Item(0).Er_Flg = 500 + dn
+                                SER(0).Er_Flg = 500 + dn
                                 Set_Er_fg(1, "杭寸法")
                                 Return 1
                             Case 6  '杭補強－補強範囲の標高
@@ -1764,10 +1766,10 @@ Module FILE_EO_CK
                                 ErMsgPath = HlpPathE + "#page=" + ErNumber.ToString
                                 FER.Egd.Get_Highlight_Grid_Error("杭補強", pw.ToString + "列目", -1, sw, 0)
                                 FER.Egd.HighlightGridErrorBackColor("杭補強")
-                                SER.Item(0).Get_Dictionary_Event_Custom_Flg(2)
-                                SER.Item(0).Er_Col = sw
-                                SER.Item(0).Er_Row = pw
-                                SER.Item(0).Er_Flg = 7
+                                SER(0).Get_Dictionary_Event_Custom_Flg(2)
+                                SER(0).Er_Col = sw
+                                SER(0).Er_Row = pw
+                                SER(0).Er_Flg = 7
                                 Set_Er_fg(1, "補強")
                                 Return 1
                             Case 7  '杭補強－補強範囲の基準標高より小さい方が上方にある
@@ -1780,10 +1782,10 @@ Module FILE_EO_CK
                                 ErMsgPath = HlpPathE + "#page=" + ErNumber.ToString
                                 FER.Egd.Get_Highlight_Grid_Error("杭補強", pw.ToString + "列目", -1, sw, 0)
                                 FER.Egd.HighlightGridErrorBackColor("杭補強")
-                                SER.Item(0).Get_Dictionary_Event_Custom_Flg(2)
-                                SER.Item(0).Er_Col = sw
-                                SER.Item(0).Er_Row = pw
-                                SER.Item(0).Er_Flg = 8
+                                SER(0).Get_Dictionary_Event_Custom_Flg(2)
+                                SER(0).Er_Col = sw
+                                SER(0).Er_Row = pw
+                                SER(0).Er_Flg = 8
                                 Set_Er_fg(1, "補強")
                                 Return 1
                         End Select
@@ -1826,10 +1828,10 @@ Module FILE_EO_CK
 
                     FER.Egd.Get_Highlight_Grid_Error("移動荷重", "名称", m - 1, 0, 0)
                     FER.Egd.HighlightGridErrorBackColor("移動荷重")
-                    SER.Item(2).Get_Dictionary_Event_CGrid_Flg(1)
-                    SER.Item(2).Er_Col = m
-                    SER.Item(2).Er_Row = 0
-                    SER.Item(2).Er_Flg = 10 + ri_col
+                    SER(2).Get_Dictionary_Event_CGrid_Flg(1)
+                    SER(2).Er_Col = m
+                    SER(2).Er_Row = 0
+                    SER(2).Er_Flg = 10 + ri_col
                     Set_Er_fg(6, "他外力")
 
                     Return 1
@@ -1847,10 +1849,10 @@ Module FILE_EO_CK
 
                     FER.Egd.Get_Highlight_Grid_Error("移動荷重", "名称", m - 1, 0, 0)
                     FER.Egd.HighlightGridErrorBackColor("移動荷重")
-                    SER.Item(2).Get_Dictionary_Event_CGrid_Flg(1)
-                    SER.Item(2).Er_Col = m
-                    SER.Item(2).Er_Row = 0
-                    SER.Item(2).Er_Flg = 100 + ri_col
+                    SER(2).Get_Dictionary_Event_CGrid_Flg(1)
+                    SER(2).Er_Col = m
+                    SER(2).Er_Row = 0
+                    SER(2).Er_Flg = 100 + ri_col
                     Set_Er_fg(6, "他外力")
 
                     Return 1

@@ -28,14 +28,6 @@ Partial Module FILE_IO
     Public RecentImpFile() As ToolStripMenuItem  '最近使ったファイル 2006/04/30
 #End Region
 
-    ''' <summary>
-    ''' CLOSING is 0, so FState starts as CLOSING until something assigns it.
-    ''' </summary>
-    Public Enum FormState
-        CLOSING = 0     '停止中
-        HOLDING         '一時中断
-        RUNNING         '実行中
-    End Enum
     Public FState As FormState ' メニュー制御里中状態
 
     Public Dirty_sw_PS As Integer       'プロジェクト

@@ -126,7 +126,7 @@ Partial Module FILE_IO_Syk
                     ' *** （修文）【その年の最後の期間だけ】を当期分繰入額とする
                     If Sk.mdAs(n) = 0 Then
                         rtn = -1
-                    ElseIf Syk.jbp(n).Sk.HTK.Kei > 0 Then
+                    ElseIf Sk.HTK.Kei > 0 Then
                         rtn = Hr(m).Skr.Genk_Rslt_Chk(Index + 1, n)
                     Else
                         rtn = Hr(m).Skr.Genk_Rslt_Chk(Index + 2, n)

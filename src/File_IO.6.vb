@@ -299,7 +299,9 @@ File_Open_New_Err:
         Else
 
             If StrConv(Right(StrOpenFileName, 3), vbLowerCase) = "pr3" Then
-                sw_FILE_PJ3 = OpenFileAs_pr3(StrOpenFileName)
+                Using Sr As New System.IO.StreamReader(StrOpenFileName, System.Text.Encoding.GetEncoding("Shift-JIS"))
+                    sw_FILE_PJ3 = OpenFileAs_pr3(Sr)
+                End Using
 
             ElseIf StrConv(Right(StrOpenFileName, 3), vbLowerCase) = "pr2" Then
                 sw_FILE_PJ3 = OpenFileAs_pr2(StrOpenFileName)

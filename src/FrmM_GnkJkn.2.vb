@@ -608,7 +608,7 @@ Partial Public Class FrmM_GnkJkn
         Dim Ri, Ci As Integer
         For Ri = 0 To 3
             For Ci = 0 To 4
-                If Grid(Ri, Ci) = False Then
+                If Grid(Ci, Ri).Value = False Then
                     Blgdata.Gnk.Cal_Gk(Ri, Ci) = 0
                 Else
                     Blgdata.Gnk.Cal_Gk(Ri, Ci) = 1

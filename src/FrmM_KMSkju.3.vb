@@ -210,7 +210,7 @@ Partial Public Class FrmM_KMSkju
             Case 0
                 For i = 0 To 2
                     For j = 0 To 3
-                        If Grid(i, j) = False Then
+                        If Grid(j, i).Value = False Then
                             Blgdata.Cal.KYT.Kke(i, j) = 0
                         Else
                             Blgdata.Cal.KYT.Kke(i, j) = 1
@@ -220,7 +220,7 @@ Partial Public Class FrmM_KMSkju
             Case 1
                 For i = 0 To 2
                     For j = 0 To 3
-                        If Grid(i, j) = False Then
+                        If Grid(j, i).Value = False Then
                             Blgdata.Cal.KYT.Kss(i, j) = 0
                         Else
                             Blgdata.Cal.KYT.Kss(i, j) = 1
@@ -420,13 +420,13 @@ Partial Public Class FrmM_KMSkju
                 If Grid.Columns(j).Visible Then
                     Select Case p
                         Case 0
-                            If Grid(i, j) = False Then
+                            If Grid(j, i).Value = False Then
                                 Blgdata.KpHK(Index).Kke(i, j) = 0
                             Else
                                 Blgdata.KpHK(Index).Kke(i, j) = 1
                             End If
                         Case 1
-                            If Grid(i, j) = False Then
+                            If Grid(j, i).Value = False Then
                                 Blgdata.KpHK(Index).Kss(i, j) = 0
                             Else
                                 Blgdata.KpHK(Index).Kss(i, j) = 1

@@ -125,7 +125,7 @@ Partial Public Class FrmM_OthGyk
                 For ctr2 = 0 To 1
                     ' Columns 1 and 2 hold the two member checkboxes and map to sw_h(0) and
                     ' sw_h(1). A ticked box stores 1 and a cleared box stores 0.
-                    If Grid(ctr1, ctr2 + 1) = True Then
+                    If Grid(ctr2 + 1, ctr1).Value = True Then
                         '1個のチェックがはずされた時はＮｅｗのデータ設定不可能の為
                         Blgdata.TK(ctr3).sw_h(ctr2) = 1
                     Else

@@ -3,6 +3,14 @@ Imports System.Math
 Partial Public Class FrmM_SelnovoHri
     Inherits System.Windows.Forms.Form
 
+    '   GridofHoroLen の列番号（1から、列の添字は COLn - 1）
+    Private Const COL1 As Integer = 2
+    Private Const COL2 As Integer = 3
+    Private Const COL3 As Integer = 4       '結合条件1
+    Private Const COL4 As Integer = 5       '結合条件2
+    Private Const COL5 As Integer = 6       '横桁数
+    Private SCnt As Integer
+
     '/********************************************************************************************/
     '/*  機能      ：タブの入力データを取得
     '/*  返り値    ：なし

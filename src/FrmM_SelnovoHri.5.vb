@@ -260,7 +260,7 @@ Partial Public Class FrmM_SelnovoHri
         For ii = 0 To Grid.RowCount - 1 ''位置
             For j = 0 To Grid.ColumnCount - 1 ''吊り位置
                 ' False stores 0; any other value stores 1.
-                If Grid.Item(ii, j).Value = False Then
+                If Grid.Item(j, ii).Value = False Then
                     Blgdata.Jobuko.PC.RC(Index).Hr(Rs).PCkz(j) = 0
                 Else
                     Blgdata.Jobuko.PC.RC(Index).Hr(Rs).PCkz(j) = 1

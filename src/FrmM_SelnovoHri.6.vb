@@ -91,8 +91,7 @@ Partial Public Class FrmM_SelnovoHri
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub GridofSdn_Hky00_CellEnter(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridofSdn_Hky10.CellEnter
-        ' This handler is wired only to GridofSdn_Hky10, not Hky11.
+    Private Sub GridofSdn_Hky00_CellEnter(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridofSdn_Hky11.CellEnter, GridofSdn_Hky10.CellEnter
         Dim Grid As GARDENIA_GRID
         Grid = sender
         Grid.Rows(0).Cells(0).ReadOnly = True

@@ -465,12 +465,12 @@ Partial Public Class frmMain
 
         If System.IO.File.Exists(RecentImpFile(list_no).Text) = False Then
             AS_MSG(RecentImpFile(list_no).Text + "を開けません。移動または削除されている可能性があります", MsgBoxStyle.Critical, "読み込みエラー", Nothing)
-            DeleteSetting("PCJ_SI3X", "Recent Files", "RecentImpFile" & CStr(list_no))
+            DeleteSetting("PCJ_SI3X", "Recent ImpFiles", "RecentImpFile" & CStr(list_no))
             For I = list_no + 1 To 4
-                Dim Nrecent As String = GetSetting("PCJ_SI3X", "Recent Files", "RecentImpFile" & CStr(I), "")
+                Dim Nrecent As String = GetSetting("PCJ_SI3X", "Recent ImpFiles", "RecentImpFile" & CStr(I), "")
                 If Nrecent <> "" Then
-                    SaveSetting("PCJ_SI3X", "Recent Files", "RecentImpFile" & CStr(I - 1), Nrecent)
-                    DeleteSetting("PCJ_SI3X", "Recent Files", "RecentImpFile" & CStr(I))
+                    SaveSetting("PCJ_SI3X", "Recent ImpFiles", "RecentImpFile" & CStr(I - 1), Nrecent)
+                    DeleteSetting("PCJ_SI3X", "Recent ImpFiles", "RecentImpFile" & CStr(I))
                 End If
             Next
             Call GetRecentFile_Imp()

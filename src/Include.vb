@@ -63,6 +63,13 @@ Module Include
     Public TKC As TKData
     Public TKI As TKData
     Public Const MAXTK As Integer = 50
+    Public TKMoji As String         '土留一覧で表示中の方向
+    Public TKLsTop As Integer       '土留一覧の座標保持
+    Public TKLsLft As Integer
+    Public Enum enumDan
+        Up_Jobuko = 0
+        Dw_Jobuko = 1
+    End Enum
     Public sw_FILE_PJ3 As Integer
     Public Msg As String
     Public Title As String
@@ -1905,9 +1912,10 @@ Module Include
     Public chk_UKe_Flg(1) As Integer
 
     Public ZIP_SW As Integer = 0        '1は参照 0は非操作
+    Public Const SW_SHOW As Integer = 5
     Public Declare Function GetDesktopWindow Lib "user32" () As Integer
     ''' <summary>
     ''' Uses the ANSI entry point, so strings are passed as ANSI text.
     ''' </summary>
-    Public Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hWnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
+    Public Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hWnd As Integer, <MarshalAs(UnmanagedType.LPStr)> ByVal lpOperation As String, <MarshalAs(UnmanagedType.LPStr)> ByVal lpFile As String, <MarshalAs(UnmanagedType.LPStr)> ByVal lpParameters As String, <MarshalAs(UnmanagedType.LPStr)> ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
 End Module

@@ -110,7 +110,7 @@ Module Include_Copy
     '------------
     '   施工
     '------------
-    Private Sub Copy_Pile_SekData(ByVal mPil As Pile_Shgn_Data, ByRef sPil As Pile_Shgn_Data)
+    Public Sub Copy_Pile_SekData(ByVal mPil As Pile_Shgn_Data, ByRef sPil As Pile_Shgn_Data)
 
         ' p, q and r are arrays and are cloned, so later edits to the source's construction data
         ' leave the copy unchanged.
@@ -123,7 +123,7 @@ Module Include_Copy
     '--------------
     '   杭形式選定
     '--------------
-    Private Sub Copy_Pile_DsoData(ByVal mPil As Pile_Shgn_Data, ByRef sPil As Pile_Shgn_Data)
+    Public Sub Copy_Pile_DsoData(ByVal mPil As Pile_Shgn_Data, ByRef sPil As Pile_Shgn_Data)
 
         ' Np is assigned as a single value; the remaining Doso fields are arrays and are cloned.
         sPil.Doso.Np = mPil.Doso.Np

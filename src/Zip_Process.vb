@@ -66,6 +66,23 @@ Module Zip_Process
 
 
     '<summary>
+    'フォルダの中身を削除（フォルダは残す）.
+    '<summary>
+    Public Sub DeleteFolder(ByVal FolderName As String)
+
+        If Directory.Exists(FolderName) Then
+            For Each f As String In Directory.GetFiles(FolderName)
+                File.Delete(f)
+            Next
+            For Each d As String In Directory.GetDirectories(FolderName)
+                Directory.Delete(d, True)
+            Next
+        End If
+
+    End Sub
+
+
+    '<summary>
     '一つのファイルからディレクトリをZIP解凍.
     '<summary>
     '<remarks>

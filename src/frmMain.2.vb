@@ -222,7 +222,7 @@ Partial Public Class frmMain
         MenuItem_Chinka.Visible = False
 
         frmRslt.Rslt_Num = 1
-        frmRTList.Dlg_FLG = 1
+        Dlg_RT_Flg = 0
 
         Msg_Lst.Set_HelpName()
         ' The help executable is looked up once at startup and saved for later use.
@@ -271,7 +271,7 @@ Partial Public Class frmMain
         Include.FER.Ecd.Set_PropertyControlMap("地覆２下幅", FrmM_SelnovoUke.Txt_gm0212)
         Include.FER.Ecd.Set_PropertyControlMap("ホロー桁本数", FrmM_SelnovoHri.Txt_gm0300)
         Include.FER.Ecd.Set_PropertyControlMap("単位体積重量－主桁", FrmM_SelnovoHri.Txt_gm0302)
-        Include.FER.Ecd.Set_PropertyControlMap("単位体積従量－桁間", FrmM_SelnovoHri.Txt_gm0304)
+        Include.FER.Ecd.Set_PropertyControlMap("単位体積重量－桁間", FrmM_SelnovoHri.Txt_gm0304)
         Include.FER.Ecd.Set_PropertyControlMap("ホロー桁編集", FrmM_SelnovoHri.Btn_gm0321)
         Include.FER.Ecd.Set_PropertyControlMap("支点中空部編集", FrmM_SelnovoHri.Btn_gm0324)
         Include.FER.Ecd.Set_PropertyControlMap("桁長", FrmM_SelnovoHri.Gpb_gm0303)
@@ -349,6 +349,7 @@ Partial Public Class frmMain
 
         ' This is called after the last mapping, so any new mapping must be added above it.
         Include.FER.Ecd.RegisterInputHandlers()
+        Include.FER.Egd.RegisterInputHandlers()
     End Sub
 
 

@@ -606,7 +606,7 @@ Partial Public Class frmRslt
         Next
 
         ' The list window is refreshed only when its flag is nonzero.
-        If FILE_IO_CK.Dlg_RT_Flg <> 0 Then
+        If FILE_EO_CK.Dlg_RT_Flg <> 0 Then
             Call frmRTList.Set_Grid_Rslt_Gk_Data(0)
             Call frmRTList.Grid_RTAllList_Data()
         End If
@@ -648,7 +648,7 @@ Partial Public Class frmRslt
             Next j
         Next
 
-        If FILE_IO_CK.Dlg_RT_Flg <> 0 Then
+        If FILE_EO_CK.Dlg_RT_Flg <> 0 Then
             Call frmRTList.Set_Grid_Rslt_Gk_Data(0)
             Call frmRTList.Grid_RTAllList_Data()
         End If

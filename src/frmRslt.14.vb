@@ -602,7 +602,7 @@ Partial Public Class frmRslt
                 ' first result was not checked. Otherwise row 2 gets the neutral background. This
                 ' runs after the values are written, so it can repaint a row 2 that holds a rule
                 ' line.
-                Kij = Syk.jbp(n).Chk_Genk_Rslt_Sr(4, p, cn, 1, 0)
+                Kij = Syk.jbp(n).Chk_Genk_Rslt_Sr(4, p, cn, n, 1)
                 If Kij = 0 Then
                     Grid.Rows(1).Cells(cn).Style.ForeColor = Mj_Color
                     Grid.Rows(1).Cells(cn).Style.BackColor = OK_Color
@@ -613,7 +613,7 @@ Partial Public Class frmRslt
                     Grid.Rows(2).Cells(cn).Style.BackColor = Rs_Color
                 ElseIf Kij < 0 Then
                     Grid.Rows(1).Cells(cn).Style.BackColor = Rs_Color
-                    Kij = Syk.jbp(n).Chk_Genk_Rslt_Sr(4, p, cn, 2, 0)
+                    Kij = Syk.jbp(n).Chk_Genk_Rslt_Sr(4, p, cn, n, 2)
                     If Kij = 0 Then
                         Grid.Rows(2).Cells(cn).Style.ForeColor = Mj_Color
                         Grid.Rows(2).Cells(cn).Style.BackColor = OK_Color

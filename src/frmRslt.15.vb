@@ -97,7 +97,7 @@ Partial Public Class frmRslt
 
                 ' The fourth argument picks the check: 1 colours the row 1 cell and 2 colours the
                 ' row 3 cell.
-                Select Case CInt(Syk.jbp(n).Chk_Genk_Rslt_Sr(6, p, i, 1, 0))
+                Select Case CInt(Syk.jbp(n).Chk_Genk_Rslt_Sr(6, p, i, n, 1))
                     Case 0
                         Grid.Rows(1).Cells(i).Style.ForeColor = Mj_Color
                         Grid.Rows(1).Cells(i).Style.BackColor = OK_Color
@@ -107,7 +107,7 @@ Partial Public Class frmRslt
                     Case Is < 0
                         Grid.Rows(1).Cells(i).Style.BackColor = Color.White
                 End Select
-                Select Case CInt(Syk.jbp(n).Chk_Genk_Rslt_Sr(6, p, i, 2, 0))
+                Select Case CInt(Syk.jbp(n).Chk_Genk_Rslt_Sr(6, p, i, n, 2))
                     Case 0
                         Grid.Rows(3).Cells(i).Style.ForeColor = Mj_Color
                         Grid.Rows(3).Cells(i).Style.BackColor = OK_Color

@@ -8,7 +8,6 @@ Imports System.Drawing.Drawing2D
 Imports TALLALOR.Include
 Imports System.Windows.Forms
 Imports System.Windows.Forms.Control
-Imports System.Windows.Forms.ComboBox
 
 Public Class frmTKList
 
@@ -102,6 +101,7 @@ Public Class frmTKList
         SER(ps).Egd.Set_Property_Grid_Map("梁作用", GridofTKLst)
         SER(ps).Egd.Set_Property_Grid_Map("梁作用計算1", GridofTKLpc00)
         SER(ps).Egd.Set_Property_Grid_Map("梁作用計算2", GridofTKLpc01)
+        SER(ps).Egd.RegisterInputHandlers()
     End Sub
 
     Private Sub Set_Opt_TK_Data()
@@ -710,7 +710,7 @@ Public Class frmTKList
 
     End Sub
 
-    Private Sub GridofTKLpc00_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridofTKLpc00.MouseEnter, GridofTKLpc00.MouseEnter
+    Private Sub GridofTKLpc00_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridofTKLpc00.MouseEnter, GridofTKLpc01.MouseEnter
         Call Set_Opt_TK_Data()
     End Sub
 
