@@ -474,9 +474,15 @@ Public Class AEC_GRID
         Next
         MyBase.OnRowsAdded(e)
         If m_LineNoFlag Then Set_LineNo()
-        Dim c As DataGridViewColumn = Columns.GetFirstColumn(DataGridViewElementStates.Visible)
-        Dim r As Integer = Rows.GetFirstRow(DataGridViewElementStates.Visible)
-        If CurrentCell Is Nothing AndAlso c IsNot Nothing AndAlso r >= 0 Then CurrentCell = Me(c.Index, r)
+        If CurrentCell IsNot Nothing Then Exit Sub
+        For Each c As DataGridViewColumn In Columns
+            For r As Integer = 0 To RowCount - 1
+                If c.Visible AndAlso Rows(r).Visible Then
+                    CurrentCell = Me(c.Index, r)
+                    Exit Sub
+                End If
+            Next
+        Next
     End Sub
 
     Private Sub Set_ImgFalse(ByVal col As Integer, ByVal r0 As Integer, ByVal n As Integer)

@@ -453,4 +453,19 @@ Partial Public Class FrmM_KMSkju
         Dim j As Integer = CInt(Val(Mid(btn.Name, 10, 2)))
         Process.Start(Msg_Lst.HlpEXE, Msg_Lst.HlpNm(i, j))
     End Sub
+    Private Sub Btn_gmH000_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_gmH000.Click, Btn_gmH001.Click, Btn_gmH002.Click, Btn_gmH003.Click, Btn_gmH004.Click, Btn_gmH005.Click, Btn_gmH006.Click, _
+        Btn_gmH010.Click, Btn_gmH011.Click, Btn_gmH012.Click, Btn_gmH013.Click, Btn_gmH014.Click, Btn_gmH015.Click, _
+        Btn_gmH100.Click, Btn_gmH101.Click, Btn_gmH102.Click, Btn_gmH103.Click, Btn_gmH104.Click, Btn_gmH105.Click, Btn_gmH106.Click, _
+        Btn_gmH110.Click, Btn_gmH111.Click, Btn_gmH112.Click, Btn_gmH113.Click, Btn_gmH114.Click, Btn_gmH115.Click
+        Dim btn As Button = CType(sender, Button)
+        ' "Btn_gmH" is followed by i, p and r: the button clears every tick in row r of
+        ' GridofCombi(i, p), and Get_Grid_Combi_Hr_Data then stores that row as 0.
+        Dim i As Integer = CInt(Val(Mid(btn.Name, 8, 1)))
+        Dim p As Integer = CInt(Val(Mid(btn.Name, 9, 1)))
+        Dim r As Integer = CInt(Val(Mid(btn.Name, 10, 1)))
+        Dim j As Integer
+        For j = 0 To GridofCombi(i, p).ColumnCount - 1
+            GridofCombi(i, p)(j, r).Value = False
+        Next j
+    End Sub
 End Class

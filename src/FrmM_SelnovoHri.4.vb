@@ -9,7 +9,7 @@ Partial Public Class FrmM_SelnovoHri
     Private Const COL3 As Integer = 4       '結合条件1
     Private Const COL4 As Integer = 5       '結合条件2
     Private Const COL5 As Integer = 6       '横桁数
-    Private SCnt As Integer
+    Private Const SCnt As Integer = 13  '最終列の添字（SL 〜 判定の14列）
 
     '/********************************************************************************************/
     '/*  機能      ：タブの入力データを取得

@@ -330,7 +330,7 @@ Partial Public Class frmMain
         EndCheck.ShowDialog(Me)
         EndCheck.Dispose()
 
-        Dim eax As Process = Process.Start("VIEWAEC2007.EXE", "/NotEdit /PDTOPEN")
+        Dim eax As Process = Process.Start("VIEWAEC2007.exe", "/NotEdit /PDTOPEN")
         ' Polls every 10 ms, so this handler does not return until the viewer exits.
         Do While (True)
             If eax.HasExited = True Then

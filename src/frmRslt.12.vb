@@ -512,6 +512,10 @@ Partial Public Class frmRslt
         Set_Cmb_And_Txt_EdH(sender, 4)
     End Sub
 
+    Private Sub GridofTK_Sk_CellDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridofTK_Sk00.CellDoubleClick, GridofTK_Sk01.CellDoubleClick
+        Set_Cmb_And_Txt_EdH(sender, 2)
+    End Sub
+
     Private Sub GridofTK_Uk_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles GridofTK_Uk00.KeyPress, GridofTK_Uk01.KeyPress
         ' Only the digits 0–9 or a space open the editor.
         If Not (e.KeyChar < "0"c Or e.KeyChar > "9"c) Or e.KeyChar = " "c Then
@@ -528,6 +532,12 @@ Partial Public Class frmRslt
     Private Sub GridofTK_Sr_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles GridofTK_Sr00.KeyPress, GridofTK_Sr01.KeyPress
         If Not (e.KeyChar < "0"c Or e.KeyChar > "9"c) Or e.KeyChar = " "c Then
             Set_Cmb_And_Txt_EdH(sender, 4)
+        End If
+    End Sub
+
+    Private Sub GridofTK_Sk_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles GridofTK_Sk00.KeyPress, GridofTK_Sk01.KeyPress
+        If Not (e.KeyChar < "0"c Or e.KeyChar > "9"c) Or e.KeyChar = " "c Then
+            Set_Cmb_And_Txt_EdH(sender, 2)
         End If
     End Sub
 

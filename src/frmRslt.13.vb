@@ -488,6 +488,77 @@ Partial Public Class frmRslt
         End If
     End Sub
 
+    ''' <summary>
+    ''' Enter hides the main-girder editor (text box or combo) and returns focus to its Sk grid;
+    ''' the value is stored by Edt_Sk_Leave.
+    ''' </summary>
+    Private Sub Edt_Sk_KeyPress(sender As Object, e As KeyPressEventArgs) _
+        Handles Txt_EdS000.KeyPress, Txt_EdS001.KeyPress, _
+                Cmb_EdS000.KeyPress, Cmb_EdS001.KeyPress
+        Dim i As Integer
+        Dim ctl As Control
+
+        ctl = CType(sender, Control)
+
+        i = Val(Mid(ctl.Name, 10, 1))
+        If e.KeyChar = vbCr Then
+            ctl.Visible = False
+            GridofTK_Sk(i).Focus()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The Sk grid has two rows: row 0 (text box) is the PC steel diameter khn.K_DKe(0), shared
+    ''' by every member, and row 1 (combo) is the tendon count PC.PCDN of side HRet of the member
+    ''' chosen in group 2. Zero or a negative value is refused.
+    ''' </summary>
+    Private Sub Edt_Sk_Leave(sender As Object, e As EventArgs) _
+        Handles Txt_EdS000.Leave, Txt_EdS001.Leave, _
+                Cmb_EdS000.Leave, Cmb_EdS001.Leave
+        Dim tmKTKn As Integer
+        Dim tmp As Double
+        Dim icurrentRow As Integer
+        Dim ctl As Control
+
+        ctl = CType(sender, Control)
+        icurrentRow = CInt(Val(Mid(ctl.Name, 10, 1)))
+
+        ctl.Visible = False
+
+        tmKTKn = Cmb_HR_gm(2, icurrentRow).SelectedIndex
+        tmp = Val(ctl.Text)
+        If tmp <= 0 Then
+            AS_MSG("適切な値を入力して下さい", MsgBoxStyle.OkOnly, "メッセージ", Nothing)
+            Exit Sub
+        End If
+        Select Case HGyo
+            Case 0
+                khn.K_DKe(0) = tmp
+            Case 1
+                syk.jbp(tmKTKn).PC.PCDN(HRet) = tmp
+        End Select
+
+        ' Cjsg comes from K_DKe(0) and PCDN, and Cal_Genk_Syk_PC takes m_dAs from PCDN before it
+        ' checks every member again.
+        For icurrentRow = 0 To syk.np(2) - 1
+            syk.jbp(icurrentRow).PC.Cal_Cjsg(syk.jbp(icurrentRow).Sk.m_dhr, khn.sw_TK_KBR)
+        Next
+        Call Cal_Syk.Cal_Genk_Syk_PC()
+
+        ' データーの表示
+        For icurrentRow = 0 To 1 ' 元請、自社分
+            Call Cmb_Rn_SelectedIndexChanged(Cmb_HR_gm(1, icurrentRow), Nothing)
+            Call Cmb_Sr_SelectedIndexChanged(Cmb_HR_gm(4, icurrentRow), Nothing)
+            Call Cmb_Sk_SelectedIndexChanged(Cmb_HR_gm(2, icurrentRow), Nothing)
+        Next
+
+        If Dlg_RT_Flg <> 0 Then
+            Call frmRTList.Set_Grid_Rslt_Gk_Data(1)
+            Call frmRTList.Set_Grid_Rslt_Gk_Data(2)
+            Call frmRTList.Grid_RTAllList_Data()
+        End If
+    End Sub
+
     Private Sub Cmb_EdSrH_KeyPress(sender As Object, e As KeyPressEventArgs) _
         Handles Cmb_EdR110.KeyPress, _
                 Cmb_EdR111.KeyPress
