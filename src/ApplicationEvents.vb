@@ -19,6 +19,11 @@ Namespace My
 
         '基本パスとバージョンの設定（スプラッシュ・frmMain 作成前）
         Protected Overrides Function OnInitialize(ByVal commandLineArgs As Global.System.Collections.ObjectModel.ReadOnlyCollection(Of String)) As Boolean
+            Set_SystemPath()
+            Return MyBase.OnInitialize(commandLineArgs)
+        End Function
+
+        Friend Shared Sub Set_SystemPath()
             PCJ_PATH = Global.System.IO.Path.GetDirectoryName(Global.System.Reflection.Assembly.GetExecutingAssembly().Location)
             PCJ_CPATH = Global.System.IO.Path.Combine(Global.System.IO.Path.GetTempPath(), "TALLALOR") & "\"
             PCJ_TKDT = PCJ_PATH & "\TKDATA"
@@ -29,8 +34,7 @@ Namespace My
             ChDir(PCJ_PATH)
             Get_SystemVer()
             Get_SysVerNum()
-            Return MyBase.OnInitialize(commandLineArgs)
-        End Function
+        End Sub
 
     End Class
 End Namespace

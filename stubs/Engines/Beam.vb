@@ -1,11 +1,11 @@
 ' Stand-in for the calculation programs: the plain model they are replaced by. Each member is a
-' beam of span L between two pile rows carrying five load cases, each as a uniform load W (kN/m)
-' and a moving point load P (kN): 0 dead load, 1 surcharge, 2 moving loads, 3 uplift, 4 seismic.
-' A continuous member (Cont 1) takes the fixed-end moments at its supports. Moments in kN·m,
-' sagging positive; shears in kN, toward the nearer support. The cases are combined with the project's load factors
-' (GanmaF) over the rows of its combination tables (Kke ultimate, Kss serviceability).
+' beam continuous over pile rows a span L apart (fixed-end moments at the supports), carrying
+' five load cases, each as a uniform load W (kN/m) and a moving point load P (kN): 0 dead load,
+' 1 surcharge, 2 moving loads, 3 uplift, 4 seismic. Moments in kN·m, sagging positive; shears in
+' kN. The cases are combined with the project's load factors (GanmaF) over the rows of its
+' combination tables (Kke ultimate, Kss serviceability).
 Class Beam
-    Public L As Double = 1, Cont As Double = 1
+    Public L As Double = 1
     Public W(4), P(4) As Double
     Public K As Integer = 1                     'GanmaF row: 0 受梁部, 1 主桁部
     Public UltTbl As String = "Kke1_", SerTbl As String = "Kss1_"
@@ -25,7 +25,7 @@ Class Beam
     End Class
 
     Function M(ByVal c As Integer, ByVal x As Double) As Double
-        Return W(c) * x * (L - x) / 2 + P(c) * x * (L - x) / L - Cont * (W(c) * L * L / 12 + P(c) * L / 8)
+        Return W(c) * x * (L - x) / 2 + P(c) * x * (L - x) / L - W(c) * L * L / 12 - P(c) * L / 8
     End Function
 
     Function S(ByVal c As Integer, ByVal x As Double) As Double
@@ -34,15 +34,13 @@ Class Beam
     End Function
 
     ''' <summary>
-    ''' Distance from the support of point n: the first np0 points stand in groups of grp beside
-    ''' the supports (left ones outward first, then right ones), the others spread over the span.
+    ''' Distance from its support of point n: the first np0 points stand beside the supports in
+    ''' groups of grp, 1 to grp / 2 steps of L / 20 away; the others at mid-span.
     ''' </summary>
-    Function X(ByVal n As Integer, ByVal np0 As Integer, ByVal np1 As Integer, ByVal grp As Integer) As Double
-        If n < np0 Then
-            Dim k As Integer = n Mod grp, h As Integer = grp \ 2
-            Return L * 0.05 * If(k < h, h - k, k - h + 1)
-        End If
-        Return L * (n - np0 + 1) / (np1 + 1)
+    Function X(ByVal n As Integer, ByVal np0 As Integer, ByVal grp As Integer) As Double
+        If n >= np0 Then Return L / 2
+        Dim k As Integer = n Mod grp
+        Return L * 0.05 * If(k < grp \ 2, k + 1, grp - k)
     End Function
 
     Function Active(ByVal r As Integer, ByVal ult As Boolean, ByVal c As Integer) As Boolean

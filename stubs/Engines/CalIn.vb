@@ -54,6 +54,13 @@ Module CalIn
     End Function
 
     ''' <summary>
+    ''' The first field of the next line, a count or a value not kept.
+    ''' </summary>
+    Private Function One() As Double
+        Return Val(Mid(NextLine(), 1, 11))
+    End Function
+
+    ''' <summary>
     ''' Field i of a value read under name; 0 when the file had no such line.
     ''' </summary>
     Public Function G(ByVal name As String, Optional ByVal i As Integer = 0) As Double
@@ -104,7 +111,7 @@ Module CalIn
             Skip(1) : Take("Denki_Ritsu" & k, 1) : Take("Taiyo_Nensu" & k, 1) : Take("Denki_Nensu" & k, 1)
             For Each p As Pile In Piles
                 Skip(1)
-                n = CInt(Take("Fsk", 1)(0))
+                n = CInt(One())
                 p.Fsk(k) = New List(Of Double())
                 For i = 1 To n : p.Fsk(k).Add(Take("Fsk", 2)) : Next
             Next
@@ -112,18 +119,17 @@ Module CalIn
         Seek("$杭寸法・補修・土質条件")
         For Each p As Pile In Piles
             Skip(4)
-            p.Length = Take("Kui", 1)(0)
-            Skip(1)
-            Take("Kuikei", 1)
-            p.Atsusa = Take("Kui", 1)(0)
+            p.Length = One()
             Skip(2)
-            If Take("Kui", 1)(0) > 0 Then Skip(3)
+            p.Atsusa = One()
             Skip(2)
-            Skip(CInt(Take("Kui", 1)(0)))
+            If One() > 0 Then Skip(3)
+            Skip(2)
+            Skip(CInt(One()))
             Skip(12)
-            n = CInt(Take("Kui", 1)(0))
+            n = CInt(One())
             For i = 1 To n
-                p.Doso.Add(Take("Kui", 1)(0))
+                p.Doso.Add(One())
                 Skip(8)
             Next
         Next
@@ -134,7 +140,7 @@ Module CalIn
         Seek("$受梁")
         Take("sw_Uke", 1)
         For i = 0 To 6 : Take("Ukehari_a" & i, 1) : Next
-        n = CInt(Take("Hr", 1)(0))
+        n = CInt(One())
         For i = 0 To n - 1 : Take("Hr" & i, 2) : Next
         Take("Ukehari", 8)
         For i = 1 To GI("Ukehari") : Take("Dn" & i, 3) : Next
@@ -190,13 +196,13 @@ Module CalIn
         Seek("$影響線")
         Take("Jo_Kju", 2)
         Seek("$揚圧力（任意指定）")
-        n = CInt(Take("yHH", 1)(0))
+        n = CInt(One())
         For i = 0 To n - 1 : Take("PYhh" & i, 1) : Next
         Seek("$移動荷重")
         Take("TKNum", 1)
         For i = 1 To GI("TKNum")
             Skip(2) : Take("TK" & i, 3) : Take("TK_leng" & i, 2) : Skip(2)
-            For j = 0 To 3 : Skip(CInt(Take("Ns", 1)(0))) : Next
+            For j = 0 To 3 : Skip(CInt(One())) : Next
         Next
         Seek("$計算条件")
         Skip(2) : Take("sw_Cal_TK", 1) : Take("sw_max_TK", 2) : Take("sw_EDT_HR", 13) : Take("sw_Kt_TKK", 13)

@@ -35,22 +35,26 @@ Module Engine
     Function CreateData() As Integer
         Dim cd() As String = CalData()
         Dim code(2) As Integer, at(2) As String
-        Load("PCJ_WIN.CAL")
-        For Each p In Piles
-            For k As Integer = 0 To 1
-                For r As Integer = 0 To p.Fsk(k).Count - 1
-                    Dim e As Integer = If(p.Fsk(k)(r)(0) > G("Jobu_Dw"), 1, If(p.Atsusa - p.Fsk(k)(r)(1) <= 0, 2, 0))
-                    If e <> 0 And code(0) = 0 Then code(0) = e : at(0) = Place(k + 1, r + 1, p)
+        Try
+            Load("PCJ_WIN.CAL")
+            For Each p In Piles
+                For k As Integer = 0 To 1
+                    For r As Integer = 0 To p.Fsk(k).Count - 1
+                        Dim e As Integer = If(p.Fsk(k)(r)(0) > G("Jobu_Dw"), 1, If(p.Atsusa - p.Fsk(k)(r)(1) <= 0, 2, 0))
+                        If e <> 0 And code(0) = 0 Then code(0) = e : at(0) = Place(k + 1, r + 1, p)
+                    Next
                 Next
-            Next
-            If code(1) = 0 Then
-                If p.Doso.Count = 0 Then
-                    code(1) = 1 : at(1) = Place(1, 0, p)
-                ElseIf G("Jobu_Dw") - p.Length > p.Doso.Last() Then
-                    code(1) = 2 : at(1) = Place(1, p.Doso.Count, p)
+                If code(1) = 0 Then
+                    If p.Doso.Count = 0 Then
+                        code(1) = 1 : at(1) = Place(1, 0, p)
+                    ElseIf G("Jobu_Dw") - p.Length > p.Doso.Last() Then
+                        code(1) = 2 : at(1) = Place(1, p.Doso.Count, p)
+                    End If
                 End If
-            End If
-        Next
+            Next
+        Catch ex As Exception
+            'an input that cannot be read is reported by PCEffect
+        End Try
         Using w As New IO.StreamWriter("CHK_DAT" & CInt(Val(cd(2))), False, SJIS)
             For i As Integer = 0 To 2
                 w.WriteLine(String.Format("{0,11}{1,11}", code(i), at(i)))
@@ -132,7 +136,7 @@ Module Engine
     ''' spacing of its direction): own weight and pavement, surcharge, the moving loads shared by
     ''' width, uplift and seismic coefficient times the dead load. The receiving beam and the cross
     ''' girders span the pile spacing across and take the girders' loads per metre of deck over the
-''' girder span (a cross girder those over its own width) and their own weight.
+    ''' girder span (a cross girder those over its own width) and their own weight.
     ''' </summary>
     Private Sub Build()
         Bg = G("HoroPC", 0) : Hh = G("HoroPC", 3)
@@ -186,7 +190,7 @@ Module Engine
             w.L(Title)
             w.L(np0, np1, np2)
             For i As Integer = 0 To np2 - 1
-                Dim t As Beam.Pt = Hg.At(Hg.X(i, np0, np1, 6))
+                Dim t As Beam.Pt = Hg.At(Hg.X(i, np0, 6))
                 For j As Integer = 0 To 1
                     If i < np0 Then
                         PVal(w, t) : Hri(w, Hg, t, -1)
@@ -226,8 +230,10 @@ Module Engine
     End Sub
 
     ''' <summary>
-    ''' Hri_PVal_Data (Rns, Sks) of one point. j &gt;= 0 is the Sks block of girder j, with its
-    ''' prestress line; -1 the Rns block of the joint.
+    ''' Hri_PVal_Data (Rns, Sks) of one point: the cases, the total of all and of dead load,
+    ''' surcharge and moving loads; the table columns; for j &gt;= 0 (the Sks block of girder j)
+    ''' its prestress; governing and per-row design values, ultimate then service; fatigue. j = -1
+    ''' is the Rns block of the joint.
     ''' </summary>
     Private Sub Hri(ByVal w As Csv, ByVal b As Beam, ByVal t As Beam.Pt, ByVal j As Integer)
         For c As Integer = 0 To 6
@@ -345,7 +351,7 @@ Module Engine
             w.L(np0, np1, np2)
             Dim sp As Beam.Pt = Uk.At(0)
             For i As Integer = 0 To np2 - 1
-                Dim t As Beam.Pt = Uk.At(Uk.X(i, np0, np1, 2))
+                Dim t As Beam.Pt = Uk.At(Uk.X(i, np0, 2))
                 'rows: 0 the beam, 1 the beam at the column, 2 the column (the support)
                 For Each r As Beam.Pt In {t, t, sp}
                     For p As Integer = 0 To 1

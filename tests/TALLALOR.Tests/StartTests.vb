@@ -1,13 +1,16 @@
-' 起動（ジョブ1）: バージョン読込みとファイルの版チェックの前提
+' ジョブ1 起動：README の起動と同じ順（パス・版・frmMain の作成と Load）
 Public Class StartTests
 
     <Fact>
-    Public Sub SystemVersionIsReadFromSysverDat()
-        Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
-        SysVer.Get_SystemVer()
-        SysVer.Get_SysVerNum()
-        Assert.Equal("4.0.2", SysVer.SYSTEM_VER)
-        Assert.Equal(51002.0F, SysVer.SYS_VER_NUM)
+    Public Sub StartShowsUntitledProjectOnPanel0AndRefusesLicenceOnce()
+        Run(Sub()
+                Assert.Equal("4.0.2", SysVer.SYSTEM_VER)
+                Assert.Equal(51002.0F, SysVer.SYS_VER_NUM)
+                Assert.True(Main.Visible)
+                Assert.EndsWith("無題", Main.Text)
+                Assert.True(SP_MODE < 0)
+                Assert.Single(Messages.Where(Function(m) m.StartsWith("ライセンスチェック:")))
+            End Sub)
     End Sub
 
 End Class
