@@ -374,6 +374,14 @@ Public Class AEC_GRID
         MyBase.OnCellEndEdit(e)
     End Sub
 
+    ' Mono は編集の終了（CellEndEdit）を CellLeave より先に起こす。CellLeave で入力値を受け付けなかった
+    ' （Err_Flg が立った）ときは、.NET の順のとおり CellEndEdit を後から起こして元の値に戻させる
+    Protected Overrides Sub OnCellLeave(ByVal e As DataGridViewCellEventArgs)
+        Dim flg As Boolean = Err_Flg
+        MyBase.OnCellLeave(e)
+        If Not flg AndAlso Err_Flg AndAlso Not IsCurrentCellInEditMode Then MyBase.OnCellEndEdit(e)
+    End Sub
+
     ' イメージ列：値 True / False を Img_Val_True / Img_Val_False で、選べないセルを Img_Enb_False で表示
     Protected Overrides Sub OnCellFormatting(ByVal e As DataGridViewCellFormattingEventArgs)
         If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso TypeOf Columns(e.ColumnIndex) Is DataGridViewImageColumn Then

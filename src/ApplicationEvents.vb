@@ -34,6 +34,8 @@ Namespace My
             ChDir(PCJ_PATH)
             Get_SystemVer()
             Get_SysVerNum()
+            '起動時の最新バージョンチェック（終了時に frmMain_FormClosed が保存した値）
+            g_VerCheckFlag = CBool(GetSetting(ThisApp, "Settings", "VerCheckFlag", "False"))
         End Sub
 
     End Class

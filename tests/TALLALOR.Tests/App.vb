@@ -10,6 +10,7 @@ Imports System.Threading
 Public Module App
     Private host As Form
     Public ReadOnly Messages As New List(Of String)
+    Public ReadOnly StartMessages As New List(Of String)
     Public ReadOnly Answers As New Queue(Of DialogResult)
     Public Dialog As Action(Of Form)
 
@@ -75,8 +76,20 @@ Public Module App
                 Global.TALLALOR.My.MyApplication.Set_SystemPath()
                 Main.Show()
                 Pump()
+                StartMessages.AddRange(Messages)
             End Sub)
     End Sub
+
+    Private Function ButtonOrder(ByVal kinds As MessageBoxButtons) As DialogResult()
+        Select Case kinds
+            Case MessageBoxButtons.OKCancel : Return {DialogResult.OK, DialogResult.Cancel}
+            Case MessageBoxButtons.AbortRetryIgnore : Return {DialogResult.Abort, DialogResult.Retry, DialogResult.Ignore}
+            Case MessageBoxButtons.YesNoCancel : Return {DialogResult.Yes, DialogResult.No, DialogResult.Cancel}
+            Case MessageBoxButtons.YesNo : Return {DialogResult.Yes, DialogResult.No}
+            Case MessageBoxButtons.RetryCancel : Return {DialogResult.Retry, DialogResult.Cancel}
+        End Select
+        Return {DialogResult.OK}
+    End Function
 
     Private Sub CloseDialogs(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
@@ -84,9 +97,12 @@ Public Module App
                 Dim fi = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                 Messages.Add(f.Text & ":" & CStr(fi.GetValue(f)))
                 Dim want As DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.No)
+                ' Mono のボタンは DialogResult を持たないので、ボタンの並び（MessageBoxButtons の順）で選ぶ
+                Dim kinds As DialogResult() = ButtonOrder(CType(f.GetType().GetField("msgbox_buttons", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), MessageBoxButtons))
                 Dim buttons = CType(f.GetType().GetField("buttons", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Button()).Where(Function(x) x IsNot Nothing).ToList()
-                Dim b = If(buttons.FirstOrDefault(Function(x) x.DialogResult = want), buttons.FirstOrDefault(Function(x) x.DialogResult = DialogResult.OK))
-                Call If(b, buttons(0)).PerformClick()
+                Dim i As Integer = Array.IndexOf(kinds, want)
+                If i < 0 Then i = Math.Max(0, Array.IndexOf(kinds, DialogResult.OK))
+                buttons(i).PerformClick()
             ElseIf f.Modal AndAlso Dialog IsNot Nothing Then
                 Dialog(f)
             End If

@@ -9,7 +9,7 @@ Public Class StartTests
                 Assert.True(Main.Visible)
                 Assert.EndsWith("無題", Main.Text)
                 Assert.True(SP_MODE < 0)
-                Assert.Single(Messages.Where(Function(m) m.StartsWith("ライセンスチェック:")))
+                Assert.Single(StartMessages.Where(Function(m) m.StartsWith("ライセンスチェック:")))
             End Sub)
     End Sub
 
