@@ -397,6 +397,8 @@ Public Class AEC_GRID
             e.Value = img
             e.FormattingApplied = True
         End If
+        ' Mono は文字の高さより狭いセルの文字を描かないので、低い行では上下の余白を詰める
+        If e.RowIndex >= 0 AndAlso Rows(e.RowIndex).Height < 22 Then e.CellStyle.Padding = New Padding(0, -2, 0, -2)
         MyBase.OnCellFormatting(e)
     End Sub
 
