@@ -278,8 +278,8 @@ Partial Module FILE_IO
         FName = GetSetting(ThisApp, ThisKey_Imp, "RecentImpFile1", "")
         ' Nothing is reloaded while slot 1 is empty, so the menu keeps whatever it showed before.
         If FName <> vbNullString Then
-            ' Slots are filled in the order GetAllSettings returns the keys, not by key number,
-            ' and only four slots exist, so the section must hold no more than four values.
+            ' Each slot is filled by its key's number, as GetAllSettings need not return the keys
+            ' in order.
             sValue = GetAllSettings(ThisApp, ThisKey_Imp)
             ' Clear and hide all four slots first so entries from an earlier call do not linger
             ' when fewer are stored.
@@ -288,8 +288,8 @@ Partial Module FILE_IO
                 RecentImpFile(Value + 1).Visible = False
             Next Value
             For Value = 0 To UBound(sValue)
-                RecentImpFile(Value + 1).Text = sValue(Value, 1)
-                RecentImpFile(Value + 1).Visible = True
+                RecentImpFile(Val(Mid(sValue(Value, 0), 14))).Text = sValue(Value, 1)
+                RecentImpFile(Val(Mid(sValue(Value, 0), 14))).Visible = True
             Next Value
         End If
     End Sub

@@ -424,14 +424,14 @@ File_Open_New_Err:
         End If
 
 
-        ' The loop scans back to the last backslash. "C:\DATA\a.pcz" gives FPath "C:\DATA\" (with
-        ' the trailing backslash) and FName "a.pcz". With no backslash, Pos ends at 0, FPath is ""
-        ' and FName is the whole string.
+        ' The loop scans back to the last backslash, or the system's own separator where that is
+        ' another. "C:\DATA\a.pcz" gives FPath "C:\DATA\" (with the trailing backslash) and FName
+        ' "a.pcz". With no separator, Pos ends at 0, FPath is "" and FName is the whole string.
         Pos = Len(Moji)
 
         Do While Pos >= 1
 
-            If Mid(Moji, Pos, 1) = "\" Then Exit Do
+            If Mid(Moji, Pos, 1) = "\" Or Mid(Moji, Pos, 1) = Path.DirectorySeparatorChar Then Exit Do
 
             Pos = Pos - 1
 
@@ -644,9 +644,9 @@ File_Open_New_Err:
 
             For i = 0 To endIndex
                 ' Column 1 of the GetAllSettings result holds the stored path, and column 0 holds
-                ' the key name.
-                RecentFile(i + 1).Text = FilePath(i, 1)
-                RecentFile(i + 1).Visible = True
+                ' the key name, whose number is the slot (the keys need not come in order).
+                RecentFile(Val(Mid(FilePath(i, 0), 11))).Text = FilePath(i, 1)
+                RecentFile(Val(Mid(FilePath(i, 0), 11))).Visible = True
             Next i
         End If
 

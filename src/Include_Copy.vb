@@ -112,11 +112,12 @@ Module Include_Copy
     '------------
     Public Sub Copy_Pile_SekData(ByVal mPil As Pile_Shgn_Data, ByRef sPil As Pile_Shgn_Data)
 
-        ' p, q and r are arrays and are cloned, so later edits to the source's construction data
+        ' p, q, r and s are arrays and are cloned, so later edits to the source's construction data
         ' leave the copy unchanged.
         sPil.Seko.p = mPil.Seko.p.Clone
         sPil.Seko.q = mPil.Seko.q.Clone
         sPil.Seko.r = mPil.Seko.r.Clone
+        sPil.Seko.s = mPil.Seko.s.Clone
 
     End Sub
 

@@ -113,11 +113,13 @@ Public Class frmKuiNum
 
     Private Sub Bt_OK_Click(sender As Object, e As EventArgs) Handles Bt_OK.Click
         Get_Grid_KuiNum_Data(GridofKuiNum)
+        Me.Close()
         Me.Dispose()
     End Sub
 
     Private Sub Bt_Cancel_Click(sender As Object, e As EventArgs) Handles Bt_Cancel.Click
         ' The grid is not read here, so the shared data keeps its earlier values.
+        Me.Close()
         Me.Dispose()
     End Sub
 
