@@ -406,7 +406,9 @@ Partial Public Class frmMain
             For Index = 0 To 1
                 ' Directions with S_Hoko of 0 are skipped.
                 If khn.S_Hoko(Index) = 0 Then Continue For
-                Read_HRpData(Index, 1)
+                ' 0 also reads the section data (*_shgn.csv) that the inline edits of frmRslt
+                ' recompute from; the stored results read next replace what they share.
+                Read_HRpData(Index, 0)
                 Read_RsltData(Index)
             Next Index
 

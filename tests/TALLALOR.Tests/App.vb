@@ -11,6 +11,7 @@ Public Module App
     Private host As Form
     Public ReadOnly Messages As New List(Of String)
     Public ReadOnly StartMessages As New List(Of String)
+    Public StartTitle As String
     Public ReadOnly Answers As New Queue(Of DialogResult)
     Public Dialog As Action(Of Form)
 
@@ -30,7 +31,18 @@ Public Module App
                                                               err = ex
                                                           End Try
                                                       End Sub))
-        If Not done.AsyncWaitHandle.WaitOne(120000) Then Throw New TimeoutException("UI がモーダル画面で止まっています: " & String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name)))
+        If Not done.AsyncWaitHandle.WaitOne(120000) Then
+            ' 止まったモーダル画面を閉じて UI を次のテストに返す
+            Dim names As String = String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name))
+            Do Until done.AsyncWaitHandle.WaitOne(1000)
+                host.BeginInvoke(New MethodInvoker(Sub()
+                                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                                           f.DialogResult = DialogResult.Cancel
+                                                       Next
+                                                   End Sub))
+            Loop
+            Throw New TimeoutException("UI がモーダル画面で止まっていました: " & names)
+        End If
         If err IsNot Nothing Then Throw New Exception(err.ToString(), err)
     End Sub
 
@@ -77,6 +89,7 @@ Public Module App
                 Main.Show()
                 Pump()
                 StartMessages.AddRange(Messages)
+                StartTitle = Main.Text
             End Sub)
     End Sub
 

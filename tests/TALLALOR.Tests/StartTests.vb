@@ -7,7 +7,7 @@ Public Class StartTests
                 Assert.Equal("4.0.2", SysVer.SYSTEM_VER)
                 Assert.Equal(51002.0F, SysVer.SYS_VER_NUM)
                 Assert.True(Main.Visible)
-                Assert.EndsWith("無題", Main.Text)
+                Assert.EndsWith("無題", StartTitle)
                 Assert.True(SP_MODE < 0)
                 Assert.Single(StartMessages.Where(Function(m) m.StartsWith("ライセンスチェック:")))
             End Sub)

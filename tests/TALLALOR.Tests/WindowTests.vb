@@ -382,6 +382,7 @@ Public Class WindowTests
     <Fact>
     Public Sub ClosingAsksNothingWhenUnchangedOrOutsideTheLicence()
         Run(Sub()
+                NewProject()
                 Messages.Clear()
                 FState.Dirty = 0
                 Assert.False(Closing())
