@@ -61,6 +61,36 @@ Public Module App
         m.Invoke(target, New Object() {If(sender, target), EventArgs.Empty})
     End Sub
 
+    ''' <summary>新規作成。前のテストの変更は保存しない（確認には「いいえ」、名前を付けて保存が開けば閉じる）。</summary>
+    Public Sub NewProject()
+        Main.ChkPCJData()
+        If FState.Dirty <> 0 Then Answers.Enqueue(DialogResult.No)
+        Dialog = Sub(f) f.Close()
+        Try
+            Click(Main, "MenuItem_New_Click")
+        Finally
+            Dialog = Nothing
+        End Try
+        Pump()
+        Messages.Clear()
+    End Sub
+
+    ''' <summary>テキストボックスに入力してフォーカスを移す（フォームの Txt_gm_Leave の処理）。</summary>
+    Public Sub Type(ByVal form As Form, ByVal box As TextBox, ByVal text As String)
+        box.Text = text
+        Click(form, "Txt_gm_Leave", box)
+    End Sub
+
+    ''' <summary>グリッドのセル (c, r) を編集して (c2, r2) へ移る。</summary>
+    Public Sub EditCell(ByVal g As DataGridView, ByVal c As Integer, ByVal r As Integer, ByVal text As String, ByVal c2 As Integer, ByVal r2 As Integer)
+        g.Focus()
+        g.CurrentCell = g(c, r)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        g.CurrentCell = g(c2, r2)
+        Pump(100)
+    End Sub
+
     ''' <summary>テスト用の作業フォルダー（毎回空）。</summary>
     Public Function WorkDir(ByVal name As String) As String
         Dim d As String = Path.Combine(Path.GetTempPath(), "TALLALOR.Tests", name)

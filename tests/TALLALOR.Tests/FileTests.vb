@@ -2,29 +2,14 @@
 ' ファイルの選択画面は操作できないので、選んだ後の手順（File_Open・File_SaveData・File_Open_Import にファイル名を渡す）から試す。
 Public Class FileTests
 
-    ' 新規作成。前のテストの変更は保存しない（「いいえ」）
-    Private Shared Sub NewProject()
-        Main.ChkPCJData()
-        If FState.Dirty <> 0 Then Answers.Enqueue(DialogResult.No)
-        Click(Main, "MenuItem_New_Click")
-        Pump()
-        Messages.Clear()
-    End Sub
-
-    ' テキストボックスに入力してフォーカスを移す（Leave の処理）
-    Private Shared Sub Type(ByVal box As TextBox, ByVal text As String)
-        box.Text = text
-        Click(Main, "Txt_gm_Leave", box)
-    End Sub
-
     ' 業務名称、延長 30 m・幅 20 m、杭は法線平行・直角とも二列
     Private Shared Sub TwoPileRows()
-        Type(Main.Txt_gm0000, "二列の桟橋")
-        Type(Main.Txt_gm0001, "30")
-        Type(Main.Txt_gm0002, "20")
+        Type(Main, Main.Txt_gm0000, "二列の桟橋")
+        Type(Main, Main.Txt_gm0001, "30")
+        Type(Main, Main.Txt_gm0002, "20")
         Main.Tab_C000.SelectedIndex = 1
-        Type(Main.Txt_gm0010, "2")
-        Type(Main.Txt_gm0011, "2")
+        Type(Main, Main.Txt_gm0010, "2")
+        Type(Main, Main.Txt_gm0011, "2")
         Main.ChkPCJData()
     End Sub
 
@@ -111,7 +96,7 @@ Public Class FileTests
                 TwoPileRows()
                 File_SaveData(file, 1, 1)                  ' 名前を付けて保存（選んだ名前で）
                 Assert.EndsWith(" - proj", Main.Text)
-                Type(Main.Txt_gm0001, "35")
+                Type(Main, Main.Txt_gm0001, "35")
                 Click(Main, "MenuItem_Save_Click")         ' 上書き保存
                 Dim t() As Double = Blgdata.Kihon.T_Kui.ToArray(), y() As Double = Blgdata.Kihon.Y_Kui.ToArray()
 
@@ -142,7 +127,7 @@ Public Class FileTests
                 NewProject()
                 TwoPileRows()
                 File_SaveData(file, 1, 1)
-                Type(Main.Txt_gm0002, "22")
+                Type(Main, Main.Txt_gm0002, "22")
                 Main.ChkPCJData()
 
                 Answers.Enqueue(DialogResult.Cancel)

@@ -13,28 +13,6 @@ Public Class PanelBasicTests
         End Get
     End Property
 
-    ' 新規作成（前のテストの変更は保存しない：確認には既定の「いいえ」）
-    Private Shared Sub NewProject()
-        Click(Main, "MenuItem_New_Click")
-        Pump()
-    End Sub
-
-    ' テキストボックスに入力してフォーカスを移す（Leave の処理）
-    Private Shared Sub Type(ByVal form As Form, ByVal box As TextBox, ByVal text As String)
-        box.Text = text
-        Click(form, "Txt_gm_Leave", box)
-    End Sub
-
-    ' グリッドのセルを編集して次のセルへ移る
-    Private Shared Sub EditCell(ByVal g As DataGridView, ByVal c As Integer, ByVal r As Integer, ByVal text As String, ByVal c2 As Integer, ByVal r2 As Integer)
-        g.Focus()
-        g.CurrentCell = g(c, r)
-        g.BeginEdit(True)
-        g.EditingControl.Text = text
-        g.CurrentCell = g(c2, r2)
-        Pump(100)
-    End Sub
-
     ' 延長 30 m・幅 20 m、法線平行方向 3 列・法線直角方向 2 列の杭配置
     Private Shared Sub LayOutPiles()
         Type(Main, Main.Txt_gm0001, "30")

@@ -16,12 +16,6 @@ Public Class PanelCalcTests
         Type(Main, Main.Txt_gm0011, "3")
     End Sub
 
-    ' 入力してフォーカスを外す（Leave の処理）
-    Private Shared Sub Type(ByVal form As Form, ByVal txt As TextBox, ByVal s As String)
-        txt.Text = s
-        Click(form, "Txt_gm_Leave", txt)
-    End Sub
-
     ' ツールバーのボタンを押す（パネルを離れるとき、前のパネルの入力が読まれる）
     Private Shared Sub ShowPanel(ByVal n As Integer)
         Main.ToolBt(n).Checked = True

@@ -21,20 +21,6 @@ Public Class PanelLoadTests
         End Get
     End Property
 
-    ' 新規作成。前のテストの変更は保存しない（「いいえ」）。保存に進んだときは名前を付けて保存を取り消す
-    Private Shared Sub NewProject()
-        Main.ChkPCJData()
-        If FState.Dirty <> 0 Then Answers.Enqueue(DialogResult.No)
-        Dialog = Sub(f) f.Close()
-        Try
-            Click(Main, "MenuItem_New_Click")
-        Finally
-            Dialog = Nothing
-        End Try
-        Pump()
-        Messages.Clear()
-    End Sub
-
     ' 延長 20 m・幅 10 m、杭 2 列 × 2 列（支間 1）
     Private Shared Sub NewProjectWithPiles()
         NewProject()
@@ -43,22 +29,6 @@ Public Class PanelLoadTests
         Main.Tab_C000.SelectedIndex = 1
         Type(Main, Main.Txt_gm0010, "2")
         Type(Main, Main.Txt_gm0011, "2")
-    End Sub
-
-    ' テキストボックスに入力してフォーカスを移す（Leave の処理）
-    Private Shared Sub Type(ByVal form As Form, ByVal box As TextBox, ByVal text As String)
-        box.Text = text
-        Click(form, "Txt_gm_Leave", box)
-    End Sub
-
-    ' グリッドのセルを編集して次のセルへ移る
-    Private Shared Sub EditCell(ByVal g As DataGridView, ByVal c As Integer, ByVal r As Integer, ByVal text As String, ByVal c2 As Integer, ByVal r2 As Integer)
-        g.Focus()
-        g.CurrentCell = g(c, r)
-        g.BeginEdit(True)
-        g.EditingControl.Text = text
-        g.CurrentCell = g(c2, r2)
-        Pump(100)
     End Sub
 
     ' 次に開くモーダル画面 T を act で操作する（一度だけ）。act が出すメッセージボックスも閉じられるよう、

@@ -31,16 +31,6 @@ Public Class WindowTests
         Pump()
     End Sub
 
-    ''' <summary>新規作成（前の試験の変更は保存を問わずに捨てる）。</summary>
-    Private Sub NewProject()
-        Dialog = Sub(f) f.Close()       ' 保存確認に「はい」と答えたなら、名前を付けて保存を取り消す
-        Try
-            Click(Main, "MenuItem_New_Click")
-        Finally
-            Dialog = Nothing
-        End Try
-    End Sub
-
     ''' <summary>杭位置画面の絵で、選ばれた杭（LimeGreen）の画素の Y 座標。</summary>
     Private Function GreenY() As List(Of Integer)
         Dim bm = CType(F.frmBKDsp.Pic_gm.Image, Bitmap)
