@@ -8,8 +8,6 @@ Imports System.Drawing.Drawing2D
 ''' </summary>
 Module Draw_EK
 
-    Private Const PI As Double = 3.141592653589793
-
     Private Sp() As Double          ' 支点位置
     Private Sx As Single            ' 尺度（画素／ｍ）
     Private X0 As Single            ' 左端支点の画面Ｘ
@@ -201,7 +199,7 @@ Module Draw_EK
         Span = k
         If Sp(k + 1) <= Sp(k) Then Return 0.0
         d = Math.Abs(k - Ek_Span())
-        Return (-1) ^ d * 0.4 ^ d * Math.Sin(PI * (x - Sp(k)) / (Sp(k + 1) - Sp(k)))
+        Return (-1) ^ d * 0.4 ^ d * Math.Sin(Math.PI * (x - Sp(k)) / (Sp(k + 1) - Sp(k)))
     End Function
 
 End Module

@@ -1,6 +1,3 @@
-Option Strict Off
-Option Explicit On
-
 Partial Module FILE_IO
     '******************************************************************************
     '機能      :計算時のデータ（PCJ_WIN_SI.CAL）と現在のデータ（PCJ_WIN.CAL）の比較

@@ -27,10 +27,8 @@ Public Class ProgressDialog
 
     '進捗状況の表示
     Private Sub BackgroundWorker1_ProgressChanged(ByVal sender As Object, ByVal e As ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
-        Prg_gm.Value = Math.Min(Math.Max(e.ProgressPercentage, Prg_gm.Minimum), Prg_gm.Maximum)
-        If Not IsNothing(e.UserState) Then
-            Lbl_Msg.Text = e.UserState.ToString()
-        End If
+        Prg_gm.Value = e.ProgressPercentage
+        Lbl_Msg.Text = CStr(e.UserState)
     End Sub
 
     '処理の終了

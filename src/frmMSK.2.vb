@@ -54,16 +54,13 @@ Partial Public Class frmMSK
         Dim n As Integer = Msk_Kui_Num(Typ_Flg)
         Dim gx1, gy1, gx2, gy2 As Integer
         Dim xb, yb, Th, x, u As Double
-        Dim Fnt As New Font("ＭＳ Ｐゴシック", 9)
         Dim Pn As Pen
-        Dim Pd As New Pen(Color.Tan, 1)
+        Dim Cl As Color
         Dim Pt As New List(Of Point)
 
-        If n <= 0 Or Msk_Scl <= 0.0 Then
-            Fnt.Dispose()
-            Pd.Dispose()
-            Exit Sub
-        End If
+        If n <= 0 Or Msk_Scl <= 0.0 Then Exit Sub
+        Dim Fnt As New Font("ＭＳ Ｐゴシック", 9)
+        Dim Pd As New Pen(Color.Tan, 1)
         Pd.DashStyle = Drawing2D.DashStyle.Dash
 
         ' 海底（画面の左端から右端まで）
@@ -96,12 +93,13 @@ Partial Public Class frmMSK
             Call Msk_Kui_Sentan(Typ_Flg, k, xb, yb)
             Call KzToGz(xb, yb, gx2, gy2)
             If Msk_Sel_Kui(Typ_Flg, k) Then
-                Pn = New Pen(Color.LimeGreen, CSng(Math.Max(2.0, Msk_Kui(Typ_Flg, k).Kui.Kuikei / 1000.0 * Msk_Scl)))
+                Cl = Color.LimeGreen
             ElseIf Index = 0 Then
-                Pn = New Pen(Color.White, CSng(Math.Max(2.0, Msk_Kui(Typ_Flg, k).Kui.Kuikei / 1000.0 * Msk_Scl)))
+                Cl = Color.White
             Else
-                Pn = New Pen(Color.Black, CSng(Math.Max(2.0, Msk_Kui(Typ_Flg, k).Kui.Kuikei / 1000.0 * Msk_Scl)))
+                Cl = Color.Black
             End If
+            Pn = New Pen(Cl, CSng(Math.Max(2.0, Msk_Kui(Typ_Flg, k).Kui.Kuikei / 1000.0 * Msk_Scl)))
             Pic_bm.DrawLine(Pn, gx1, gy1, gx2, gy2)
             Pn.Dispose()
             Pic_bm.DrawString(CStr(k), Fnt, Brushes.White, gx1 - 4, gy1 - Msk_Scl * (Blgdata.Kihon.Jobu_Up - Blgdata.Kihon.Jobu_Dw) - 16)

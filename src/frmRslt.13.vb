@@ -545,15 +545,13 @@ Partial Public Class frmRslt
         Next
         Call Cal_Syk.Cal_Genk_Syk_PC()
 
-        ' データーの表示
+        ' データーの表示 (the Rn grids and list 1 read no PC data)
         For icurrentRow = 0 To 1 ' 元請、自社分
-            Call Cmb_Rn_SelectedIndexChanged(Cmb_HR_gm(1, icurrentRow), Nothing)
             Call Cmb_Sr_SelectedIndexChanged(Cmb_HR_gm(4, icurrentRow), Nothing)
             Call Cmb_Sk_SelectedIndexChanged(Cmb_HR_gm(2, icurrentRow), Nothing)
         Next
 
         If Dlg_RT_Flg <> 0 Then
-            Call frmRTList.Set_Grid_Rslt_Gk_Data(1)
             Call frmRTList.Set_Grid_Rslt_Gk_Data(2)
             Call frmRTList.Grid_RTAllList_Data()
         End If

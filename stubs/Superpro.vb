@@ -3,7 +3,7 @@
 Public Class Superpro
 
     ' The driver's status when no dongle unit answers.
-    Public Const UNIT_NOT_FOUND As Integer = 3
+    Private Const UNIT_NOT_FOUND As Integer = 3
 
     ' Looks for the dongle. 0 when one is found, else a status code.
     Public Function FindFirstUnit() As Integer

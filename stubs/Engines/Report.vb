@@ -73,21 +73,19 @@ Module Report
     End Function
 
     ''' <summary>
-    ''' Shows the reports: the files named in args, and with /PDTOPEN all *.pdt of the current
-    ''' folder, one tab each; /NotEdit makes them read-only. Returns when the window is closed.
+    ''' Shows the reports: with /PDTOPEN all *.pdt of the current folder, one tab each; /NotEdit
+    ''' makes them read-only. Returns when the window is closed.
     ''' </summary>
     Function View(ByVal args() As String) As Integer
-        Dim files As List(Of String) = args.Where(Function(a) Not a.StartsWith("/")).ToList()
-        If args.Any(Function(a) a.Equals("/PDTOPEN", StringComparison.OrdinalIgnoreCase)) Then
-            files.AddRange(IO.Directory.GetFiles(".", "*.pdt").OrderBy(Function(x) x))
-        End If
+        Dim files() As String = {}
+        If args.Contains("/PDTOPEN") Then files = IO.Directory.GetFiles(".", "*.pdt").OrderBy(Function(x) x).ToArray()
         Dim frm As New Form With {.Text = "VIEWAEC2007", .Width = 900, .Height = 700}
         Dim tabs As New TabControl With {.Dock = DockStyle.Fill}
         For Each f As String In files
             Dim page As New TabPage(IO.Path.GetFileName(f))
             page.Controls.Add(New TextBox With {.Multiline = True, .ScrollBars = ScrollBars.Both, .WordWrap = False, .Dock = DockStyle.Fill,
                                                 .Font = New Font(FontFamily.GenericMonospace, 10), .Text = String.Join(vbCrLf, Lines(f)),
-                                                .ReadOnly = args.Any(Function(a) a.Equals("/NotEdit", StringComparison.OrdinalIgnoreCase))})
+                                                .ReadOnly = args.Contains("/NotEdit")})
             tabs.TabPages.Add(page)
         Next
         frm.Controls.Add(tabs)

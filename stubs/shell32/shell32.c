@@ -36,7 +36,7 @@ static const char *APP_OF =
 static int run_sh(const char *script, const char *arg, char *out, size_t size)
 {
     int fd[2], status;
-    ssize_t n = 0;
+    ssize_t n = 0, r;
     pid_t pid;
 
     out[0] = '\0';
@@ -50,26 +50,20 @@ static int run_sh(const char *script, const char *arg, char *out, size_t size)
         _exit(127);
     }
     close(fd[1]);
-    if (size > 0) {
-        ssize_t r;
-        while ((size_t)n < size - 1 && (r = read(fd[0], out + n, size - 1 - n)) > 0) n += r;
-        out[n] = '\0';
-        out[strcspn(out, "\n")] = '\0';
-    }
+    while ((size_t)n < size - 1 && (r = read(fd[0], out + n, size - 1 - n)) > 0) n += r;
+    out[n] = '\0';
+    out[strcspn(out, "\n")] = '\0';
     close(fd[0]);
     if (waitpid(pid, &status, 0) < 0) return -1;
     return (WIFEXITED(status) && WEXITSTATUS(status) == 0 && out[0] != '\0') ? 0 : -1;
 }
 
-/* Joins directory and file into path as a Linux path ("\" becomes "/"). */
-static void make_path(const char *file, const char *dir, char *path, size_t size)
+/* File as a Linux path ("\" becomes "/"); the program passes no directory. */
+static void make_path(const char *file, char *path, size_t size)
 {
     char *p;
 
-    if (dir != NULL && dir[0] != '\0' && file[0] != '/' && file[0] != '\\')
-        snprintf(path, size, "%s/%s", dir, file);
-    else
-        snprintf(path, size, "%s", file);
+    snprintf(path, size, "%s", file);
     for (p = path; *p; p++) if (*p == '\\') *p = '/';
 }
 
@@ -78,19 +72,15 @@ static int is_link(const char *file)
     return strstr(file, "://") != NULL || strncasecmp(file, "mailto:", 7) == 0;
 }
 
-/* The program for document lpFile (in lpDirectory) goes into lpResult (260 characters). */
+/* The program for document lpFile goes into lpResult (the caller gives 255 characters and the end). */
 int FindExecutable(const char *lpFile, const char *lpDirectory, char *lpResult)
 {
     char path[4096];
 
-    if (lpResult != NULL) lpResult[0] = '\0';
-    if (lpFile == NULL || lpResult == NULL) return SE_ERR_FNF;
-    make_path(lpFile, lpDirectory, path, sizeof path);
+    (void)lpDirectory;
+    make_path(lpFile, path, sizeof path);
     if (access(path, F_OK) != 0) return SE_ERR_FNF;
-    if (run_sh(APP_OF, path, lpResult, 260) != 0) {
-        lpResult[0] = '\0';
-        return SE_ERR_NOASSOC;
-    }
+    if (run_sh(APP_OF, path, lpResult, 256) != 0) return SE_ERR_NOASSOC;
     return SE_OK;
 }
 
@@ -101,14 +91,11 @@ int ShellExecuteA(int hwnd, const char *lpOperation, const char *lpFile, const c
     char path[4096], app[4096];
     pid_t pid;
 
-    (void)hwnd; (void)lpParameters; (void)nShowCmd;
-    if (lpFile == NULL) return SE_ERR_FNF;
-    if (lpOperation != NULL && lpOperation[0] != '\0' && strcasecmp(lpOperation, "open") != 0)
-        return SE_ERR_NOASSOC;
+    (void)hwnd; (void)lpOperation; (void)lpParameters; (void)lpDirectory; (void)nShowCmd;
     if (is_link(lpFile)) {
         snprintf(path, sizeof path, "%s", lpFile);
     } else {
-        make_path(lpFile, lpDirectory, path, sizeof path);
+        make_path(lpFile, path, sizeof path);
         if (access(path, F_OK) != 0) return SE_ERR_FNF;
     }
     if (run_sh(APP_OF, path, app, sizeof app) != 0) return SE_ERR_NOASSOC;
