@@ -547,6 +547,7 @@ Public Class GARDENIA_GRID
     Inherits AEC_GRID
 End Class
 
+' 外部のコントロールライブラリ AEC_Control の代わり：その AEC_GRID はこのファイルの GARDENIA_GRID
 Namespace AEC_Control
     Public Class AEC_GRID
         Inherits TALLALOR.GARDENIA_GRID

@@ -15,6 +15,7 @@ Module OS_Check
 
     ''' <summary>
     ''' ドライブの変更。ドライブ文字のない OS（Mono/Linux）では変更するドライブがないので何もしない。
+    ''' Visual Basic の ChDrive（FileSystem.ChDrive）の代わり：ドライブ文字のない所ではそれが例外（ArgumentException）になる。
     ''' </summary>
     Public Sub ChDrive(ByVal Drive As String)
         If Environment.OSVersion.Platform = PlatformID.Win32NT Then FileSystem.ChDrive(Drive)

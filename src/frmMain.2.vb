@@ -222,7 +222,7 @@ Partial Public Class frmMain
         MenuItem_Chinka.Visible = False
 
         frmRslt.Rslt_Num = 1
-        Dlg_RT_Flg = 0
+        frmRTList.Dlg_FLG = 1
 
         Msg_Lst.Set_HelpName()
         ' The help executable is looked up once at startup and saved for later use.
@@ -349,7 +349,6 @@ Partial Public Class frmMain
 
         ' This is called after the last mapping, so any new mapping must be added above it.
         Include.FER.Ecd.RegisterInputHandlers()
-        Include.FER.Egd.RegisterInputHandlers()
     End Sub
 
 

@@ -8,6 +8,7 @@ Public Class frmRTList
     '****************************************************
     '*      共通変数関連部
     '****************************************************
+    Public Dlg_FLG As Integer
     ''' <summary>
     ''' Index 0 is receiving beams, 1 is joints, 2 is main girders and 3 is cross beams. The same
     ''' index is the summary column and the last digit of each grid name.

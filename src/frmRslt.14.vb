@@ -598,7 +598,7 @@ Partial Public Class frmRslt
                 End If
 
                 Dim Kij As Integer           '判定結果の数字 0は照査合格 正：照査不合到　負：検討用の計算（行わず)
-                ' Row 2 takes its colour from a second result (fourth argument 2) only when the
+                ' Row 2 takes its colour from a second result (fifth argument sw = 2) only when the
                 ' first result was not checked. Otherwise row 2 gets the neutral background. This
                 ' runs after the values are written, so it can repaint a row 2 that holds a rule
                 ' line.

@@ -95,7 +95,7 @@ Partial Public Class frmRslt
                 Grid.Rows(2).Cells(i).Value = Format(Syk.jbp(n).Hr(p).Skr.Fcrd(i), "##0.000")
                 Grid.Rows(3).Cells(i).Value = Format(Syk.jbp(n).Hr(p).Skr.hgSgFcrd(i), "##0.000")
 
-                ' The fourth argument picks the check: 1 colours the row 1 cell and 2 colours the
+                ' The fifth argument (sw) picks the check: 1 colours the row 1 cell and 2 colours the
                 ' row 3 cell.
                 Select Case CInt(Syk.jbp(n).Chk_Genk_Rslt_Sr(6, p, i, n, 1))
                     Case 0

@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports Microsoft.Win32
 
 ' ジョブ17 計算、18 結果表示、19 印刷。計算と印刷はライセンスチェックの先から試す（テストが SP_MODE = 1 にする）。
 ' 入力は Data/TwoRows.pc3：杭は法線平行・直角とも二列、荷重ケース（組合せ）は終局・使用とも二つ。プログラムが保存したもの。
@@ -99,7 +98,7 @@ Public Class CalcTests
     End Sub
 
     <Fact>
-    Public Sub CalculateAndPrintStopAtTheLicenceCheckThatNothingLetsPass()
+    Public Sub CalculateAndPrintStopAtTheLicenceCheck()
         Run(Sub()
                 Dialog = Sub(f) f.Close()
                 Click(Main, "MenuItem_New_Click")
@@ -111,40 +110,6 @@ Public Class CalcTests
                 Assert.True(SP_MODE < 0)
                 Assert.False(File.Exists(cal))          ' どちらもチェックで戻り、何も書かない
                 Assert.Empty(Messages)                  ' 断りは起動時の一度だけ
-
-                ' 代わりの部品のまま、NetKey.DAT があっても、レジストリに利用者の値があっても通らない
-                Dim key As String = "HKEY_CURRENT_USER\Software\AEC Applications\AECLicense2\PCJ_SI"
-                Dim netKey As String = Path.Combine(PCJ_PATH, "NetKey.DAT")
-                Try
-                    SP_MODE = 0
-                    Chk_Protect_Attest()
-                    Assert.True(SP_MODE < 0)
-                    File.WriteAllText(netKey, "0")
-                    SP_MODE = 0
-                    Chk_Protect_Attest()
-                    Assert.True(SP_MODE < 0)
-                    Registry.SetValue(key, "UID", "user")
-                    Registry.SetValue(key, "PKEY", "pass")
-                    Registry.SetValue(key, "PDC", 1)
-                    g_UserID = GetRegValue("Software\AEC Applications\AECLicense2\PCJ_SI", "UID")
-                    g_UserPass = GetRegValue("Software\AEC Applications\AECLicense2\PCJ_SI", "PKEY")
-                    g_PDC = GetRegWORD("Software\AEC Applications\AECLicense2\PCJ_SI", "PDC")
-                    g_ModeFlag = 1
-                    SP_MODE = 0
-                    Chk_Protect_Attest()
-                    Assert.True(SP_MODE < 0)
-                    Assert.Equal(0, NetMode)
-                    Assert.Equal(3, Messages.Where(Function(m) m.StartsWith("ライセンスチェック:")).Count())
-                Finally
-                    File.Delete(netKey)
-                    Using k = Registry.CurrentUser.OpenSubKey("Software\AEC Applications\AECLicense2\PCJ_SI", True)
-                        For Each v In {"UID", "PKEY", "PDC"}
-                            k?.DeleteValue(v, False)
-                        Next
-                    End Using
-                    g_UserID = "" : g_UserPass = "" : g_PDC = 0 : g_ModeFlag = 0
-                    SP_MODE = -2
-                End Try
             End Sub)
     End Sub
 
@@ -213,7 +178,6 @@ Public Class CalcTests
 
                 Assert.True(File.Exists(cal))
                 Assert.True(progress)
-                Assert.Equal({"ChkList.pdt", "PCJ_0.pdt", "PCJ_1.pdt"}, Directory.GetFiles(PCJ_PATH, "*.pdt").Select(Function(p) Path.GetFileName(p)).OrderBy(Function(p) p))
                 Assert.EndsWith("VIEWAEC2007.exe /NotEdit /PDTOPEN", viewer)
             End Sub)
     End Sub

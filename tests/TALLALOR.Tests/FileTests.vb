@@ -209,9 +209,14 @@ Public Class FileTests
 
     <Fact>
     Public Sub RecentImport_ReimportsAndDropsAMissingFile()
-        Dim file As String = Path.Combine(WorkDir("FileRecentImport"), "pier.pr3")
+        Dim dir As String = WorkDir("FileRecentImport")
+        Dim file As String = Path.Combine(dir, "pier.pr3"), other As String = Path.Combine(dir, "other.pr3")
         WritePr3(file, "最近の取り込み", 0)
+        WritePr3(other, "前の取り込み", 0)
         Run(Sub()
+                NewProject()
+                File_Open_Import(1, other)                  ' 消えたファイルの後に残る二つ目の項目
+                Main.Set_FileOpen_Form(1)
                 NewProject()
                 File_Open_Import(1, file)
                 Main.Set_FileOpen_Form(1)
@@ -229,6 +234,7 @@ Public Class FileTests
                 Click(Main, "MenuItem_ImportRecentFile00_Click", Main.MenuItem_ImportRecentFile01)
                 Assert.Equal({"読み込みエラー:" & file & "を開けません。移動または削除されている可能性があります"}, Messages)
                 Assert.DoesNotContain(file, RecentImpFile.Select(Function(m) m.Text))
+                Assert.Equal(other, RecentImpFile(1).Text)
                 Assert.Equal(pcj_newName, Main.Text)
             End Sub)
     End Sub

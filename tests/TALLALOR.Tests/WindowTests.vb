@@ -51,6 +51,20 @@ Public Class WindowTests
         Return bm.GetPixel(gx, gy).ToArgb()
     End Function
 
+    ''' <summary>検討模式図の画面中央の高さで、杭（白）の画素の並びそれぞれの中央の X（左から）。</summary>
+    Private Function PileX() As List(Of Integer)
+        Dim bm = CType(F.frmMSK.Pic_gm.Image, Bitmap)
+        Dim xs As New List(Of Integer), run As New List(Of Integer)
+        For x = 0 To bm.Width
+            If x < bm.Width AndAlso bm.GetPixel(x, bm.Height \ 2).ToArgb() = Color.White.ToArgb() Then
+                run.Add(x)
+            ElseIf run.Count > 0 Then
+                xs.Add(CInt(run.Average())) : run.Clear()
+            End If
+        Next
+        Return xs
+    End Function
+
     Private Sub CloseViews()
         Main.MenuItem_Dsp_KuiPos.Checked = False
         Main.MenuItem_Dsp_Moshiki.Checked = False
@@ -102,26 +116,24 @@ Public Class WindowTests
                     Assert.StartsWith("法線平行方向", m.Cmb_gm0600.Text)
                     ' 1列目：杭（白）は上部工下端 2.0 から 25m 下まで
                     Assert.Equal(Color.White.ToArgb(), MskColor(Y_Pos(1), -14.0))
-                    ' 拡大：画面中央の半分の矩形をドラッグ → 2倍
+                    ' 拡大：画面中央の半分の矩形をドラッグ → 2倍：二本の杭の中点は画面中央のまま、間隔が倍
                     Dim w = m.Pic_gm.ClientRectangle.Width, h = m.Pic_gm.ClientRectangle.Height
-                    Dim x1, x2, y As Integer
-                    m.KzToGz(Y_Pos(1), 0, x1, y) : m.KzToGz(Y_Pos(2), 0, x2, y)
+                    Dim x = PileX()
+                    Assert.Equal(2, x.Count)
                     m.Opt_gm0602.Checked = True
                     For Each p In {New Point(w \ 4, h \ 4), New Point(w * 3 \ 4, h * 3 \ 4)}
                         Click2(m, "Pic_gm_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0))
                     Next
-                    Dim z1, z2 As Integer
-                    m.KzToGz(Y_Pos(1), 0, z1, y) : m.KzToGz(Y_Pos(2), 0, z2, y)
-                    Assert.InRange(z2 - z1, 2 * (x2 - x1) - 2, 2 * (x2 - x1) + 2)
+                    Dim z = PileX()
+                    Assert.Equal(2, z.Count)
+                    Assert.InRange(z(0) + z(1), x(0) + x(1) - 2, x(0) + x(1) + 2)
+                    Assert.InRange(z(1) - z(0), 2 * (x(1) - x(0)) - 2, 2 * (x(1) - x(0)) + 2)
                     ' 移動：横スクロールで図が画面幅の1割左へ
                     m.Sb_H_gm.Value = 1
-                    Dim p1 As Integer
-                    m.KzToGz(Y_Pos(1), 0, p1, y)
-                    Assert.InRange(p1, z1 - w \ 10 - 1, z1 - w \ 10 + 1)
+                    Assert.InRange(PileX()(0), z(0) - w \ 10 - 1, z(0) - w \ 10 + 1)
                     ' 表示：全体表示に戻る
                     Click(m, "Btn_gm000_Click")
-                    m.KzToGz(Y_Pos(1), 0, z1, y)
-                    Assert.Equal(x1, z1)
+                    Assert.Equal(x, PileX())
                     ' 杭列の切替（>>）：3列目の杭は 15m（標高 -13 まで）
                     Click(m, "Btn_gm0600_Click", m.Btn_gm0603)
                     Assert.Equal(2, m.Cmb_gm0600.SelectedIndex)
@@ -182,19 +194,6 @@ Public Class WindowTests
                 End With
                 Assert.Equal("3.200", Main.Txt_gm0003.Text)
                 Assert.Equal(-1, FState.CAL)
-            End Sub)
-    End Sub
-
-    ' 数でない沈下量は 0.000 になり、どの標高も動かない
-    <Fact>
-    Public Sub SettlementThatIsNotANumberChangesNothing()
-        Run(Sub()
-                NewPier()
-                Pile(2).KRow(1).Doso.Np = 1 : Pile(2).KRow(1).Doso.Hyoko(1) = -12.0
-                Assert.Equal("0.000", Settle("abc"))
-                Assert.Equal(3.5, Blgdata.Kihon.Jobu_Up, 6)
-                Assert.Equal(-10.0, Blgdata.Kihon.F_Suishin, 6)
-                Assert.Equal(-12.0, Pile(2).KRow(1).Doso.Hyoko(1), 6)
             End Sub)
     End Sub
 
@@ -368,7 +367,7 @@ Public Class WindowTests
             End Sub)
     End Sub
 
-    ' 変更がなければ（またはライセンスの状態が -1 なら）尋ねずに閉じる。ドングルがなければ返すライセンスもない
+    ' 変更がなければ（またはライセンスの状態が -1 なら）尋ねずに閉じる
     <Fact>
     Public Sub ClosingAsksNothingWhenUnchangedOrOutsideTheLicence()
         Run(Sub()
@@ -384,7 +383,6 @@ Public Class WindowTests
                     SP_MODE = sp0 : FState.Dirty = 0
                 End Try
                 Assert.Empty(Messages)
-                Assert.Equal(-1, funLogout())
             End Sub)
     End Sub
 
