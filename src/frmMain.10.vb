@@ -223,6 +223,8 @@ Partial Public Class frmMain
     'スプラッシュフォームの消去
     Private Sub frmMain_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         frmSplash.Dispose()
+        '起動時に最新バージョンをチェック（最新バージョンの確認と同じ処理）
+        If g_VerCheckFlag Then MenuItem_Update_Click(MenuItem_Update, e)
 
     End Sub
 

@@ -416,6 +416,7 @@ Partial Public Class frmRslt
                 Cmb.Top = Y
                 Cmb.Width = Grid.Columns(HRet).Width
                 Cmb.Visible = True
+                Cmb.BringToFront()
                 Cmb.Focus()
             Case 0, 2, 4, 6 '距離・鋼材仕様
                 Txt.Left = X
@@ -423,6 +424,7 @@ Partial Public Class frmRslt
                 Txt.Width = Grid.Columns(HRet).Width
                 Txt.Text = str_hyoji
                 Txt.Visible = True
+                Txt.BringToFront()
                 Txt.Focus()
         End Select
 

@@ -119,7 +119,8 @@ Partial Public Class frmRslt
                 Gpb_Syk(j, 3).Text = "安全性(疲労破壊)の検討"
             Next
         End If
-        frmRTList.Show()
+        '検討結果一覧は本画面のモーダルループが始まってから表示する（Load 中に表示するとループに無効にされる）
+        Me.BeginInvoke(New MethodInvoker(AddressOf frmRTList.Show))
     End Sub
 
 End Class

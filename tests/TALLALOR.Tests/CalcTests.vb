@@ -160,10 +160,13 @@ Public Class CalcTests
 
                 Dim before, after, count As String
                 Dim grids As New List(Of String)
-                Dim done As Boolean = False
+                Dim done, listOn, front As Boolean
+                Dim list As frmRTList = Global.TALLALOR.My.MyProject.Forms.frmRTList
                 Dialog = Sub(f)
-                             If done OrElse Not TypeOf f Is frmRslt Then Exit Sub
+                             If done OrElse Not TypeOf f Is frmRslt OrElse Not list.Visible Then Exit Sub
                              done = True
+                             ' 検討結果一覧は結果画面のモーダルループに無効にされていない（Mono の XplatUI が窓の状態を持つ）
+                             listOn = CBool(GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("IsEnabled", BindingFlags.Static Or BindingFlags.NonPublic).Invoke(Nothing, {list.Handle}))
                              ' 主桁の画面で、GridofTK_Sk00 の下側の PC 鋼材本数を 10 本から 13 本に変える
                              CType(Member(f, "ToolBt"), ToolStripButton())(2).Checked = True
                              Dim sk = CType(Member(f, "GridofTK_Sk"), GARDENIA_GRID())(0)
@@ -173,6 +176,7 @@ Public Class CalcTests
                              Handler(f, "GridofTK_Sk_CellDoubleClick", sk, New DataGridViewCellEventArgs(1, 1))
                              Dim cmb = CType(Member(f, "Cmb_EdtSk"), GARDENIA_ComboBox(,))(0, 0)
                              If cmb.Visible Then
+                                 front = cmb.Parent.GetChildAtPoint(cmb.Location + New Size(2, 2)) Is cmb    ' グリッドの上に出ている
                                  cmb.SelectedItem = ValToStr(13, "##0", 4)
                                  Handler(f, "Edt_Sk_Leave", cmb, EventArgs.Empty)
                              End If
@@ -186,6 +190,8 @@ Public Class CalcTests
                 Click(Main, "MenuItem_RunDsp_Click")
 
                 Assert.True(done)
+                Assert.True(listOn)
+                Assert.True(front)
                 Assert.Equal("13", count)
                 Assert.Equal(Marume.rnd455(khn.K_Apk(0) * 13, 1), Syk.jbp(0).PC.m_dAs(1))
                 Assert.NotEqual(before, after)          ' 曲げ耐力が計算し直されている

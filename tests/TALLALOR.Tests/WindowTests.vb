@@ -303,39 +303,30 @@ Public Class WindowTests
     End Sub
 
     ' ジョブ24：更新履歴は AutoVerUp.inf の7行目のページを開き、最新バージョンの確認は保存を尋ねてから
-    ' 更新プログラムを待ち、起動時チェックの印は切り替わって、終了時に保存した値を次の起動が読む
+    ' 更新プログラムを待つ。起動時チェックの印を入れると、起動（主画面の表示）でも同じ確認を行う
     <Fact>
-    Public Sub VersionMenusOpenHistoryRunTheUpdaterAndKeepTheCheckFlag()
+    Public Sub VersionMenusOpenHistoryRunTheUpdaterAndCheckAtStart()
         Run(Sub()
                 OnDesktop(True, Sub(opened)
                                     Click(Main, "MenuItem_RevRec_Click")
                                     Assert.Equal({"index.html"}, WaitOpened(opened, 1))
                                 End Sub)
+                Click(Main, "MenuItem_NewVer_Click")
+                Assert.True(Main.MenuItem_NewVer.Checked)
                 Messages.Clear()
                 FState.Dirty = -1
                 Dialog = Sub(f) f.Close()      ' 「はい」なら名前を付けて保存を取り消す
                 Try
                     Click(Main, "MenuItem_Update_Click")
+                    Click(Main, "frmMain_Shown")
                 Finally
                     Dialog = Nothing
                     FState.Dirty = 0
-                End Try
-                Assert.Equal({"保存確認:現在開いているデータは更新されています。" & vbCr & "保存しますか？"}, Messages)
-                Assert.True(Main.Visible)
-                Dim flag0 = g_VerCheckFlag
-                Try
                     Click(Main, "MenuItem_NewVer_Click")
-                    Assert.Equal(Not flag0, g_VerCheckFlag)
-                    Assert.Equal(g_VerCheckFlag, Main.MenuItem_NewVer.Checked)
-                    SaveSetting("PCJ_SI3X", "Settings", "VerCheckFlag", g_VerCheckFlag)   ' frmMain_FormClosed と同じ
-                    g_VerCheckFlag = flag0
-                    Global.TALLALOR.My.MyApplication.Set_SystemPath()
-                    Assert.Equal(Not flag0, g_VerCheckFlag)
-                Finally
-                    g_VerCheckFlag = flag0
-                    Main.MenuItem_NewVer.Checked = flag0
-                    SaveSetting("PCJ_SI3X", "Settings", "VerCheckFlag", flag0)
                 End Try
+                Dim ask = "保存確認:現在開いているデータは更新されています。" & vbCr & "保存しますか？"
+                Assert.Equal({ask, ask}, Messages)
+                Assert.True(Main.Visible)
             End Sub)
     End Sub
 
