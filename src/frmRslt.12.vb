@@ -499,6 +499,7 @@ Partial Public Class frmRslt
         Cmb.Top = Y
         Cmb.Width = Grid.Columns(HRet).Width
         Cmb.Visible = True
+        Cmb.BringToFront()
         Cmb.Focus()
     End Sub
 
