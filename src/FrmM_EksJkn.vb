@@ -74,11 +74,12 @@ Public Class FrmM_EksJkn
         Dim n As Integer
         For n = 0 To 1
             ' Stored values must be 0 to 1 for the column pattern and 0 to 3 for the
-            ' influence-line pattern, or the assignment throws. Each assignment also redraws the
-            ' preview.
+            ' influence-line pattern, or the assignment throws. An assignment redraws the preview
+            ' only when it changes the index.
             Cmb_gm10(n, 0).SelectedIndex = Blgdata.Ekn.sw_TK_Ptn(n)       ' 桁列パターン
             Cmb_gm10(n, 1).SelectedIndex = Blgdata.Ekn.sw_EK_Ptn(n)       ' 影響線パターン
         Next
+        Call Draw_EK.Draw_EK_SPtn(Pic_bm, Pic_gm, 1, Cmb_gm10(1, 1).SelectedIndex)    ' 主桁の影響線パターンを杭配置で表示
     End Sub
 
     '-----------------------------------------------------------------------

@@ -49,14 +49,14 @@ Module Msg_Lst
         ' contents, so a second call rebuilds it from scratch. Row 4 and every cell not assigned
         ' below stay Nothing, so a lookup must check for Nothing before opening a link.
         ReDim HlpNm(12, 4)
-        ' PCJ_PATH must be set before this runs. "file:" followed by three backslashes and the
-        ' local path forms a file URI.
-        HlpPathM = "file:\\\" & PCJ_PATH & "\操作説明.pdf"
+        ' PCJ_PATH must be set before this runs. System.Uri makes a file URI of the full path
+        ' ("file:///C:/..." on Windows, "file:///home/..." on Linux).
+        HlpPathM = New Uri(IO.Path.Combine(PCJ_PATH, "操作説明.pdf")).ToString()
         ' HlpPathN and HlpPathE get no page table here; only HlpPathM feeds HlpNm.
-        HlpPathN = "file:\\\" & PCJ_PATH & "\商品概説.pdf"
-        HlpPathE = "file:\\\" & PCJ_PATH & "\エラーメッセージ_説明.pdf"
+        HlpPathN = New Uri(IO.Path.Combine(PCJ_PATH, "商品概説.pdf")).ToString()
+        HlpPathE = New Uri(IO.Path.Combine(PCJ_PATH, "エラーメッセージ_説明.pdf")).ToString()
         ' Spaces are escaped so the URI stays intact when "#page=" is appended. For example, a
-        ' PCJ_PATH of "C:\Pier Data" gives "file:\\\C:\Pier%20Data\操作説明.pdf#page=26" for
+        ' PCJ_PATH of "C:\Pier Data" gives "file:///C:/Pier%20Data/操作説明.pdf#page=26" for
         ' HlpNm(0,0). Only spaces are escaped; every other character passes through unchanged.
         HlpPathM = HlpPathM.Replace(" ", "%20")
         HlpPathN = HlpPathN.Replace(" ", "%20")

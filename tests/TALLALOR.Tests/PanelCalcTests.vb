@@ -185,14 +185,19 @@ Public Class PanelCalcTests
             End Sub)
     End Sub
 
-    ' ジョブ15：パターンの選択で影響線の図（Draw_EK）が描き直され、選択はパネルを離れると Blgdata に入る
+    ' ジョブ15：開いたパネルの図は杭配置の上に描かれ、パターンの選択で影響線の図（Draw_EK）が描き直され、選択はパネルを離れると Blgdata に入る
     <Fact>
     Public Sub InfluenceLinePatternsRedrawThePreviewAndAreKept()
         Run(Sub()
                 NewProjectWithPiles()
+                Frm.FrmM_EksJkn.Pic_bm.Clear(Color.Black)       ' 前のテストの図を消しておく
                 ShowPanel(10)
                 Dim e = Frm.FrmM_EksJkn
                 Dim pic = e.Pic_gm0900
+                Dim opened = Pixels(pic, "011")         ' 開いたときの図（主桁 パターン１）は選び直した図と同じ
+                Click(e, "Btn_gmEkn_Click", e.Btn_gm1013)
+                Click(e, "Btn_gmEkn_Click", e.Btn_gm1012)
+                Assert.Equal(opened, Pixels(pic, "011"))
                 Click(e, "Btn_gmEkn_Click", e.Btn_gm1003)
                 Assert.Equal(1, e.Cmb_gm1001.SelectedIndex)
                 Assert.True(Pixels(pic, "101") > 0)

@@ -267,7 +267,7 @@ Public Class WindowTests
                                         Dim got = WaitOpened(opened, 5)
                                         Assert.Contains("操作説明.pdf", got)
                                         Assert.Contains("商品概説.pdf", got)
-                                        Assert.Contains(got, Function(l) l.StartsWith("file:") AndAlso l.EndsWith("操作説明.pdf#page=28"))
+                                        Assert.Contains(got, Function(l) l.EndsWith("#page=28") AndAlso New Uri(l).LocalPath = Path.Combine(PCJ_PATH, "操作説明.pdf"))
                                         Assert.Contains("https://www.vendor.example/products/k20/faq.htm", got)
                                         Assert.Contains("https://license.vendor.example/user/login.jsp?imp_Login_ID=u%201&imp_PassWord=p%26w&auto", got)
                                         Assert.True(IO.File.Exists(Path.Combine(PCJ_PATH, "操作説明.pdf")))
