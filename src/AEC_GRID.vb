@@ -353,15 +353,14 @@ Public Class AEC_GRID
         MyBase.OnCellBeginEdit(e)
     End Sub
 
-    ' 書式の桁数・上下限を超える値は受け付けず元の値に戻す（Err_Flg = True）
+    ' 数値のみのセル（Set_KetaMoji の num = True）の数値でない値、上下限を超える値は受け付けず元の値に戻す（Err_Flg = True）
     Protected Overrides Sub OnCellEndEdit(ByVal e As DataGridViewCellEventArgs)
         Dim c As DataGridViewCell = Me(e.ColumnIndex, e.RowIndex)
         Dim st As DataGridViewCellStyle = If(c.HasStyle AndAlso c.Style.Format <> "", c.Style, Columns(e.ColumnIndex).DefaultCellStyle)
         Dim s As String = Trim(CStr(If(TypeOf c.Value Is String, c.Value, "")))
         Dim ng As Boolean = False
         If s <> "" AndAlso st.Format <> "" AndAlso TypeOf st.Tag Is Boolean AndAlso CBool(st.Tag) Then
-            Dim n As Integer = Len(st.Format.Split("."c)(0).Replace(",", ""))
-            ng = Not IsNumeric(s) OrElse Math.Abs(Fix(CDbl(s))) >= 10 ^ n
+            ng = Not IsNumeric(s)
             If Not ng Then c.Value = Format(CDbl(s), st.Format)
         End If
         If s <> "" AndAlso IsNumeric(s) AndAlso AEC_Cell_MAX_Value > AEC_Cell_MIN_Value Then

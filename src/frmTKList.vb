@@ -761,6 +761,7 @@ Public Class frmTKList
                 End If
             Next i
             If Flg <> 0 Then
+                Tab_C001.SelectedTab = Tab_P000
                 Tab_C001.TabPages.Remove(Tab_P001)
             End If
         End If

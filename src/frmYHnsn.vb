@@ -16,6 +16,7 @@ Public Class frmYHnsn
         Grid.Set_GridofRowCount_TxtAll(2)
         For I = 0 To Grid.ColumnCount - 1
             Grid.Columns(I).AutoSizeMode = DataGridViewAutoSizeColumnMode.NotSet
+            Grid.Columns(I).Width = 30
             Grid.Columns(I).SortMode = DataGridViewColumnSortMode.NotSortable
             Grid.Columns(I).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         Next

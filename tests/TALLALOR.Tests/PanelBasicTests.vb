@@ -129,7 +129,7 @@ Public Class PanelBasicTests
     End Sub
 
     <Fact>
-    Public Sub Panel1_KeepsEachParallelRowApartAndRefusesValuePastItsDigits()
+    Public Sub Panel1_KeepsEachParallelRowApart()
         Run(Sub()
                 NewProject()
                 LayOutPiles()
@@ -142,12 +142,6 @@ Public Class PanelBasicTests
                 Assert.Equal("0.000", CStr(Kui.GridofKuiSun(0, 2).Value))
                 Assert.Equal(18.0, Pile(2).KRow(1).Kui.length)
                 Assert.Equal(0.0, Pile(1).KRow(1).Kui.length)
-
-                ' 傾斜角は書式 ##0.000：4 桁の整数部は受け付けない
-                EditCell(Kui.GridofKuiSun, 0, 3, "1200", 0, 4)
-                Assert.True(Kui.GridofKuiSun.Err_Flg)
-                Assert.Equal("0.000", CStr(Kui.GridofKuiSun(0, 3).Value))
-                Assert.Equal(0.0, Pile(1).KRow(1).Kui.Keisya)
             End Sub)
     End Sub
 

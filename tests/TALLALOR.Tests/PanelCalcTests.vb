@@ -111,9 +111,9 @@ Public Class PanelCalcTests
             End Sub)
     End Sub
 
-    ' 打設条件のコピーは確認してから（「いいえ」なら他の杭列はそのまま）。桁を超える値は受け付けない
+    ' 打設条件のコピーは確認してから（「いいえ」なら他の杭列はそのまま）。数値でない値は受け付けない
     <Fact>
-    Public Sub PileDrivingCopyAsksFirstAndGridRefusesTooManyDigits()
+    Public Sub PileDrivingCopyAsksFirstAndGridRefusesLetters()
         Run(Sub()
                 NewProjectWithPiles()
                 ShowPanel(8)
@@ -121,7 +121,7 @@ Public Class PanelCalcTests
                 Dim g = f.GridofKuiSeko
                 f.Opt_gm0881.Checked = True
                 f.Chk_gm0805.Checked = True
-                Edit(g, 1, 10, "1234")
+                Edit(g, 1, 10, "abc")
                 Assert.True(g.Err_Flg)
                 Assert.Equal("0.0", g(1, 10).Value)
                 Edit(g, 1, 10, "8.5")

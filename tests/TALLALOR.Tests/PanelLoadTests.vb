@@ -138,11 +138,14 @@ Public Class PanelLoadTests
                 Click(Hri, "Btn_gm0304_Click")                                      ' 開き直すと入れた値を示す
                 Assert.Equal("12.500", shown)
 
+                Dim whole As Boolean
                 OnDialog(Of frmYHnsn)(Sub(f)
+                                          whole = f.GridofHnsn.RowHeadersWidth + f.GridofHnsn.Columns(0).Width + f.GridofHnsn.Columns(1).Width <= f.GridofHnsn.Width
                                           f.GridofHnsn(0, 0).Value = "6"
                                           Click(f, "Bt_OK_Click")
                                       End Sub)
                 Click(Hri, "Btn_gm0305_Click")                                      ' 端部本数
+                Assert.True(whole)                                                  ' 両方の列がグリッドの幅に収まる
                 Assert.Equal(6.0, Blgdata.Horo(1).YHnsn(0))
                 Assert.Empty(Messages)
             End Sub)
@@ -185,7 +188,7 @@ Public Class PanelLoadTests
                 Assert.True(Dos.Pnl_gm0500.Enabled)
 
                 EditCell(Dos.GridofDoso, 0, 1, "-15", 6, 1)                         ' 2層目の上限標高
-                EditCell(Dos.GridofDoso, 6, 1, "20", 0, 0)                          ' 2層目の N 値
+                EditCell(Dos.GridofDoso, 7, 1, "15000", 0, 0)                       ' 2層目の Kh
                 Assert.Equal(2, Pile(1).KRow(1).Doso.Np)
                 Click(Dos, "Btn_gm0100_Click", Dos.Btn_gm0502)                      ' ＞：2 列目
                 Assert.Equal(1, Dos.Cmb_gm0500.SelectedIndex)
@@ -196,14 +199,14 @@ Public Class PanelLoadTests
                 Answers.Enqueue(DialogResult.Yes)
                 Click(Dos, "Btn_gmKuiDos_Copy", Dos.Btn_gm0521)                     ' 法線平行方向一括コピー
                 Assert.Equal(2, Pile(2).KRow(1).Doso.Np)
-                Assert.Equal(20.0, Pile(2).KRow(1).Doso.N0(2))
+                Assert.Equal(15000.0, Pile(2).KRow(1).Doso.KH(2))
 
                 Main.Tool_Bt00.Checked = True
                 Main.Tool_Bt05.Checked = True
                 Assert.True(Dos.Chk_gm0500.Checked)
                 Click(Dos, "Btn_gm0100_Click", Dos.Btn_gm0503)                      ' ＞＞：最後の列
                 Assert.Equal("-15.000", CStr(Dos.GridofDoso(0, 1).Value))
-                Assert.Equal("20.0", CStr(Dos.GridofDoso(6, 1).Value))
+                Assert.Equal("15000.0", CStr(Dos.GridofDoso(7, 1).Value))
             End Sub)
     End Sub
 
@@ -224,7 +227,7 @@ Public Class PanelLoadTests
     End Sub
 
     ' ジョブ12：他外力パネル。移動荷重追加登録で frmTKList を開き、荷重を入れて .TKH に書き込み、OK で一覧に載せる。
-    ' 次の追加では .TKH を読み込んで登録する。揚圧力の任意指定では設定ボタンで frmPYat を開き係数を書き戻す
+    ' 次の追加では受梁の頁から .TKH（受梁は自動計算）を読み込んで登録する。揚圧力の任意指定では設定ボタンで frmPYat を開き係数を書き戻す
     <Fact>
     Public Sub OtherLoadsPanelRegistersMovingLoadsAndUpliftFactors()
         Run(Sub()
@@ -237,6 +240,7 @@ Public Class PanelLoadTests
                                            f.GridofTKLpc01(0, 0).Value = "0.000" : f.GridofTKLpc01(1, 0).Value = "100.000"
                                            f.GridofTKLpc01(0, 1).Value = "3.000" : f.GridofTKLpc01(1, 1).Value = "100.000"
                                            f.GridofTKLst(0, 0).Value = "1.500" : f.GridofTKLst(1, 0).Value = "200.000"
+                                           f.Opt_gm006.Checked = True          ' 受梁は自動計算
                                            ChooseFile(tkh)
                                            Click(f, "Bt_Save_Click")           ' 荷重データ書込
                                            Click(f, "Bt_OK_Click")
@@ -247,8 +251,10 @@ Public Class PanelLoadTests
                 Assert.Equal("T25", CStr(Gyk.GridofTKList(0, 0).Value))
 
                 OnDialog(Of frmTKList)(Sub(f)
+                                           f.Tab_C001.SelectedTab = f.Tab_P001
+                                           f.Bt_Read1.Focus()
                                            ChooseFile(tkh)
-                                           Click(f, "Bt_Read_Click")           ' 荷重データ読込
+                                           Click(f, "Bt_Read_Click", f.Bt_Read1) ' 受梁の頁の荷重データ読込
                                            f.Txt_gm000.Text = "T25-2"
                                            Click(f, "Bt_OK_Click")
                                        End Sub)
@@ -258,6 +264,7 @@ Public Class PanelLoadTests
                 Assert.Equal(2, Blgdata.TK(2).TKp(1).Ns)
                 Assert.Equal(3.0, Blgdata.TK(2).TKp(1).DDx(1))
                 Assert.Equal(200.0, Blgdata.TK(2).TKh(0).Dpp(0))
+                Assert.Equal(1, Blgdata.TK(2).sw_CalB)
 
                 Gyk.Opt_gm0604.Checked = True                                       ' 揚圧力：任意指定
                 Assert.True(Gyk.Btn_gm0600.Enabled)
