@@ -27,7 +27,7 @@ Namespace My
             PCJ_PATH = Global.System.IO.Path.GetDirectoryName(Global.System.Reflection.Assembly.GetExecutingAssembly().Location)
             PCJ_CPATH = Global.System.IO.Path.Combine(Global.System.IO.Path.GetTempPath(), "TALLALOR") & "\"
             PCJ_TKDT = PCJ_PATH & "\TKDATA"
-            PCJ_FPath = PCJ_PATH & "\DATA"
+            PCJ_FPath = PCJ_PATH & "\DATA\"
             Global.System.IO.Directory.CreateDirectory(PCJ_CPATH)
             Global.System.IO.Directory.CreateDirectory(PCJ_TKDT)
             Global.System.IO.Directory.CreateDirectory(PCJ_FPath)

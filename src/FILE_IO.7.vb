@@ -2,6 +2,20 @@ Imports TALLALOR.FILE_IO
 Partial Module FILE_IO
 
     ''' <summary>
+    ''' Opens a .pr3 file and reads it through the reader form below. Returns 0 when the file can't
+    ''' be read, like OpenFileAs_pr2 and OpenFileAs_pir.
+    ''' </summary>
+    Public Function OpenFileAs_pr3(ByVal FileName As String) As Integer
+        Try
+            Using Sr As New System.IO.StreamReader(FileName, System.Text.Encoding.GetEncoding("Shift-JIS"))
+                Return OpenFileAs_pr3(Sr)
+            End Using
+        Catch ex As Exception
+            Return 0
+        End Try
+    End Function
+
+    ''' <summary>
     ''' Returns 1 when the whole file is loaded and 0 when it is rejected for a newer version or a
     ''' nonzero structure type. The reader is closed here only on those two rejections. Each field
     ''' is 11 characters wide, and every skipped line must still be read so that later reads stay

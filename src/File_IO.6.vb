@@ -37,7 +37,7 @@ Partial Module FILE_IO
         ' Copied after every default is set, so Chk_Blg starts equal to Blgdata.
         Call Copy_Blgdata(Blgdata, Chk_Blg)
 
-        PCJ_FPath = PCJ_PATH & "\DATA"
+        PCJ_FPath = PCJ_PATH & "\DATA\"
         PCJ_FTitle = "UNTITLED.CDT"
         Left(PCJ_FTitle, Len(PCJ_FTitle) - 4)
 
@@ -299,9 +299,7 @@ File_Open_New_Err:
         Else
 
             If StrConv(Right(StrOpenFileName, 3), vbLowerCase) = "pr3" Then
-                Using Sr As New System.IO.StreamReader(StrOpenFileName, System.Text.Encoding.GetEncoding("Shift-JIS"))
-                    sw_FILE_PJ3 = OpenFileAs_pr3(Sr)
-                End Using
+                sw_FILE_PJ3 = OpenFileAs_pr3(StrOpenFileName)
 
             ElseIf StrConv(Right(StrOpenFileName, 3), vbLowerCase) = "pr2" Then
                 sw_FILE_PJ3 = OpenFileAs_pr2(StrOpenFileName)

@@ -118,6 +118,8 @@ Module Zip_Process
                 End While
 
             Catch ex As Exception
+                '解凍できなかった写しは残さない（ChkZIPData が読むため）
+                System.IO.File.Delete(TmpZipPath)
             End Try
         End If
 

@@ -5,7 +5,7 @@ Imports Microsoft.Win32
 ' 入力は Data/TwoRows.pc3：杭は法線平行・直角とも二列、荷重ケース（組合せ）は終局・使用とも二つ。プログラムが保存したもの。
 Public Class CalcTests
 
-    Private Shared ReadOnly Project As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "TwoRows.pc3")
+    Private Shared ReadOnly Project As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TestData", "TwoRows.pc3")
 
     ''' <summary>プロジェクトを開いて .pcz に保存し、開き直す（保存は「名前を付けて保存」、開くのは最近使ったファイルと同じ手順）。</summary>
     Private Shared Function OpenSaved(ByVal name As String) As String

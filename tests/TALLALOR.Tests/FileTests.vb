@@ -59,7 +59,7 @@ Public Class FileTests
 
     <Fact>
     Public Sub Open_DroppedProjectFillsPanelsAndOtherFilesAreRefused()
-        Dim pc3 As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "TwoRows.pc3")
+        Dim pc3 As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TestData", "TwoRows.pc3")
         Dim txt As String = Path.Combine(WorkDir("FileDrop"), "note.txt")
         IO.File.WriteAllText(txt, "x")
         Run(Sub()
@@ -85,6 +85,12 @@ Public Class FileTests
                 Assert.Equal(2, Main.GridofPile0.RowCount)
                 Assert.True(Main.Tool_Bt01.Enabled)
                 Assert.Empty(Messages)
+
+                ' ZIP でない .pcz（同梱の PC 鋼材一覧）は断られ、その後も新規作成できる
+                raise("OnDragDrop", DropArgs(Path.Combine(PCJ_PATH, "PCK_z_jpn.pcz")))
+                Assert.Contains("エラー:ファイルが見つかりません", Messages)
+                NewProject()
+                Assert.Equal(pcj_newName, Main.Text)
             End Sub)
     End Sub
 
@@ -121,6 +127,20 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub Save_AfterNewAndImportWritesIntoTheDataFolder()
+        Dim file As String = Path.Combine(WorkDir("FileSaveImport"), "imported.pr3")
+        Dim saved As String = Path.Combine(PCJ_PATH, "DATA", "imported.pcz")
+        WritePr3(file, "取り込んで保存", 0)
+        Run(Sub()
+                IO.File.Delete(saved)
+                NewProject()
+                File_Open_Import(1, file)
+                Click(Main, "MenuItem_Save_Click")         ' 上書き保存（取り込んだ名前で DATA フォルダーへ）
+                Assert.True(IO.File.Exists(saved))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SaveCheck_CancelKeepsTheDataAndYesSavesBeforeNew()
         Dim file As String = Path.Combine(WorkDir("FileSaveCheck"), "check.pcz")
         Run(Sub()
@@ -148,7 +168,7 @@ Public Class FileTests
     <Fact>
     Public Sub Import_PrzFillsPanelsAndRcPierIsRefused()
         Dim dir As String = WorkDir("FileImport")
-        Dim prz As String = Path.Combine(dir, "pier.prz"), rc As String = Path.Combine(dir, "rc.prz")
+        Dim prz As String = Path.Combine(dir, "pier.prz"), rc As String = Path.Combine(dir, "rc.prz"), junk As String = Path.Combine(dir, "junk.pr3")
         Run(Sub()
                 For Each f In {Tuple.Create(prz, 0), Tuple.Create(rc, 1)}
                     Dim d As String = Path.Combine(dir, "in")
@@ -177,6 +197,11 @@ Public Class FileTests
                 Assert.Equal({"データエラー:RC桟橋には対応しておりません"}, Messages)
                 Assert.Equal(pcj_newName, Main.Text)
                 Assert.Equal("", Main.Txt_gm0000.Text)
+
+                File_Open_Import(1, prz)
+                IO.File.WriteAllLines(junk, {"20000", "読めない"})
+                File_Open_Import(1, junk)                          ' 読めない .pr3 は新規作成に
+                Assert.Equal(pcj_newName, Main.Text)
             End Sub)
     End Sub
 
