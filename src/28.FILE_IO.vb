@@ -1493,6 +1493,7 @@ Partial Module FILE_IO
             End Using
         Catch ex As Exception
             I = 0
+            Throw
         End Try
 
     End Sub
