@@ -21,11 +21,15 @@ Module CalTool
             F2 = K1 * B + s1 - (k2 * B + s2)
             F3 = K1 * C + s1 - (k2 * C + s2)
             If F1 * F3 < 0 Then
-                ' Stops early when the kept end value and the midpoint value nearly cancel. If F3
+                ' Stops early when the midpoint value is nearly 0. If F3
                 ' is exactly 0, neither branch moves, so the loop runs out with C on the root.
-                If Math.Abs(F1 + F3) < 0.0000001 Then Exit For Else B = C
+                If Math.Abs(F3) < 0.0000001 Then Exit For Else B = C
             ElseIf F2 * F3 < 0 Then
-                If Math.Abs(F2 + F3) < 0.0000001 Then Exit For Else A = C
+                If Math.Abs(F3) < 0.0000001 Then Exit For Else A = C
+            ElseIf F1 = 0 Then
+                C = A : Exit For
+            ElseIf F2 = 0 Then
+                C = B : Exit For
             End If
         Next
         NodeX = C : NodeY = K1 * C + s1 : CalNode = 1
@@ -205,9 +209,10 @@ Module CalTool
         Dim sgm As Double, s As Double, nn As Double, dt As Double
         Dim k As Integer, k0 As Double, k1 As Double, k2 As Double
         sgm = 0.0 : s = 0.0
-        ' nn is made even because each pass covers two steps of dt, one Simpson panel. If nn comes
-        ' out 0, the loop never runs and 0 is returned.
-        nn = rnd455(z * 100, 0) : If Int(nn) Mod 2 = 1 Then nn = nn + 1
+        ' nn is made even because each pass covers two steps of dt, one Simpson panel. It is at
+        ' least 2, so the loop always runs.
+        nn = rnd455(Math.Abs(z) * 100, 0) : If Int(nn) Mod 2 = 1 Then nn = nn + 1
+        If nn < 2 Then nn = 2
         dt = z / nn
         For k = 0 To nn / 2 - 1
             k0 = Math.Exp(-sgm * sgm) : sgm = sgm + dt
