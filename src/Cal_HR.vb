@@ -287,7 +287,7 @@ Module Cal_HR
                 d_Qu = (s + e) / 2
                 Jw = 100
                 Call CoNc_eg(p, Jw, Syu, Eyu, c, Em, d_Qu, 0.85, 0.002, khn.m_dEpsu, khn.m_dFcd(0, 0), Igk, SnkD)
-                sgc = Asp * Fyd / YieldPoint * khn.m_dEpsu
+                sgc = Asp * Fyd / YieldPoint * (Ukt.m_dy(p) - d_Qu) / d_Qu * khn.m_dEpsu
                 Check_SIG = sgc * (Ukt.m_dy(p) - d_Qu)
                 LowSlin = SnkD - Check_SIG
                 LowSlin = Igk - sgc
