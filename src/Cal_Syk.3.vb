@@ -112,6 +112,7 @@ Partial Module Cal_Syk
         ' pwhg, kkhg and Cchg depend only on n and p, so both passes write the same values. x only
         ' selects the Hr entry.
         For x = 0 To 1
+            Cc = khn.Gb(0, 3)
             lb(0) = Syk.jbp(n).Sk.mdAs(0)     'As
             m_keta = Syk.jbp(n).Sk.m_dy(p)
             ' Both ratios divide by m_keta, the depth from m_dy, not by mdy2.
