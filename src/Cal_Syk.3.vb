@@ -164,7 +164,7 @@ Partial Module Cal_Syk
             r = Syk.jbp(n).Hr(x).Sks.m_dSmTKm(p)
 
             ' Ss here holds the moment from m_dMhhg set just above, not the one from m_dMehg.
-            If ((o <> 0 And r <> 0) Or Ss <> 0) Then
+            If ((o <> 0 And r <> 0) Or (Ss <> 0 And (Syk.jbp(n).Hr(x).Sks.m_iSrsm(p) = 3 Or (Syk.jbp(n).Hr(x).Sks.m_iSrsm(p) = 2 And o <> 0)))) Then
                 sgp(0) = Syk.jbp(n).Hr(x).Skr.Sgpehg(p)
                 sgc(0) = Syk.jbp(n).Hr(x).Skr.Sgcehg(p)
                 sgp(1) = Syk.jbp(n).Hr(x).Skr.Sgphhg(p)
@@ -306,7 +306,7 @@ Partial Module Cal_Syk
             q = Syk.jbp(n).Hr(x).Sks.m_dSRKjs(p)
             r = Syk.jbp(n).Hr(x).Sks.m_dSmTKs(p)
 
-            If ((o <> 0 And r <> 0) Or Vrs <> 0) Then
+            If ((o <> 0 And r <> 0) Or (Vrs <> 0 And (Syk.jbp(n).Hr(x).Sks.m_iSrss(p) = 3 Or (Syk.jbp(n).Hr(x).Sks.m_iSrss(p) = 2 And o <> 0)))) Then
 
                 Select Case Syk.jbp(n).Hr(x).Sks.m_iSrss(p)
                     Case 0

@@ -116,12 +116,13 @@ Partial Module Cal_Syk
             '設計変数の設定
             With FILE_IO_Syk.Syk.jbp(n)
                 MTKmr = .Hr(i).Rns.m_dSTTKm(p)    'H17.05.16
+                rrt = FILE_IO_RT.khn.Gb(0, 3)
 
                 Mcr = .Hr(i).Rns.m_dSRKjm(p)      'H17.05.16
                 Msep = .Hr(i).Rns.m_dSmTKm(p)     'H17.05.16
-                ' And binds tighter than Or, so this block also runs when MTKmr or Msep is zero,
-                ' as long as Sgrehg is nonzero; Sgrehg now holds the scaled level-2 moment.
-                If MTKmr <> 0.0 And Msep <> 0.0 Or Sgrehg <> 0.0 Then    'H17.05.16
+                ' With MTKmr or Msep zero, this block runs only for the load histories that do
+                ' not divide by them, as long as Sgrehg is nonzero; Sgrehg now holds the scaled level-2 moment.
+                If (MTKmr <> 0.0 And Msep <> 0.0) Or (Sgrehg <> 0.0 And (.Hr(i).Rns.m_iSrsm(p) = 3 Or (.Hr(i).Rns.m_iSrsm(p) = 2 And MTKmr <> 0.0))) Then    'H17.05.16
                     Sgsp(0) = .Hr(i).Rng.Sgpehg(p)
 
                     Sgc(0) = .Hr(i).Rng.Sgcehg(p)  'コンクリート
@@ -274,8 +275,8 @@ Partial Module Cal_Syk
                 Mcr = FILE_IO_Syk.Syk.jbp(n).Hr(i).Rns.m_dSRKjs(p)
                 Msep = FILE_IO_Syk.Syk.jbp(n).Hr(i).Rns.m_dSmTKs(p)
                 ' Same grouping as the bending check: MTKmr and Msep both nonzero, or a nonzero
-                ' level-2 shear Stc.
-                If MTKmr <> 0.0 And Msep <> 0.0 Or Stc <> 0.0 Then 'H17.05.16
+                ' level-2 shear Stc with a load history that does not divide by a zero value.
+                If (MTKmr <> 0.0 And Msep <> 0.0) Or (Stc <> 0.0 And (FILE_IO_Syk.Syk.jbp(n).Hr(i).Rns.m_iSrss(p) = 3 Or (FILE_IO_Syk.Syk.jbp(n).Hr(i).Rns.m_iSrss(p) = 2 And MTKmr <> 0.0))) Then 'H17.05.16
 
                     Select Case FILE_IO_Syk.Syk.jbp(n).Hr(i).Rns.m_iSrss(p)
                         Case 0
@@ -326,14 +327,13 @@ Partial Module Cal_Syk
                     Bd = .m_dBd(p)
                     Bp = .m_dBp(p)
                     Bn = .m_dBn(p)
-                    ' rrt is overwritten here and never reset. From the second pass of i on, the
-                    ' bending ratios above divide by Gb(1,3) instead of the Gb(0,3) read at the
-                    ' start.
+                    ' rrt is overwritten here for the shear check; the bending check reads
+                    ' Gb(0,3) again at the start of each pass.
                     rrt = FILE_IO_RT.khn.Gb(1, 3)
                     aswt = FILE_IO_RT.khn.Gi(1, 5)
 
                     ' y is still m_dy(p) from the section block above.
-                    .Vcdhg(p) = Marume.rnd455(Bd * Bp * Bn * FILE_IO_RT.khn.m_dFvcd(0, 2) * FILE_IO_Syk.Syk.jbp(n).Sk.m_db * y * rrt / 1000.0, 3) 'H17.05.16
+                    .Vcdhg(p) = Marume.rnd455(Bd * Bp * Bn * FILE_IO_RT.khn.m_dFvcd(0, 2) * FILE_IO_Syk.Syk.jbp(n).Sk.m_db * y / rrt / 1000.0, 3) 'H17.05.16
 
                     Vcd = .Vcdhg(p)
                     'ひび割れに対するせん断照査

@@ -91,7 +91,7 @@ Partial Module Cal_Syk
                 e = Syk.jbp(n).Hr(mcal).Sks.m_dSRKjm(m) '柱脚塑性強度
                 f = Syk.jbp(n).Hr(mcal).Sks.m_dSmTKm(m) '柱の全塑性モーメント
 
-                If (d <> 0 And f <> 0) Or Mg_tmp <> 0 Then     '梁が存在する
+                If (d <> 0 And f <> 0) Or (Mg_tmp <> 0 And (Syk.jbp(n).Hr(mcal).Sks.m_iSrsm(m) = 3 Or (Syk.jbp(n).Hr(mcal).Sks.m_iSrsm(m) = 2 And d <> 0))) Then     '梁が存在する
                     ' Index 0 holds the end stress and index 1 the moment stress. Both are made
                     ' absolute below.
                     dMhhg(0) = Syk.jbp(n).Hr(mcal).Skg.Sgpehg(p)

@@ -786,10 +786,9 @@ Module Cal_Uke
         Ste = Uke.jbp(n).Hr.UKS.m_dSTTKm(p)
         Sru = Uke.jbp(n).Hr.UKS.m_dSRKjm(p)
         Sgt = Uke.jbp(n).Hr.UKS.m_dSmTKm(p)
-        ' And binds tighter than Or, so this reads (Ste <> 0 And Sgt <> 0) Or Mu <> 0. A nonzero
-        ' variable moment enters the fatigue check even when the repetition data are zero; beams
-        ' always have Mu = 0 here.
-        If Ste <> 0 And Sgt <> 0 Or Mu <> 0 Then
+        ' With Ste or Sgt zero, a nonzero variable moment enters the fatigue check only for the
+        ' load histories that do not divide by them; beams always have Mu = 0 here.
+        If (Ste <> 0 And Sgt <> 0) Or (Mu <> 0 And (Uke.jbp(n).Hr.UKS.m_iSrsm(p) = 3 Or (Uke.jbp(n).Hr.UKS.m_iSrsm(p) = 2 And Ste <> 0))) Then
             Sgp(0) = Uke.jbp(n).Hr.UKG(i).Sgpehg(p)
             Sgc(0) = Uke.jbp(n).Hr.UKG(i).Sgcehg(p)
             Sgp(1) = Uke.jbp(n).Hr.UKG(i).Sgphhg(p)
@@ -919,9 +918,8 @@ Module Cal_Uke
         Ste = Uke.jbp(n).Hr.UKS.m_dSTTKs(p)
         Sru = Uke.jbp(n).Hr.UKS.m_dSRKjs(p)
         Sgt = Uke.jbp(n).Hr.UKS.m_dSmTKs(p)
-        ' Same precedence as the flexural check: (Ste <> 0 And Sgt <> 0) Or Vr <> 0. Beams have Vr
-        ' = 0.
-        If Ste <> 0 And Sgt <> 0 Or Vr <> 0 Then
+        ' The same condition as the flexural check, with Vr. Beams have Vr = 0.
+        If (Ste <> 0 And Sgt <> 0) Or (Vr <> 0 And (Uke.jbp(n).Hr.UKS.m_iSrss(p) = 3 Or (Uke.jbp(n).Hr.UKS.m_iSrss(p) = 2 And Ste <> 0))) Then
             Select Case Uke.jbp(n).Hr.UKS.m_iSrss(p)
                 Case 0
                     Nim = rnd455(KHN.m_dSum(0) / Ste, 0)
