@@ -164,7 +164,7 @@ Partial Public Module Cal_Syk
                         If nKs(i_Ref, j) <> 0 And nKs(i_Ref, j) <> 6 Then
 
                             ' The magnitude is compared, but the signed moment is stored.
-                            If skm < Math.Abs(jbp(n).Hr(iy).Sks.m_dMsgex(i_Ref, j, ii)) Then
+                            If Math.Abs(skm) < Math.Abs(jbp(n).Hr(iy).Sks.m_dMsgex(i_Ref, j, ii)) Then
                                 skm = jbp(n).Hr(iy).Sks.m_dMsgex(i_Ref, j, ii)
                                 skg = jbp(n).Hr(iy).Sks.m_dGfmsg(i_Ref, j, ii)
                             End If
