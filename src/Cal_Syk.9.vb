@@ -184,7 +184,7 @@ Partial Module Cal_Syk
                         Else
                             ' The count scales with the stress ratio to the power 8.333. For
                             ' example, a 0.9 level keeps about 0.42 of Nsh.
-                            Syk.jbp(n).Hr(mcal).Skg.nmis(p, k, m) = rnd455(Syk.jbp(n).Hr(mcal).Skg.Nsh(p, k) * ((dSg_PC_Ten(k) / dMhhg(1)) ^ 8.333333333333334), 0) '許容繰り返し数
+                            Syk.jbp(n).Hr(mcal).Skg.nmis(p, k, m) = rnd455(Syk.jbp(n).Hr(mcal).Skg.Nsh(p, k) * ((Math.Abs(dSg_PC_Ten(k)) / dMhhg(1)) ^ 8.333333333333334), 0) '許容繰り返し数
                         End If
                         Syk.jbp(n).Hr(mcal).Skg.Njs(p, m) += Syk.jbp(n).Hr(mcal).Skg.nmis(p, k, m)
                         ' Once the running total reaches 2,000,000, the remaining levels are
@@ -200,7 +200,7 @@ Partial Module Cal_Syk
                         ' The exponent is Bc times the level stress minus the peak compressive
                         ' stress, so lower levels reduce the count. For example, Bc = 88.9 and a
                         ' level 0.005 below the peak give 10^-0.44, about 0.36 of Nsh.
-                        Syk.jbp(n).Hr(mcal).Skg.nmic(p, k, m) = rnd455(Syk.jbp(n).Hr(mcal).Skg.Nsh(p, k) * (10 ^ (Syk.jbp(n).Hr(mcal).Skg.Bc(p) * (dCg_PC_Ten(k) - dSGtyo(1)))), 0) '許容繰り返し数
+                        Syk.jbp(n).Hr(mcal).Skg.nmic(p, k, m) = rnd455(Syk.jbp(n).Hr(mcal).Skg.Nsh(p, k) * (10 ^ (Syk.jbp(n).Hr(mcal).Skg.Bc(p) * (Math.Abs(dCg_PC_Ten(k)) - dSGtyo(1)))), 0) '許容繰り返し数
                         Syk.jbp(n).Hr(mcal).Skg.Njc(p, m) += Syk.jbp(n).Hr(mcal).Skg.nmic(p, k, m)
                         If Syk.jbp(n).Hr(mcal).Skg.Njc(p, m) >= 2.0 * (10 ^ 6) Then
                             For nn As Integer = k + 1 To Syk.jbp(n).Hr(mcal).Skg.Num(p, m) - 1
