@@ -180,10 +180,12 @@ Partial Module Cal_Syk
                     '-----------
                     'ケース２（片側１点ずつ）
                     '-----------------------
-                    For i = 0 To CInt(Syk.np(0) / 3) - 1
+                    For i = 0 To (Syk.np(0) \ 3) - 1
 
                         max(0) = 0
                         max(1) = 0
+                        sw(0) = 0
+                        sw(1) = 0
 
                         For j = 0 To 2
                             For ng = 0 To 1
