@@ -354,7 +354,7 @@ Partial Module Cal_Syk
                 Bn = Syk.jbp(n).Hr(x).Skr.m_dBn(p)
                 Cc = khn.Gb(1, 3)
                 AaAc = khn.Gi(1, 5)
-                Syk.jbp(n).Hr(x).Skr.Vcdhg(p) = Marume.rnd455(Bd * Bp * Bn * khn.m_dFvcd(1, 2) * Syk.jbp(n).Sk.m_dbw * m_keta * Cc / 1000, 3)
+                Syk.jbp(n).Hr(x).Skr.Vcdhg(p) = Marume.rnd455(Bd * Bp * Bn * khn.m_dFvcd(1, 2) * Syk.jbp(n).Sk.m_dbw * m_keta / Cc / 1000, 3)
                 Vdd = Syk.jbp(n).Hr(x).Skr.Vcdhg(p)
                 Syk.jbp(n).Hr(x).Skr.Nkc(p) = 0
                 For i = 0 To Syk.jbp(n).Hr(x).Skr.Nns(p) - 1

@@ -593,7 +593,7 @@ Module Cal_Uke
                 End If
             End If
             If Uke.jbp(n).Hr.UKG(i).m_dwsg(p) > Uke.jbp(n).Hr.UKG(i).wlim(p) Then sw_WsgLim += 1
-            If 0.7 * Uke.jbp(n).Hr.UKG(i).m_dVcdsg(p) < Uke.jbp(n).Hr.UKS.m_dSdsg(1, p) Then
+            If 0.7 * Uke.jbp(n).Hr.UKG(i).m_dVcdsg(p) < Uke.jbp(n).Hr.UKS.m_dSdsg(2, p) Then
                 If Uke.jbp(n).UK(i).HTK.Kei = 0 Then
                     sw_WsgLim += 1
                 ElseIf Uke.jbp(n).Hr.UKG(i).m_dSgwds(p) > KHN.TKsg Then
@@ -960,7 +960,7 @@ Module Cal_Uke
             Bn = Uke.jbp(n).Hr.UKG(i).m_dBn(p)
             Gb3 = KHN.Gb(1, 3)
             Gi05 = KHN.Gi(0, 5)
-            Uke.jbp(n).Hr.UKG(i).Vcdhg(p) = rnd455(Bd * Bp * Bn * KHN.m_dFvcd(0, 2) * Uke.jbp(n).UK(i).m_dbw * Dx * Gb3 / 10 ^ 3, 3)
+            Uke.jbp(n).Hr.UKG(i).Vcdhg(p) = rnd455(Bd * Bp * Bn * KHN.m_dFvcd(0, 2) * Uke.jbp(n).UK(i).m_dbw * Dx / Gb3 / 10 ^ 3, 3)
             Vca = Uke.jbp(n).Hr.UKG(i).Vcdhg(p)
             Uke.jbp(n).Hr.UKG(i).Nkc(p) = 0
             For k = 0 To Uke.jbp(n).Hr.UKG(i).Nns(p) - 1
