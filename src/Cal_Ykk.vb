@@ -56,6 +56,7 @@ Module Cal_Ykk
     Public Sub Cal_Genk_Yk_sg()
         'S&Gon及び水平時
         Dim i, j, k, l, GC, ns As Integer
+        Dim nSg(1) As Integer
         Dim Msg_2 As Double
 
         For o = 0 To Ykk.np - 1 Step 1
@@ -86,6 +87,7 @@ Module Cal_Ykk
 
                     '軸方向力によってステップ数が異なる 例：曲 j=0 3ステップ 捩り j=1 2ステップ
                     Ykk.skn(o).m_iSg_hk = GC
+                    nSg(j) = GC
 
 
                 Next j
@@ -103,8 +105,8 @@ Module Cal_Ykk
                     '曲
                     For k = 0 To 1 Step 1
 
-                        ' Steps run from 1 to m_iSg_hk-1 because slot 0 holds the sum.
-                        For l = 1 To Ykk.skn(o).m_iSg_hk - 1
+                        ' Steps run from 1 to the step count of mode k minus 1 because slot 0 holds the sum.
+                        For l = 1 To nSg(k) - 1
                             Ykk.skn(o).Yk(j).m_dSg_hk(i, l, k, 0) = rnd455(Ykk.skn(o).m_dMg_hk(i, l, k) / Ykk.skn(o).Wua(i, j) / 1000, 3) '曲
                             Ykk.skn(o).Yk(j).m_dSg_hk(i, l, k, 1) = rnd455(Ykk.skn(o).m_dMg_hk(i, l, k) / Ykk.skn(o).Wla(i, j) / 1000, 3) '捩り
                             ' Slot 0 is accumulated here, so it must be zero before this routine
