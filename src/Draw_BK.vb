@@ -428,7 +428,10 @@ Module Draw_BK
 
         j = 0
         ' Nothing is drawn when either pile count is zero or negative.
-        If Kui_P(0) <= 0 Or Kui_P(1) <= 0 Then Exit Sub
+        If Kui_P(0) <= 0 Or Kui_P(1) <= 0 Then
+            Font20.Dispose()
+            Exit Sub
+        End If
 
         Pic_bm.DrawLine(Pens.White, P1, Q2 + 47, P2, Q2 + 47)
         Pic_bm.DrawLine(Pens.White, P1, Q2 + 7, P1, Q2 + 53)
@@ -1768,6 +1771,8 @@ Module Draw_BK
         FontYX.Dispose()
         FontMJ.Dispose()
         FontMC.Dispose()
+        myPen(0).Dispose()
+        myPen(1).Dispose()
 
         Pic_gm.Invalidate()
 
