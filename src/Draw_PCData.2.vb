@@ -198,7 +198,7 @@ Partial Module Draw_PCData
         ' inside the outline edge on that side.
         Pic_bm.DrawLine(Pens.Cyan, pl(0) - pl(3) * WWW + 7 * WWW, pl(6), pl(0) + 27 * WWW, pl(6))
         Pic_bm.DrawLine(Pens.Cyan, pl(0) + 7 * WWW, pl(6) + pl(4), pl(0) + 27 * WWW, pl(6) + pl(4))
-        Pic_bm.DrawLine(Pens.Cyan, pl(0) + 20 * WWW, pl(6), pl(0) + 20 * WWW, pl(6) + pl(2))
+        Pic_bm.DrawLine(Pens.Cyan, pl(0) + 20 * WWW, pl(6), pl(0) + 20 * WWW, pl(6) + pl(4))
         Pic_bm.DrawLine(Pens.Cyan, pl(0) + 20 * WWW, pl(6), pl(0) + 20 * WWW + ax, pl(6) + ay)
         Pic_bm.DrawLine(Pens.Cyan, pl(0) + 20 * WWW, pl(6), pl(0) + 20 * WWW - ax, pl(6) + ay)
         Pic_bm.DrawLine(Pens.Cyan, pl(0) + 20 * WWW, pl(6) + pl(4), pl(0) + 20 * WWW + ax, pl(6) + pl(4) - ay)
