@@ -648,7 +648,7 @@ Partial Module Draw_PCData
                     Moji = Format(W_Honsuu(18), "##0")
                     Pic_bm.DrawString(Moji, Font10, Brushes.Cyan, Pic_W + RT_tyu * W_Honsuu_siz(10) / 2 + 42, Pic_H - RT_tyu * W_Honsuu_siz(7) / 2 + RT_tyu * W_Honsuu_siz(18) / 2 - j * 10)
                     Moji = Format(W_Honsuu(19), "##0")
-                    Pic_bm.DrawString(Moji, Font10, Brushes.Cyan, Pic_W + RT_tyu * W_Honsuu_siz(10) / 2 + 42, Pic_H - RT_tyu * W_Honsuu_siz(7) / 2 + RT_tyu * W_Honsuu_siz(18) + RT_tyu * W_Honsuu_siz(19) / 2 - j)
+                    Pic_bm.DrawString(Moji, Font10, Brushes.Cyan, Pic_W + RT_tyu * W_Honsuu_siz(10) / 2 + 42, Pic_H - RT_tyu * W_Honsuu_siz(7) / 2 + RT_tyu * W_Honsuu_siz(18) + RT_tyu * W_Honsuu_siz(19) / 2 - j * 10)
 
                     Moji = Format(W_Honsuu(20), "##0")
                     Pic_bm.DrawString(Moji, Font10, Brushes.Cyan, Pic_W + RT_tyu * W_Honsuu_siz(10) / 2 + 42, Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * W_Honsuu_siz(20) / 2 - j * 10)
@@ -829,11 +829,11 @@ Partial Module Draw_PCData
                     Pic_bm.DrawLine(Pens.White, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2, Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2 + ay, Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7 + ax)
                     Pic_bm.DrawLine(Pens.White, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2, Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2 + ay, Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7 - ax)
 
-                    Pic_bm.DrawLine(Pens.White, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2 + RT_tyu * W_Honsuu_siz(13), Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2 + RT_tyu * W_Honsuu_siz(13) + ay, Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7 + ax)
-                    Pic_bm.DrawLine(Pens.White, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2 + RT_tyu * W_Honsuu_siz(13), Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2 + RT_tyu * W_Honsuu_siz(13) + ay, Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7 - ax)
+                    Pic_bm.DrawLine(Pens.White, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2 + RT_tyu * WT_Honsuu_siz(13), Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2 + RT_tyu * WT_Honsuu_siz(13) + ay, Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7 + ax)
+                    Pic_bm.DrawLine(Pens.White, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2 + RT_tyu * WT_Honsuu_siz(13), Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2 + RT_tyu * WT_Honsuu_siz(13) + ay, Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7 - ax)
 
-                    Pic_bm.DrawLine(Pens.White, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2 + RT_tyu * W_Honsuu_siz(13), Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2 + RT_tyu * W_Honsuu_siz(13) - ay, Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7 + ax)
-                    Pic_bm.DrawLine(Pens.White, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2 + RT_tyu * W_Honsuu_siz(13), Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2 + RT_tyu * W_Honsuu_siz(13) - ay, Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7 - ax)
+                    Pic_bm.DrawLine(Pens.White, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2 + RT_tyu * WT_Honsuu_siz(13), Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2 + RT_tyu * WT_Honsuu_siz(13) - ay, Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7 + ax)
+                    Pic_bm.DrawLine(Pens.White, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2 + RT_tyu * WT_Honsuu_siz(13), Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7, Pic_W - RT_tyu * W_Honsuu_siz(0) / 2 + RT_tyu * WT_Honsuu_siz(13) - ay, Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7 - ax)
                     Pic_bm.DrawLine(Pens.White, Pic_W, Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7, Pic_W - ay, Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7 + ax)
                     Pic_bm.DrawLine(Pens.White, Pic_W, Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7, Pic_W - ay, Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (W_Honsuu_siz(11) + W_Honsuu_siz(12)) - 7 - ax)
 
@@ -841,7 +841,7 @@ Partial Module Draw_PCData
                     Moji = Format(WT_Honsuu(17) / 2, "##0")
                     Longes = Len(Moji)
 
-                    Pic_bm.DrawString(Moji, Font10, Brushes.Cyan, Pic_W - RT_tyu * W_Honsuu_siz(17) / 4 - (Longes / 2) * j * 10, Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (WT_Honsuu_siz(11) + WT_Honsuu_siz(12)) - 7 - j * 20)
+                    Pic_bm.DrawString(Moji, Font10, Brushes.Cyan, Pic_W - RT_tyu * WT_Honsuu_siz(17) / 4 - (Longes / 2) * j * 10, Pic_H + RT_tyu * W_Honsuu_siz(7) / 2 - RT_tyu * (WT_Honsuu_siz(11) + WT_Honsuu_siz(12)) - 7 - j * 20)
 
                     Moji = Format(WT_Honsuu(13), "##0")
                     Longes = Len(Moji)
