@@ -565,7 +565,7 @@ Partial Module Draw_PCData
                         Pic_bm.DrawLine(System.Drawing.Pens.Cyan, ofset(13), ofset(8) + 20 * Scale, ofset(13) + ay, ofset(8) + 20 * Scale - ax)
                         Pic_bm.DrawLine(System.Drawing.Pens.Cyan, ofset(13) + ofset(12), ofset(8) + 20 * Scale, ofset(13) + ofset(12) - ay, ofset(8) + 20 * Scale + ax)
                         Pic_bm.DrawLine(System.Drawing.Pens.Cyan, ofset(13) + ofset(12), ofset(8) + 20 * Scale, ofset(13) + ofset(12) - ay, ofset(8) + 20 * Scale - ax)
-                        Pic_bm.DrawString(moji, fnt0, System.Drawing.Brushes.Cyan, ofset(13) + ofset(12) / 2 - longes * 5, ofset(8) + 5)
+                        Pic_bm.DrawString(moji, fnt0, System.Drawing.Brushes.Cyan, ofset(13) + ofset(12) / 2 - longes * 4, ofset(8) + 5)
                         ofset(13) = ofset(13) + ofset(12) + ofset(10)
                     Next
 
@@ -665,6 +665,8 @@ Partial Module Draw_PCData
             ' picture.
             Pic_gm.Invalidate()
 
+        Else
+            fnt0.Dispose()
         End If
 
     End Sub

@@ -137,12 +137,12 @@ Partial Module Draw_PCData
                 Pic_bm.DrawLine(Pens.Yellow, KTan_X(0) + KTan_X(i), BTan_M(0) + 20 * Scale, KTan_X(0) + KTan_X(i), BTan_M(0) + 65 * Scale)
             Next i
 
-            MyFont.Dispose() '  解放
-            MyFont2.Dispose() '  解放
-            MyFontC.Dispose() '  解放
-            MyFontS.Dispose() '  解放
             Pic_gm.Invalidate() '再描画指示
         End If
+        MyFont.Dispose() '  解放
+        MyFont2.Dispose() '  解放
+        MyFontC.Dispose() '  解放
+        MyFontS.Dispose() '  解放
 
     End Sub
 End Module
