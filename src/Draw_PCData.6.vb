@@ -14,6 +14,7 @@ Partial Module Draw_PCData
     Public Sub DrawTifuku(ByVal k As Integer, ByVal p As Integer, ByVal sw1 As Integer, ByVal sw2 As Integer, ByVal Hoso As Double, ByVal Pic_bm As System.Drawing.Graphics, ByVal Pic_gm As PictureBox)
         '舗装断面図描画用
         Dim My(7) As Single
+        Dim MyL(7) As Single
         Dim Hy(1) As Single
         Dim sMoji$
         Dim M As Integer
@@ -198,6 +199,8 @@ Partial Module Draw_PCData
         Moji = "下幅"
         Pic_bm.DrawString(Moji, Font2, Brushes.Cyan, aa - 7 - Len(Moji) * Font2.Size * 1.0 / 2, My(6) + 21 * kai)
 
+        ' Keep the left curb's geometry for the left railing highlight.
+        Array.Copy(My, MyL, MyL.Length)
         j = sw2
 
         If (Blgdata.Kihon.UkehariPos = 0) Then
@@ -303,7 +306,7 @@ Partial Module Draw_PCData
 
             My(1) = 140 / 3 * kai : My(2) = 80 / 3 * kai : My(3) = 10.0 * kai : My(4) = 130.0 * kai : My(5) = My(2) + My(3) + My(4)
             My(0) = aa + My(1) / 2
-            My(6) = bb + (My(2) + My(3) + My(4)) / 2 + 10
+            My(6) = bb + (My(2) + My(3) + My(4)) / 2 + 10 * kai
 
             Pic_bm.DrawLine(Pens.White, My(0), My(6), My(0) - My(1), My(6))
             Pic_bm.DrawLine(Pens.White, My(0) - My(1), My(6), My(0) - My(1), My(6) - My(2))
@@ -316,8 +319,8 @@ Partial Module Draw_PCData
                 Pic_bm.DrawString(Moji, Font1, Brushes.White, aa - 15, bb - 56 * kai + (M - 1) * 28)
             Next
 
-            Pic_bm.DrawLine(Pens.White, My(0) - My(1), My(6), My(0) - My(1) - 100, My(6))
-            Pic_bm.DrawLine(Pens.White, My(0) - My(1), My(6) - My(5), My(0) - My(1) - 100, My(6) - My(5))
+            Pic_bm.DrawLine(Pens.White, My(0) - My(1), My(6), My(0) - My(1) - 100 * kai, My(6))
+            Pic_bm.DrawLine(Pens.White, My(0) - My(1), My(6) - My(5), My(0) - My(1) - 100 * kai, My(6) - My(5))
 
         End If
         ' Right girder caption x. It is kept in Hy(0), and the thickness dimension below reuses
@@ -356,7 +359,7 @@ Partial Module Draw_PCData
         Pic_bm.DrawString(Moji, Font2, Brushes.Cyan, Hy(0) - 34 * kai, Hy(1) - 36 * kai)
 
         ' From here on, aa and My still hold the right curb's values, so these extra marks are
-        ' placed from right-side geometry.
+        ' placed from right-side geometry. The left railing branch first restores the left My.
         If (k = 0 Or k = 1) Then
             Pic_bm.DrawLine(Pens.Cyan, aa - My(1) / 2, My(6) + 7, aa - My(1) / 2, My(6) + 27)
             Pic_bm.DrawLine(Pens.Cyan, aa + My(1) / 2, My(6) + 7, aa + My(1) / 2, My(6) + 27)
@@ -370,11 +373,12 @@ Partial Module Draw_PCData
 
         ElseIf (k = 2) Then
 
-            ' Railing highlight. p chooses the branch; j, which is sw2 at this point, chooses
-            ' whether the band lies level with or above the curb top.
+            ' Railing highlight. p chooses the branch; that curb's switch (sw1 on the left, j = sw2
+            ' on the right) chooses whether the band lies level with or above the curb top.
             If (i = 0) Then
                 '左高欄図
-                If (j = 0) Then
+                Array.Copy(MyL, My, My.Length)
+                If (sw1 = 0) Then
                     Pic_bm.FillRectangle(myBrush4, My(0) + My(1) + My(3), My(6) - My(5), 140 * kai - My(3), 20 * kai)
                     Pic_bm.DrawRectangle(Pens.Cyan, My(0) + My(1) + My(3), My(6) - My(5), 140 * kai - My(3), 20 * kai)
                     Hy(1) = My(6) - My(5)
@@ -384,7 +388,7 @@ Partial Module Draw_PCData
                 Else
                     Pic_bm.FillRectangle(myBrush4, My(0), My(6) - My(5) - 20 * kai, My(1) + 140 * kai, 20 * kai)
                     Pic_bm.DrawRectangle(Pens.Cyan, My(0), My(6) - My(5) - 20 * kai, My(1) + 140 * kai, 20 * kai)
-                    Hy(1) = My(6) - My(5) - 20
+                    Hy(1) = My(6) - My(5) - 20 * kai
                     M = -1
                 End If
                 Hy(0) = My(0) + My(1) + 100 * kai
@@ -431,9 +435,11 @@ Partial Module Draw_PCData
             Pic_bm.DrawString(Moji, Font2, Brushes.Cyan, Hy(0) - 40 * kai, Hy(1) + 41 * kai)
 
         End If
-        ' Only the fonts are released here. Pic_bm and Pic_gm belong to the caller.
+        ' Only the fonts and brushes are released here. Pic_bm and Pic_gm belong to the caller.
         Font1.Dispose()
         Font2.Dispose()
+        myBrush1.Dispose()
+        myBrush4.Dispose()
         ' Queues a repaint of Pic_gm so the new drawing shows.
         Pic_gm.Invalidate()
     End Sub
