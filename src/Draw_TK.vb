@@ -120,6 +120,7 @@ Module Draw_TK
         v1 = Val(Txt2.Text)
 
         If w1 = 0 And v1 = 0 Then
+            obFnt1.Dispose() : obFnt2.Dispose() : obFnt3.Dispose()
             Exit Sub
         End If
 
@@ -131,6 +132,7 @@ Module Draw_TK
 
         ' Drawing needs both entries to be positive.
         If w1 <= 0 Or v1 <= 0 Then
+            obFnt1.Dispose() : obFnt2.Dispose() : obFnt3.Dispose()
             Exit Sub
         End If
 
@@ -330,7 +332,7 @@ Module Draw_TK
         End If
 
         ' A non-positive dimension leaves the cleared picture black.
-        If t <= 0 Then Exit Sub
+        If t <= 0 Then obFnt1.Dispose() : obFnt2.Dispose() : obFnt3.Dispose() : Exit Sub
 
         xx1 = 0 : yy1 = 0
         xx2 = t : yy2 = 0
