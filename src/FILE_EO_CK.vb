@@ -360,7 +360,7 @@ Module FILE_EO_CK
                             er_set = 1
                             Exit Do
 
-                        ElseIf Blgdata.Jobuko.PC.H_Gnma < 0 Or Blgdata.Jobuko.PC.K_Gnma < 0 _
+                        ElseIf Blgdata.Jobuko.PC.H_Gnma <= 0 Or Blgdata.Jobuko.PC.K_Gnma <= 0 _
                             Or Blgdata.Kihon.HDanse <= 0 Or Blgdata.Kihon.KDanse <= 0 Then
                             ErrIndex = 0
                             ErNumber = 16 + sp_row
@@ -1161,8 +1161,9 @@ Module FILE_EO_CK
                             sw_er(1) = 0
                             If dp <> 0 Then
                                 ' Ganmacl is required whenever either side is active. It counts
-                                ' toward the chloride tab, but on its own it does not set tgt_col.
+                                ' toward the chloride tab and on its own also sets tgt_col.
                                 If (sw_lr(0) <> 0 Or sw_lr(1) <> 0) AndAlso Blgdata.Gnk.Ganmacl = 0 Then
+                                    tgt_col = 1
                                     sw_er(1) = 1
                                     FER.Ecd.HighlightError("塩化物イオン濃度安全係数")
                                 End If
