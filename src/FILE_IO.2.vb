@@ -173,12 +173,13 @@ Partial Module FILE_IO
                     .Kihon.KuiCount(0) = Val(Mid$(d, 1, 11))
                     d = reader.ReadLine
                     .Kihon.KuiCount(1) = Val(Mid$(d, 1, 11))
-                    ' A pile count of 1 in either direction ends the load with 1. The basic data
-                    ' read above stays in Blgdata, and the Copy calls and dirty-flag reset at the
+                    ' A pile count of 1 in either direction ends the load with 1. Blgdata is set
+                    ' back from Chk_Blg, and the Copy calls and dirty-flag reset at the
                     ' end are not reached. A count of 0 passes this check, and the per-pile loops
                     ' below then read nothing.
                     If Blgdata.Kihon.KuiCount(0) = 1 Or Blgdata.Kihon.KuiCount(1) = 1 Then
                         Call AS_MSG("本システムは杭が１本のデータには対応していません", MsgBoxStyle.Critical, "データエラー", Nothing)
+                        Call Copy_Blgdata(Chk_Blg, Blgdata)
                         reader.Close()
                         Return 1
                     End If

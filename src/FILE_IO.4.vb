@@ -224,11 +224,12 @@ Partial Module FILE_IO
                 strbuf = inFile.ReadLine
                 Blgdata.Kihon.KuiCount(1) = Val(Mid(strbuf, 1, 11))
 
-                ' When this refusal fires, the version line, the basic data and the Gnk factor
-                ' arrays have already been written into Blgdata. The early return skips the copy
-                ' calls and the dirty-flag reset at the end.
+                ' When this refusal fires, Blgdata is set back from Chk_Blg over the basic data and
+                ' the Gnk factor arrays read above. The early return skips the copy calls and the
+                ' dirty-flag reset at the end.
                 If (Blgdata.Kihon.KuiCount(0) = 1) Or (Blgdata.Kihon.KuiCount(1) = 1) Then
                     AS_MSG("本システムは杭が１本のデータには対応していません", MsgBoxStyle.Critical, "データエラー", Nothing)
+                    Copy_Blgdata(Chk_Blg, Blgdata)
                     inFile.Close()
                     Return 1
                 End If

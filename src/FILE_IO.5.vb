@@ -197,11 +197,12 @@ Partial Module FILE_IO
 
                 Line = srd.ReadLine()
                 Blgdata.Kihon.KuiCount(1) = Val(Mid$(Line, 1, 11))
-                ' A row with exactly one pile is refused. By this point the Kihon and Gnk fields
-                ' above have already been replaced, and on this path Chk_Blg and the dirty flags
-                ' are not updated.
+                ' A row with exactly one pile is refused. The Kihon and Gnk fields read above are
+                ' set back from Chk_Blg, and on this path Chk_Blg and the dirty flags are not
+                ' updated.
                 If Blgdata.Kihon.KuiCount(0) = 1 Or Blgdata.Kihon.KuiCount(1) = 1 Then
                     AS_MSG("本システムは杭が１本のデータには対応しておりません", MsgBoxStyle.Critical, "データエラー", Nothing)
+                    Call Copy_Blgdata(Chk_Blg, Blgdata)
                     srd.Close()
                     Return 1
                 End If
