@@ -1342,9 +1342,14 @@ Partial Module FILE_IO
         Catch ex As Exception
             Copy_KuiData()
             Call Copy_Blgdata(Blgdata, Chk_Blg)
-            ' Every exception from the read lands here. fl is not changed in this function, so
-            ' this message is always shown before returning 1.
-            If fl = 0 Then Call AS_MSG("ファイルが見つかりません", MsgBoxStyle.OkOnly, "エラー", Nothing)
+            ' Every exception from the read lands here. fl stays 0 only for a missing file; other
+            ' exceptions show their cause.
+            If Not (TypeOf ex Is FileNotFoundException OrElse TypeOf ex Is DirectoryNotFoundException) Then fl = 1
+            If fl = 0 Then
+                Call AS_MSG("ファイルが見つかりません", MsgBoxStyle.OkOnly, "エラー", Nothing)
+            Else
+                Call AS_MSG("ファイルの読込に失敗しました" & vbCr & ex.Message, MsgBoxStyle.OkOnly, "エラー", Nothing)
+            End If
             Return 1
         End Try
         ' This is reached only when the Using block finishes without an early Return.

@@ -1602,11 +1602,13 @@ Partial Module FILE_IO
             ' not undone by this method itself.
             Copy_KuiData()
             Copy_Blgdata(Blgdata, Chk_Blg)
+            If Not (TypeOf ex Is FileNotFoundException OrElse TypeOf ex Is DirectoryNotFoundException) Then OpenErrorFlag = 1
 
-            ' OpenErrorFlag is never changed from 0 in this method, so every caught exception
-            ' shows this message.
+            ' OpenErrorFlag stays 0 only for a missing file; other exceptions show their cause.
             If OpenErrorFlag = 0 Then
                 AS_MSG("ファイルが見つかりません", MsgBoxStyle.OkOnly, "エラー", Nothing)
+            Else
+                AS_MSG("ファイルの読込に失敗しました" & vbCr & ex.Message, MsgBoxStyle.OkOnly, "エラー", Nothing)
             End If
             Return 1
         End Try
