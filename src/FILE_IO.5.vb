@@ -6,7 +6,7 @@ Partial Module FILE_IO
     ''' sequence of text lines, and each ReadLine below consumes exactly one, so adding, removing or
     ''' reordering a read shifts every later field. Most numbers sit in 11-character slots read with
     ''' Mid$ and Val: slot k starts at column 11*k+1, e.g. columns 1, 12, 23, 34. Returns 1 when the
-    ''' file is refused or cannot be opened, otherwise 0.
+    ''' file is refused, cannot be opened or cannot be read to the end, otherwise 0.
     ''' </summary>
     Public Function OpenFileAs_pcj(ByVal FileName As String)
         Dim Line As String
@@ -15,7 +15,7 @@ Partial Module FILE_IO
         Dim iLen As Integer
         Dim n As Integer
         ' Stays 0 until the reader is open, and the Catch uses it to tell an open failure from a
-        ' later one. Once it is 1, an exception ends the load with no message and a return of 0,
+        ' later one. Once it is 1, an exception ends the load with a message and a return of 1,
         ' and Blgdata keeps whatever fields were read up to that point.
         Dim err_pos As Integer = 0
         Dim dan_cnt(2) As Integer
@@ -1322,10 +1322,14 @@ Partial Module FILE_IO
                 AS_MSG("ファイルが見つかりません", MsgBoxStyle.OkOnly, "エラー", Nothing)
                 Return 1
             End If
+            Call Copy_KuiData()
+            Call Copy_Blgdata(Blgdata, Chk_Blg)
+            AS_MSG("ファイルの読み込みに失敗しました", MsgBoxStyle.Critical, "ファイルエラー", Nothing)
+            Return 1
 
 
         End Try
-        ' Reached on success, and also after an exception once err_pos is 1.
+        ' Reached only on success.
         Return 0
     End Function
 End Module
