@@ -172,7 +172,7 @@ Module FILE_IO_RT
                     khn.sw_CalSdn = 0
                 ElseIf strs.Length > 14 Then
                     khn.sw_SykPst = CInt(Val(strs(14)))
-                    khn.sw_HriSdn = CInt(Val(strs(15)))
+                    khn.sw_HriSdn = If(strs.Length > 15, CInt(Val(strs(15))), 0)
                     khn.sw_SykMsg = 0
                     khn.sw_SdnSyk = 0
                     khn.sw_CalSdn = 0
@@ -974,7 +974,7 @@ Module FILE_IO_RT
                 ' Each pass moves a larger tkAsum toward the end of the list. The tk3 and tC3
                 ' values of all three layers are swapped with it, so each row still describes one
                 ' arrangement.
-                For k = JG(nn).np - 1 To 2 Step -1
+                For k = JG(nn).np - 1 To 1 Step -1
                     For i = 1 To k
                         If (JG(nn).tkAsum(i - 1) > JG(nn).tkAsum(i)) Then
                             WK3 = JG(nn).tkAsum(i - 1)
