@@ -178,13 +178,19 @@ Partial Module FILE_IO_Syk
             For Index = 0 To 7
 
                 '計算対象のみ
-                If khn.sw_Cal_Gk(2, idx_tmp(Index)) <> 0 Then ia += Chk_Genk_Rslt_Sr(Index, m, n, r)
+                If khn.sw_Cal_Gk(2, idx_tmp(Index)) <> 0 Then
+                    Dim rs As Integer = CInt(Chk_Genk_Rslt_Sr(Index, m, n, r))
+                    If rs > 0 Then
+                        ia = 1
+                    ElseIf rs < 0 AndAlso ia = 0 Then
+                        ia = -1
+                    End If
+                End If
 
             Next
 
 
-            ' This is a sum, so each -1 cancels an error, for example two errors and one
-            ' out-of-range item give 1.
+            ' Any error gives 1; otherwise any out-of-range item gives -1; otherwise 0.
             Chk_Genk_Rslt_Sr_All = ia
 
         End Function
