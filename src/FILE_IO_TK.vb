@@ -17,10 +17,10 @@ Module FILE_IO_TK
         End With
         If frmTKList.OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             Ans = frmTKList.OpenFileDialog1.FileName
-            ' Case-sensitive match on the last four characters: only names ending in uppercase
+            ' Case-insensitive match on the last four characters: only names ending in
             ' ".TKH" take the newer reader, and all others go to the TKD reader.
             Temp = Mid(Ans, Len(Ans) - 3)
-            If Temp = ".TKH" Then
+            If UCase(Temp) = ".TKH" Then
                 Open_TK_Data(Ans)
             Else
                 Open_TK_Data_TKD(Ans)
