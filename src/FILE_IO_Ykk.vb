@@ -384,6 +384,7 @@ Module FILE_IO_Ykk
                 sr.Close()
             End Using
         Catch ex As Exception
+            Return 1
         End Try
         Return 0
     End Function
