@@ -413,6 +413,9 @@ Partial Public Class FrmM_KMSkju
     Private Sub Get_Grid_Combi_Hr_Data(ByVal Grid As AEC_GRID, ByVal Index As Integer, ByVal p As Integer)
         Dim i, j As Integer
 
+        ' EndEdit commits a cell still being edited, so the last tick is included.
+        Grid.EndEdit()
+
         For i = 0 To Grid.RowCount - 1
             For j = 0 To Grid.ColumnCount - 1
                 ' A hidden column is always stored as 0, so a tick left in a column hidden for
