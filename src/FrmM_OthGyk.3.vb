@@ -402,6 +402,7 @@ Partial Public Class FrmM_OthGyk
 
             ' The menu state is decided from CurrentCell. An empty name disables edit, delete and
             ' copy.
+            If e.RowIndex >= 0 Then w_Grid.CurrentCell = w_Grid.Item(0, e.RowIndex)
             Moji = w_Grid.CurrentCell.Value
             If Moji = "" Then
 
