@@ -442,9 +442,9 @@ Partial Public Class FrmM_SelnovoHri
         j = Val(Mid(TKN_Grid.Name, 13, 1)) ''横断図の表示
         ''鋼管ダブルクリック
         If Blgdata.Jobuko.PC.RC(i2).sw_TKK <> 0 Then
-            ' Opens only when sw_TKK is nonzero, on column 1, and the row's number in column 0 is
-            ' positive.
-            If e.ColumnIndex = 1 AndAlso (TKN_Grid.CurrentCell.Value <> "──" Or TKN_Grid.CurrentCell.Value <> "") And Val(TKN_Grid.Rows(e.RowIndex).Cells(0).Value) > 0 Then
+            ' Opens only when sw_TKK is nonzero, on column 1 holding neither "──" nor blank, and the
+            ' row's number in column 0 is positive.
+            If e.ColumnIndex = 1 AndAlso (TKN_Grid.CurrentCell.Value <> "──" And TKN_Grid.CurrentCell.Value <> "") And Val(TKN_Grid.Rows(e.RowIndex).Cells(0).Value) > 0 Then
                 TmpStr = TKN_Grid.CurrentCell.Value
                 For ii = 0 To Cmb_TKK(j).Items.Count - 1
                     If TmpStr = Cmb_TKK(j).Items(ii) Then Exit For
@@ -543,7 +543,7 @@ Partial Public Class FrmM_SelnovoHri
             ' A digit or space opens the combo on the current cell, the same way as a
             ' double-click.
             If (e.KeyChar >= "0"c And e.KeyChar <= "9"c) Or e.KeyChar = " "c Then
-                If TKN_Grid.CurrentCell.ColumnIndex = 1 AndAlso (TKN_Grid.CurrentCell.Value <> "──" Or TKN_Grid.CurrentCell.Value <> "") And Val(TKN_Grid.Rows(TKN_Grid.CurrentCell.RowIndex).Cells(0).Value) > 0 Then
+                If TKN_Grid.CurrentCell.ColumnIndex = 1 AndAlso (TKN_Grid.CurrentCell.Value <> "──" And TKN_Grid.CurrentCell.Value <> "") And Val(TKN_Grid.Rows(TKN_Grid.CurrentCell.RowIndex).Cells(0).Value) > 0 Then
                     TmpStr = TKN_Grid.CurrentCell.Value
                     For ii = 0 To Cmb_TKK(j).Items.Count - 1
                         If TmpStr = Cmb_TKK(j).Items(ii) Then Exit For

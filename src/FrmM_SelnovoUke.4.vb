@@ -373,7 +373,7 @@ Partial Public Class FrmM_SelnovoUke
             '前回定義の鉄筋径（Grid_gm09(ii * 2 + i)のコントロールに直接入力がある場合）
             'ComboBoxの配置（梁の諸元定義のパネル内)
             If e.ColumnIndex = 1 Then
-                If (.CurrentCell.Value <> "──" Or _
+                If (.CurrentCell.Value <> "──" And _
                     .CurrentCell.Value <> "") And _
                     Val(.Rows(e.RowIndex).Cells(0).Value) > 0 Then
                     '  段数に入力のある場合
@@ -526,7 +526,7 @@ Partial Public Class FrmM_SelnovoUke
             If (e.KeyChar >= "0" And e.KeyChar <= "9") Or e.KeyChar = " " Then
 
                 If .CurrentCell.ColumnIndex = 1 Then
-                    If (.CurrentCell.Value <> "──" Or _
+                    If (.CurrentCell.Value <> "──" And _
                         .CurrentCell.Value <> "") And _
                         Val(.Rows(.CurrentCell.RowIndex).Cells(0).Value) > 0 Then
                         '  段数に入力のある場合
