@@ -432,10 +432,10 @@ Partial Public Class frmMain
         If Dir("CAL_FLG") <> "" Then Kill("CAL_FLG")
 
         'ファイルを開くサブルーチンに移る(File_Open(10)なら新規作成)
-        Call File_Open(1, RecentFile(list_no).Text)
-
-        FILE_NEW_FLG = 0
-        Call Set_FileOpen_Form(0)
+        If CInt(File_Open(1, RecentFile(list_no).Text)) = 0 Then
+            FILE_NEW_FLG = 0
+            Call Set_FileOpen_Form(0)
+        End If
 
 
     End Sub
@@ -479,8 +479,9 @@ Partial Public Class frmMain
         End If
 
         'ファイルを開くサブルーチンに移る(File_Open_Import(10)なら新規作成) フォーマットをCSVに変えた 20131105
-        Call File_Open_Import(1, RecentImpFile(list_no).Text)
-        Call Set_FileOpen_Form(1)
+        If CInt(File_Open_Import(1, RecentImpFile(list_no).Text)) = 0 Then
+            Call Set_FileOpen_Form(1)
+        End If
 
 
     End Sub
@@ -544,8 +545,8 @@ Partial Public Class frmMain
         FState.CAL = 0
 
         Call Save_MF_POS(Me)
-        ' The form stays disabled while the external programs run, and is enabled again on success
-        ' and at Err_Exit.
+        ' The form stays disabled while the external programs run, and is enabled again when the
+        ' run ends, whatever its outcome.
         Me.Enabled = False
         Nx_Gpd = 0
 
@@ -622,6 +623,9 @@ Err_Exit:
                 frmError.Show_Dsp(1)
             End If
 
+        Else
+            Me.Enabled = True
+            Me.Focus()
         End If
 
     End Sub
