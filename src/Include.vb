@@ -104,7 +104,7 @@ Module Include
     Public Declare Function GetExitCodeProcess _
     Lib "kernel32" _
         (ByVal hProcess As Long, _
-         ByVal lpExitCode As Long) As Long
+         ByRef lpExitCode As Long) As Long
 
     Public Declare Function OpenProcess _
     Lib "kernel32" _
