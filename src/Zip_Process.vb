@@ -14,7 +14,7 @@ Module Zip_Process
         ' The archive is built at a fixed temporary path and then copied, so ZipFileName is only
         ' written once the archive is complete.
         Dim TmpZipPath = SYS_PATH + "\ZIPData.zip"
-        ' Every error is swallowed, and the caller is not told whether the archive was written.
+        ' Any error is passed on to the caller, so an archive that was not written is reported.
         Try
             ' CreateFromDirectory throws if the destination already exists, so an earlier
             ' temporary archive has to be removed first.
@@ -43,7 +43,7 @@ Module Zip_Process
             End While
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
@@ -208,7 +208,7 @@ Module Zip_Process
                 End Using
 
                 '流用ファイルが格納されているか確認する
-                For i = 0 To FileList.Length - 1
+                For i = 0 To FileCount - 1
                     f_c = 0
                     For j = 0 To ZipFile_N.Length - 1
                         ' A file is matched by name and size. No entry with that name leaves f_c
