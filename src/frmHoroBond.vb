@@ -127,6 +127,11 @@ Public Class frmHoroBond
 
     End Sub
 
+    Private Sub frmHoroBond_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If Pic_bm IsNot Nothing Then Pic_bm.Dispose()
+        If Pic_gm.Image IsNot Nothing Then Pic_gm.Image.Dispose()
+    End Sub
+
     Private Sub frmHoroBond_Load(sender As Object, e As EventArgs) Handles Me.Load
         Call Set_Grid_PCKList_Data(GridofPCKList)
         ' This must run after the grid is filled, because DrawHoro_PCK reads strand positions from
