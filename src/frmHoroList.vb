@@ -312,7 +312,10 @@ Public Class frmHoroList
         'ステータスラベルの初期化
         ToolStripStatusLabel1.Text = ""
         'ホロー桁形状図表示領域の初期化宣言
+        Pic_bm.Dispose()
+        Dim wOldImg As Image = Pic_gm.Image
         Pic_gm.Image = New Bitmap(Pic_gm.ClientRectangle.Width, Pic_gm.ClientRectangle.Height)
+        If wOldImg IsNot Nothing Then wOldImg.Dispose()
         ' The bitmap and Graphics are rebuilt at load so the buffer matches the picture box size
         ' at that point.
         Pic_bm = System.Drawing.Graphics.FromImage(Pic_gm.Image)
@@ -333,12 +336,12 @@ Public Class frmHoroList
         If Horo_C.PCKzi >= Cmb_gm00.Items.Count Then
             Horo_C.PCKzi = Cmb_gm00.Items.Count - 1
         End If
-        If Horo_C.PCKei >= Cmb_gm01.Items.Count Then
-            Horo_C.PCKei = Cmb_gm01.Items.Count - 1
-        End If
         ' This must run before Cmb_gm01 is set. Changing Cmb_gm00 refills Cmb_gm01 through
         ' Set_Cmb_PCkei and resets it to item 0, which would discard an earlier selection.
         Cmb_gm00.SelectedIndex = Horo_C.PCKzi
+        If Horo_C.PCKei >= Cmb_gm01.Items.Count Then
+            Horo_C.PCKei = Cmb_gm01.Items.Count - 1
+        End If
         Cmb_gm01.SelectedIndex = Horo_C.PCKei
 
         If Horo_Index = 0 Then
@@ -461,6 +464,10 @@ Public Class frmHoroList
     End Sub
     Private Sub Bt_Cancel_Click(sender As System.Object, e As System.EventArgs) Handles Bt_Cancel.Click
         Call Me.Close()
+    End Sub
+    Private Sub frmHoroList_Disposed(sender As Object, e As System.EventArgs) Handles MyBase.Disposed
+        If Pic_bm IsNot Nothing Then Pic_bm.Dispose()
+        If Pic_gm IsNot Nothing AndAlso Pic_gm.Image IsNot Nothing Then Pic_gm.Image.Dispose()
     End Sub
     ''' <summary>
     ''' Draws from the grid text rather than Horo_C, so the preview reflects unsaved edits. The
