@@ -38,6 +38,11 @@ Public Class frmMSK
         frmMain.MenuItem_Dsp_Moshiki.Checked = False
     End Sub
 
+    Private Sub frmMSK_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        If Pic_bm IsNot Nothing Then Pic_bm.Dispose()
+        If Pic_gm.Image IsNot Nothing Then Pic_gm.Image.Dispose()
+    End Sub
+
     '-------------------------------------------------
     ' フォームのロード
     '-------------------------------------------------
@@ -227,7 +232,7 @@ Public Class frmMSK
 
             If Mouse_sw > 0 Then
                 Call KzToGz(Mouse_kx, Mouse_ky, Mouse_xa, Mouse_ya)
-                Pic_bm.DrawRectangle(Pens.White, Mouse_xa, Mouse_ya, Mouse_xb, Mouse_yb)
+                Pic_bm.DrawRectangle(Pens.White, Math.Min(Mouse_xa, Mouse_xb), Math.Min(Mouse_ya, Mouse_yb), Math.Abs(Mouse_xb - Mouse_xa), Math.Abs(Mouse_yb - Mouse_ya))
             End If
             ' Setting the value back to 0 fires ValueChanged again, and that call stops at the
             ' check against 0. So each nonzero value causes exactly one move in the direction of
@@ -262,7 +267,7 @@ Public Class frmMSK
 
             If Mouse_sw > 0 Then
                 Call KzToGz(Mouse_kx, Mouse_ky, Mouse_xa, Mouse_ya)
-                Pic_bm.DrawRectangle(Pens.White, Mouse_xa, Mouse_ya, Mouse_xb, Mouse_yb)
+                Pic_bm.DrawRectangle(Pens.White, Math.Min(Mouse_xa, Mouse_xb), Math.Min(Mouse_ya, Mouse_yb), Math.Abs(Mouse_xb - Mouse_xa), Math.Abs(Mouse_yb - Mouse_ya))
             End If
             Sb_V_gm.Value = 0
         End If
