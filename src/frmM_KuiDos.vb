@@ -213,6 +213,10 @@ Public Class FrmM_KuiDos
                               <> CKui(m).KRow(ii).Doso.E0(n) Then
                                 chg_flg = -1
                             End If
+                            If Pile(m).KRow(ii).Doso.SijiSW(n) _
+                              <> CKui(m).KRow(ii).Doso.SijiSW(n) Then
+                                chg_flg = -1
+                            End If
                             If chg_flg = -1 Then Exit For
                         Next
                     End If
@@ -831,7 +835,7 @@ Public Class FrmM_KuiDos
             ' B_Suishin −2 and KobaiPos 10 and 16, this gives 3 / 6 = 0.5, and Calcsin becomes 2.
             ' It stays 0 when the two slope ends coincide or the two elevations are equal, and
             ' every division by Calcsin below is guarded by that test.
-            Calcsin = Math.Abs(B_Suishin - F_Suishin) / (KobaiPos(1) - KobaiPos(0))
+            Calcsin = (B_Suishin - F_Suishin) / (KobaiPos(1) - KobaiPos(0))
         Else
             Calcsin = 0.0
         End If
@@ -855,14 +859,14 @@ Public Class FrmM_KuiDos
             ' A vertical pile is handled apart, because K23 = 1 / s_TAN below would divide by tan
             ' 0.
             If (TT = 0.0) Then
-                Pile(m).KRow(n).Fsk(i).X(0) = K13
+                Pile(m).KRow(n).Fsk(i).X(8) = K13
                 If (KobaiDir >= 0) Then
                     If (KobaiPos(0) >= K13) Then
                         Pile(m).KRow(n).Fsk(i).Y(8) = F_Suishin
                     ElseIf (KobaiPos(1) <= K13) Then
                         Pile(m).KRow(n).Fsk(i).Y(8) = (F_Suishin + B_Suishin) / 2.0
                     ElseIf (Calcsin <> 0.0) Then
-                        ' Between the slope ends the surface rises by half the elevation
+                        ' Between the slope ends the surface changes by half the elevation
                         ' difference over the run. With Calcsin 2 and K13 = 13, (13 − 10) / 2 / 2
                         ' + (−5) = −4.25. At K13 = 16 it reaches −3.5, the mean used past the far
                         ' end.
