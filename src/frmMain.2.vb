@@ -11,8 +11,8 @@ Partial Public Class frmMain
         Size = Szt
         ' The form is centered on its screen. For a 1920×1080 screen, Left = 960 − 480 = 480 and
         ' Top = 540 − 360 = 180.
-        Left = Screen.GetBounds(Me).Width / 2 - Szt.Width / 2
-        Top = Screen.GetBounds(Me).Height / 2 - Szt.Height / 2
+        Left = Screen.GetBounds(Me).Left + Screen.GetBounds(Me).Width / 2 - Szt.Width / 2
+        Top = Screen.GetBounds(Me).Top + Screen.GetBounds(Me).Height / 2 - Szt.Height / 2
 
         ' Bound 11 gives 12 slots, one per input section listed in the menu texts below.
         ReDim Tab_gm(11)
