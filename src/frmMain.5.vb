@@ -129,13 +129,15 @@ Partial Public Class frmMain
             End If
         End If
         'H形鋼
-        For ii = 1 To Blgdata.HNum
-            If Blgdata.Horo(ii).p1 <> Blgdata.Horo(ii).p1 Then ChkTabData_Hri = -1                      '頂辺
-            If Blgdata.Horo(ii).p2 <> Blgdata.Horo(ii).p2 Then ChkTabData_Hri = -1                      '底辺
-            If Blgdata.Horo(ii).Ny <> Blgdata.Horo(ii).Ny Then ChkTabData_Hri = -1                      '種類
+        ' Chk_Blg.Horo was sized to the H-beam count at the last copy, so a changed count is a change.
+        If Blgdata.HNum <> Chk_Blg.Horo.Length - 1 Then ChkTabData_Hri = -1
+        For ii = 1 To Math.Min(Blgdata.HNum, Chk_Blg.Horo.Length - 1)
+            If Blgdata.Horo(ii).p1 <> Chk_Blg.Horo(ii).p1 Then ChkTabData_Hri = -1                      '頂辺
+            If Blgdata.Horo(ii).p2 <> Chk_Blg.Horo(ii).p2 Then ChkTabData_Hri = -1                      '底辺
+            If Blgdata.Horo(ii).Ny <> Chk_Blg.Horo(ii).Ny Then ChkTabData_Hri = -1                      '種類
             For jj = 0 To 1
-                If Blgdata.Horo(ii).P(jj) <> Blgdata.Horo(ii).P(jj) Then ChkTabData_Hri = -1             '配置１
-                If Blgdata.Horo(ii).Q(jj) <> Blgdata.Horo(ii).Q(jj) Then ChkTabData_Hri = -1             '配置２
+                If Blgdata.Horo(ii).P(jj) <> Chk_Blg.Horo(ii).P(jj) Then ChkTabData_Hri = -1             '配置１
+                If Blgdata.Horo(ii).Q(jj) <> Chk_Blg.Horo(ii).Q(jj) Then ChkTabData_Hri = -1             '配置２
             Next
         Next
         'リブ
@@ -355,9 +357,9 @@ Partial Public Class frmMain
                     Else
                         For kk = 0 To Blgdata.TK(ii).TKh(jj).Ns - 1
                             ''主筋径
-                            If Blgdata.TK(ii).TKh(jj).DDx(jj) <> Chk_Blg.TK(ii).TKh(jj).DDx(jj) Then ChkTabData_Gyk = -1
+                            If Blgdata.TK(ii).TKh(jj).DDx(kk) <> Chk_Blg.TK(ii).TKh(jj).DDx(kk) Then ChkTabData_Gyk = -1
                             ''中央からの離れ
-                            If Blgdata.TK(ii).TKh(jj).Dpp(jj) <> Chk_Blg.TK(ii).TKh(jj).Dpp(jj) Then ChkTabData_Gyk = -1
+                            If Blgdata.TK(ii).TKh(jj).Dpp(kk) <> Chk_Blg.TK(ii).TKh(jj).Dpp(kk) Then ChkTabData_Gyk = -1
                         Next
                     End If
                     ''主筋本数
@@ -366,9 +368,9 @@ Partial Public Class frmMain
                     Else
                         For kk = 0 To Blgdata.TK(ii).TKp(jj).Ns - 1
                             ''主筋径
-                            If Blgdata.TK(ii).TKp(jj).DDx(jj) <> Chk_Blg.TK(ii).TKp(jj).DDx(jj) Then ChkTabData_Gyk = -1
+                            If Blgdata.TK(ii).TKp(jj).DDx(kk) <> Chk_Blg.TK(ii).TKp(jj).DDx(kk) Then ChkTabData_Gyk = -1
                             ''中央からの離れ
-                            If Blgdata.TK(ii).TKp(jj).Dpp(jj) <> Chk_Blg.TK(ii).TKp(jj).Dpp(jj) Then ChkTabData_Gyk = -1
+                            If Blgdata.TK(ii).TKp(jj).Dpp(kk) <> Chk_Blg.TK(ii).TKp(jj).Dpp(kk) Then ChkTabData_Gyk = -1
                         Next
                     End If
                 Next ' For jj = 0 To 1
