@@ -124,8 +124,8 @@ Partial Public Class frmMain
                     Next j
                     idx = Len(Moji)
                     ' The pile list is right-aligned in 14 characters; a list longer than that
-                    ' makes Space receive a negative count.
-                    Cmb_gm00(0).Items.Add("法線直角方向　杭" & Space(14 - idx) & Moji & "  列目")
+                    ' gets no padding.
+                    Cmb_gm00(0).Items.Add("法線直角方向　杭" & Space(Max(0, 14 - idx)) & Moji & "  列目")
                 Else
                     Cmb_gm00(0).Items.Add("法線直角方向　杭" & ValToStr(Das(i).PNr(1), "#0", 14) & "  列目")
                 End If
