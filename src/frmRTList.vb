@@ -676,6 +676,7 @@ Public Class frmRTList
         '   コントロールの設定
         '-------------------------
         For i = 0 To dn - 1
+            Grid.Rows(i).Height = 23
             Gmax = Gmax + Grid.Rows(i).Height
         Next i
 
