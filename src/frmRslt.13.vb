@@ -336,12 +336,12 @@ Partial Public Class frmRslt
                     ' 作成
                     If tmRet = 1 Then
                         ' The same rule applies to the price slots in column 1: count, price, rate
-                        ' and DKED are copied to the other entry. Only the first TKDan slots are
-                        ' copied, and the other entry's later slots keep their old values.
+                        ' and DKED are copied to the other entry. All three slots are copied, so
+                        ' the other entry's slots past the count are cleared as well.
                         For icurrentRow = 0 To 1
                             If icurrentRow <> ikk Then
                                 uke.jbp(tmKTKn).Uk(icurrentRow).TKDan(tmRet) = uke.jbp(tmKTKn).Uk(ikk).TKDan(tmRet)
-                                For i = 0 To uke.jbp(tmKTKn).Uk(icurrentRow).TKDan(tmRet) - 1
+                                For i = 0 To 2
                                     uke.jbp(tmKTKn).Uk(icurrentRow).TKDN(tmRet, i) = uke.jbp(tmKTKn).Uk(ikk).TKDN(tmRet, i)
                                     uke.jbp(tmKTKn).Uk(icurrentRow).DKEI(tmRet, i) = uke.jbp(tmKTKn).Uk(ikk).DKEI(tmRet, i)
                                     uke.jbp(tmKTKn).Uk(icurrentRow).DKED(tmRet, i) = uke.jbp(tmKTKn).Uk(ikk).DKED(tmRet, i)
