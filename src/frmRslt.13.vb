@@ -80,6 +80,7 @@ Partial Public Class frmRslt
                 Else
                     j = 0
                     ' The new value is written before compaction so that the scans below see it.
+                    Dim Old_N As Integer = syk.jbp(jbpn).Sk.TKDN(tmRet, iRow)
                     syk.jbp(jbpn).Sk.TKDN(tmRet, iRow) = tmp
                     If tmp = 0 Then
                         ' Clearing a slot only needs the slots already in use, so the scan stops
@@ -93,10 +94,11 @@ Partial Public Class frmRslt
                                 j = j + 1
                             End If
                         Next
-                        ' When every slot is now zero the method returns here. The zero written
-                        ' above stays in TKDN, but TKDan, the other arrays and the grids keep
-                        ' their previous state.
+                        ' When every slot is now zero the method returns here, and the slot gets
+                        ' its previous value back, so the data and the grids keep their previous
+                        ' state.
                         If j = 0 Then
+                            syk.jbp(jbpn).Sk.TKDN(tmRet, iRow) = Old_N
                             Exit Sub
                         Else
                             If (syk.jbp(jbpn).Sk.TKDan(tmRet) <> j) Then
@@ -274,6 +276,7 @@ Partial Public Class frmRslt
                 Else
                     '  管理項目
                     k = 0
+                    Dim Old_N As Integer = uke.jbp(tmKTKn).Uk(ikk).TKDN(tmRet, iRow)
                     uke.jbp(tmKTKn).Uk(ikk).TKDN(tmRet, iRow) = tmp
 
 
@@ -287,6 +290,7 @@ Partial Public Class frmRslt
                             End If
                         Next
                         If k = 0 Then
+                            uke.jbp(tmKTKn).Uk(ikk).TKDN(tmRet, iRow) = Old_N
                             Exit Sub
                         Else
                             If uke.jbp(tmKTKn).Uk(ikk).TKDan(tmRet) <> k Then

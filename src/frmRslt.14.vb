@@ -76,6 +76,7 @@ Partial Public Class frmRslt
                     j = 0
                     ' The count is stored before the zero test, so the scan below already sees the
                     ' edited layer at its new count.
+                    Dim Old_N As Double = Syk.jbp(PG_No).Sk.TKDN(Ret_p, Sk_i)
                     Syk.jbp(PG_No).Sk.TKDN(Ret_p, Sk_i) = SyuTK_N       ' 筋有のセット
                     ' A zero count drops the layer. The layers that still have bars are copied in
                     ' order into Ayn_Syu and Ayn_Sk, then written back from slot 0, so no empty
@@ -93,6 +94,7 @@ Partial Public Class frmRslt
                         ' recalculation and refresh below are skipped.
                         If j = 0 Then
                             AS_MSG("鉄筋段数をゼロにすることはできません", MsgBoxStyle.OkOnly, "メッセージ", Nothing)
+                            Syk.jbp(PG_No).Sk.TKDN(Ret_p, Sk_i) = Old_N
                             Exit Sub
                         End If
                         ' HanN tells Set_Cal_Shgn_TKK that the number of layers changed, not just
