@@ -177,6 +177,8 @@ Partial Public Class frmRslt
                 Grid.Rows(1).Cells(i).Value = ""
                 Grid.Rows(2).Cells(i).Value = ""
                 Grid.Rows(3).Cells(i).Value = ""
+                Grid.Rows(1).Cells(i).Style.BackColor = Color.White
+                Grid.Rows(3).Cells(i).Style.BackColor = Color.White
             End If
         Next
     End Sub
