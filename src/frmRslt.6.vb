@@ -48,7 +48,7 @@ Partial Public Class frmRslt
             ' Runs for every direction, analysed or not.
             Cmb_Edt(k).SelectedIndex = FILE_IO_RT.khn.sw_EDT_HR(k)
         Next
-        ToolBt(ChkFS_MIN).Checked = True
+        If ChkFS_MIN <> 999 Then ToolBt(ChkFS_MIN).Checked = True
 
         ' A YkkTnb of zero hides both uplift-restraint grids with their labels and panels.
         If FILE_IO_RT.khn.YkkTnb = 0 Then
