@@ -25,8 +25,8 @@ Partial Class frmRslt
         ' Centres on the whole screen bounds using the fixed 960x720 size, not the working area.
         ' On a 1366x768 screen Left = 683 - 480 = 203 and Top = 384 - 360 = 24; a screen under
         ' 960x720 gives a negative offset.
-        Me.Left = System.Windows.Forms.Screen.GetBounds(Me).Width / 2 - buf_sz.Width / 2
-        Me.Top = System.Windows.Forms.Screen.GetBounds(Me).Height / 2 - buf_sz.Height / 2
+        Me.Left = System.Windows.Forms.Screen.GetBounds(Me).Left + System.Windows.Forms.Screen.GetBounds(Me).Width / 2 - buf_sz.Width / 2
+        Me.Top = System.Windows.Forms.Screen.GetBounds(Me).Top + System.Windows.Forms.Screen.GetBounds(Me).Height / 2 - buf_sz.Height / 2
 
         '-------------------------------------------------------------------
         'îwåiêF
