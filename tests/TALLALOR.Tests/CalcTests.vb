@@ -202,6 +202,29 @@ Public Class CalcTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub UltimateMomentOfAHeavilyReinforcedBeamTakesTheSteelStressFromItsStrain()
+        Run(Sub()
+                ' 幅 1000、有効高さ 1000、鉄筋 30000 mm² の受梁（Fcd 20、Fyd 345、Es 200000）。鉄筋を降伏させた釣合いでは
+                ' 鉄筋のひずみが降伏ひずみに届かないので、鉄筋の力は Es·εcu·(d − x)/x から求め直す
+                Dim fyd As Double = khn.m_dFyd(0), fcd As Double = khn.m_dFcd(0, 0), es As Double = khn.Ess
+                Try
+                    khn.m_dFyd(0) = 345 : khn.m_dFcd(0, 0) = 20 : khn.Ess = 200000
+                    Dim uk As New Hri_Shgn_Data
+                    uk.Init()
+                    uk.m_db = 1000 : uk.m_dbr = 1000 : uk.m_dh = 1100 : uk.m_dy(0) = 1000 : uk.mdAs(0) = 30000
+                    Dim x, mu, tps As Double
+                    Cal_HR.Cal_revT_Mud(uk, 0, 1.0, x, mu, tps)
+
+                    Assert.True(tps < 30000 * 345 / 1000.0)  ' 降伏した時の力より小さい
+                    Dim t As Double = 30000 * 200000.0 * (1000 - x) / x * khn.m_dEpsu / 1000.0
+                    Assert.InRange(tps, t * 0.99, t * 1.01)
+                Finally
+                    khn.m_dFyd(0) = fyd : khn.m_dFcd(0, 0) = fcd : khn.Ess = es
+                End Try
+            End Sub)
+    End Sub
+
     ''' <summary>
     ''' この試験プロセスが起動した帳票ビューアーを待ち、そのコマンド行を返して終わらせる（印刷が先に戻れば Nothing）。
     ''' </summary>
