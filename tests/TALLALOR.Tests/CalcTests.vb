@@ -81,6 +81,16 @@ Public Class CalcTests
     End Sub
 
     <Fact>
+    Public Sub CalculateChecksConcreteFatigueOfTheGirderUnderANegativeMoment()
+        Run(Sub()
+                OpenSaved("fatigue")
+                Calculate()
+                Assert.True(Syk.jbp(0).Hr(0).Sks.m_dMhhg(0) < 0)         ' 支点部の変動モーメントは負
+                Assert.True(Syk.jbp(0).Hr(0).Skg.hgSgFcrd(0, 0) > 0)     ' 疲労の照査値は 0 にならない
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CalculateListsAMissingDimensionInTheErrorWindow()
         Run(Sub()
                 Dialog = Sub(f) f.Close()
