@@ -226,6 +226,21 @@ Public Class PanelLoadTests
             End Sub)
     End Sub
 
+    ' ジョブ11：地表面計算。背面水深が正面水深より低いと、法勾配の中の鉛直杭の地表面は正面水深から下がる
+    <Fact>
+    Public Sub GroundSurfaceFallsTowardLowerBackDepth()
+        Run(Sub()
+                NewProjectWithPiles()
+                Type(Main, Main.Txt_gm0006, "-5")                                   ' 正面水深
+                Type(Main, Main.Txt_gm0007, "-9")                                   ' 背面水深
+                Type(Main, Main.Txt_gm0008, "-100")                                 ' 法勾配の始点
+                Type(Main, Main.Txt_gm0009, "100")                                  ' 法勾配の終点
+                Main.Tool_Bt05.Checked = True
+                Click(Dos, "Btn_gm0520_Click", Dos.Btn_gm0520)                      ' 地表面計算
+                Assert.Equal(-6.005, Pile(1).KRow(1).Doso.Hyoko(1), 9)              ' 杭位置 0.5：-5 + (-9 + 5) × 100.5 / 200 / 2
+            End Sub)
+    End Sub
+
     ' ジョブ12：他外力パネル。移動荷重追加登録で frmTKList を開き、荷重を入れて .TKH に書き込み、OK で一覧に載せる。
     ' 次の追加では受梁の頁から .TKH（受梁は自動計算）を読み込んで登録する。揚圧力の任意指定では設定ボタンで frmPYat を開き係数を書き戻す
     <Fact>
