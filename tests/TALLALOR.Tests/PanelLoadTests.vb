@@ -317,4 +317,29 @@ Public Class PanelLoadTests
             End Sub)
     End Sub
 
+    ' ジョブ12：荷重一覧で別の行を右クリックして削除すると、右クリックした行の荷重が消える
+    <Fact>
+    Public Sub MovingLoadDeletedIsTheRightClickedRow()
+        Run(Sub()
+                NewProjectWithPiles()
+                Main.Tool_Bt06.Checked = True
+                TKN = 2
+                Blgdata.TKNum = 2
+                ReDim Blgdata.TK(2)
+                For i As Integer = 1 To 2
+                    Blgdata.TK(i).Init()
+                    Blgdata.TK(i).Name = "T" & i
+                Next
+                Gyk.Set_Grid_TKList_Data(Gyk.GridofTKList)
+                Gyk.GridofTKList.CurrentCell = Gyk.GridofTKList(0, 0)
+                Gyk.GetType().GetMethod("GridofTKList_CellMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Gyk,
+                    New Object() {Gyk.GridofTKList, New DataGridViewCellMouseEventArgs(0, 1, 5, 5, New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))})
+                Gyk.GridofTKList.ContextMenuStrip.Close()
+                Answers.Enqueue(DialogResult.OK)
+                Click(Gyk, "Menu_TK_Del_Click")                                     ' 減らす
+                Assert.Equal(1, Blgdata.TKNum)
+                Assert.Equal("T1", Blgdata.TK(1).Name)
+            End Sub)
+    End Sub
+
 End Class
