@@ -151,6 +151,25 @@ Public Class PanelLoadTests
             End Sub)
     End Sub
 
+    ' ジョブ10：保存した桁のホロー桁の種類を変えると、パネルを移るときにデータの変更として扱う
+    <Fact>
+    Public Sub GirderKindChangeMarksTheDataChanged()
+        Run(Sub()
+                NewProjectWithPiles()
+                Main.Tool_Bt03.Checked = True
+                Main.Tool_Bt00.Checked = True
+                ChooseFile(IO.Path.Combine(WorkDir("PanelLoadKind"), "kind.pcz"))
+                Click(Main, "MenuItem_SaveAs_Click")
+                Main.Tool_Bt03.Checked = True
+                Main.Tool_Bt00.Checked = True
+                Assert.Equal(0, FState.Dirty)
+                Main.Tool_Bt03.Checked = True
+                Hri.GridofHoroLen(5, 0).Value = CStr(Blgdata.Horo(1).Ny + 1)
+                Main.Tool_Bt00.Checked = True
+                Assert.Equal(-1, FState.Dirty)
+            End Sub)
+    End Sub
+
     ' ジョブ10：ホロー桁の形状で上幅＋両側のハンチが下幅と合わないと、OK は断って桁を作らない
     <Fact>
     Public Sub GirderShapeWhoseWidthsDisagreeIsRefused()
