@@ -141,6 +141,18 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub SaveAs_IntoAMissingFolderFailsAndKeepsTheTitle()
+        Dim file As String = Path.Combine(WorkDir("FileSaveFail"), "gone", "proj.pcz")
+        Run(Sub()
+                NewProject()
+                TwoPileRows()
+                Assert.ThrowsAny(Of IOException)(Sub() File_SaveData(file, 1, 1))   ' 書けなかった保存は呼び出し元に伝わる
+                Assert.Equal(pcj_newName, Main.Text)
+                Assert.DoesNotContain(file, RecentFile.Select(Function(m) m.Text))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SaveCheck_CancelKeepsTheDataAndYesSavesBeforeNew()
         Dim file As String = Path.Combine(WorkDir("FileSaveCheck"), "check.pcz")
         Run(Sub()
