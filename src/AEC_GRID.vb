@@ -1,8 +1,5 @@
 '----------------------------------------------------------------------------------------------
-' 入力用グリッド（AEC_GRID / GARDENIA_GRID）とコンボボックス（AEC_ComboBox / GARDENIA_ComboBox）
-'   設計プロパティは AEC_* と GARDENIA_* の両方の名前で同じ値を持つ。
-'   GARDENIA_GRID は AEC_GRID そのもの（名前だけの派生）。AEC_GRID の欄にも GARDENIA_GRID の欄にも
-'   入れられるよう、フォームで作るグリッドは GARDENIA_GRID とする。
+' 入力用グリッド（AEC_GRID）とコンボボックス（AEC_ComboBox）
 '   グリッドの添字 Grid(列, 行) は DataGridView のとおりセルを返す。
 '----------------------------------------------------------------------------------------------
 Public Class AEC_GRID
@@ -45,7 +42,6 @@ Public Class AEC_GRID
 
     '--- ヘルプメッセージ (列, 行)。行 0 は列全体に使う
     Public ReadOnly AEC_HelpMsgTxt As New HelpMsgTable
-    Public ReadOnly GARDENIA_HelpMsgTxt As HelpMsgTable = AEC_HelpMsgTxt
 
     Private m_LineNoFlag As Boolean
     Private m_OldValue As Object
@@ -72,9 +68,6 @@ Public Class AEC_GRID
     Public Sub set_AEC_HelpMsgTxt(ByVal c As Integer, ByVal r As Integer, ByVal s As String)
         AEC_HelpMsgTxt(c, r) = s
     End Sub
-    Public Sub set_GARDENIA_HelpMsgTxt(ByVal c As Integer, ByVal r As Integer, ByVal s As String)
-        AEC_HelpMsgTxt(c, r) = s
-    End Sub
 
     '行ヘッダに行番号を表示する
     Public Property AEC_LineNoFlag As Boolean
@@ -87,127 +80,6 @@ Public Class AEC_GRID
         End Set
     End Property
 
-    '--- GARDENIA_* は AEC_* の別名
-    Public WriteOnly Property GARDENIA_Cell_Col_Flg As Boolean
-        Set(ByVal value As Boolean)
-            AEC_Cell_Col_Flg = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_Cell_EditFlg As Boolean
-        Set(ByVal value As Boolean)
-            AEC_Cell_EditFlg = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_Cell_MAX_Value As Double
-        Set(ByVal value As Double)
-            AEC_Cell_MAX_Value = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_Cell_MIN_Value As Double
-        Set(ByVal value As Double)
-            AEC_Cell_MIN_Value = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_CellBackColorNotEdit As Color
-        Set(ByVal value As Color)
-            AEC_CellBackColorNotEdit = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_CellForeColorNotEdit As Color
-        Set(ByVal value As Color)
-            AEC_CellForeColorNotEdit = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_CellColorCheckOn As Color
-        Set(ByVal value As Color)
-            AEC_CellColorCheckOn = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_CellPst_ReadOnlyFlg As Boolean
-        Set(ByVal value As Boolean)
-            AEC_CellPst_ReadOnlyFlg = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_EnterFlg As Boolean
-        Set(ByVal value As Boolean)
-            AEC_EnterFlg = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_GridName As String
-        Set(ByVal value As String)
-            AEC_GridName = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_Gyo_CFlg As Boolean
-        Set(ByVal value As Boolean)
-            AEC_Gyo_CFlg = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_Gyo_Nmax As Integer
-        Set(ByVal value As Integer)
-            AEC_Gyo_Nmax = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_HelpMsgCtl As Object
-        Set(ByVal value As Object)
-            AEC_HelpMsgCtl = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_HelpMsgFlag As Boolean
-        Set(ByVal value As Boolean)
-            AEC_HelpMsgFlag = value
-        End Set
-    End Property
-    Public WriteOnly Property Gardenia_Img_Click_Flg As Boolean
-        Set(ByVal value As Boolean)
-            Aec_Img_Click_Flg = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_Img_Enb_Change As Byte
-        Set(ByVal value As Byte)
-            AEC_Img_Enb_Change = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_KeyCmdDelFlg As Boolean
-        Set(ByVal value As Boolean)
-            AEC_KeyCmdDelFlg = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_LeaveEv_Flg As Short
-        Set(ByVal value As Short)
-            AEC_LeaveEv_Flg = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_LineMenuFlag As Boolean
-        Set(ByVal value As Boolean)
-            AEC_LineMenuFlag = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_LineNoFlag As Boolean
-        Set(ByVal value As Boolean)
-            AEC_LineNoFlag = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_ReadOnly_Flg As Boolean
-        Set(ByVal value As Boolean)
-            AEC_ReadOnly_Flg = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_RowCount As Integer
-        Set(ByVal value As Integer)
-            AEC_RowCount = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_SelectCellColor_Flg As Boolean
-        Set(ByVal value As Boolean)
-            AEC_SelectCellColor_Flg = value
-        End Set
-    End Property
-    Public WriteOnly Property GARDENIA_Txt_Enb_Change As Byte
-        Set(ByVal value As Byte)
-            AEC_Txt_Enb_Change = value
-        End Set
-    End Property
 
     '----------------------------------------------------------------------------------------------
     ' 列の設定
@@ -542,14 +414,10 @@ Public Class AEC_GRID
     End Sub
 End Class
 
-Public Class GARDENIA_GRID
-    Inherits AEC_GRID
-End Class
-
-' 外部のコントロールライブラリ AEC_Control の代わり：その AEC_GRID はこのファイルの GARDENIA_GRID
+' 外部のコントロールライブラリ AEC_Control の代わり：その AEC_GRID は上の AEC_GRID
 Namespace AEC_Control
     Public Class AEC_GRID
-        Inherits TALLALOR.GARDENIA_GRID
+        Inherits TALLALOR.AEC_GRID
     End Class
 End Namespace
 
@@ -567,8 +435,4 @@ Public Class AEC_ComboBox
         e.DrawFocusRectangle()
         MyBase.OnDrawItem(e)
     End Sub
-End Class
-
-Public Class GARDENIA_ComboBox
-    Inherits AEC_ComboBox
 End Class

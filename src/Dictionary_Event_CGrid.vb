@@ -1,5 +1,5 @@
 Class Dictionary_Event_CGrid
-    Private Property_Grid_lMap As New Dictionary(Of String, GARDENIA_GRID)
+    Private Property_Grid_lMap As New Dictionary(Of String, AEC_GRID)
     Public Err_Ocr_Flg As Integer = 0
     ''' <summary>
     ''' Keys that were never registered are ignored without error.
@@ -23,7 +23,7 @@ Class Dictionary_Event_CGrid
     Public Sub RegisterInputHandlers()
         ' 各グリッドにCellClickイベントのハンドラを登録
         For Each ctrl In Property_Grid_lMap.Values
-            If TypeOf ctrl Is GARDENIA_GRID Then
+            If TypeOf ctrl Is AEC_GRID Then
                 ' Clicking any registered grid resets Err_Ocr_Flg to 0. Calling this again adds a
                 ' second handler to each grid.
                 AddHandler ctrl.CellClick, AddressOf ClearError_Flg
@@ -43,7 +43,7 @@ Class Dictionary_Event_CGrid
         Next
     End Sub
 
-    Public Sub Set_Property_Grid_Map(mj As String, Ctrl As GARDENIA_GRID)
+    Public Sub Set_Property_Grid_Map(mj As String, Ctrl As AEC_GRID)
         ' An existing key is replaced. Handlers already added to the old grid stay on it.
         Property_Grid_lMap(mj) = Ctrl
     End Sub

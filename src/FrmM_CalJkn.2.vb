@@ -97,7 +97,7 @@ Partial Public Class FrmM_CalJkn
         'ﾋﾞｵｰページ番号
         Cmb_HH = Cmb_gm0800
     End Sub
-    Private Sub Set_Grid_CaseName(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_CaseName(ByVal Grid As AEC_GRID)
         Dim Flg_Col, Flg_Row As Integer
         Dim Widths As Single
         Dim Height As Single
@@ -143,14 +143,14 @@ Partial Public Class FrmM_CalJkn
             '直線状の移動になってしまうため
             For Flg_Col = 0 To Grid.Columns.Count - 1
                 Grid.Columns(Flg_Col).Width = 150
-                Grid.GARDENIA_HelpMsgTxt(Flg_Col, 0) = Mes_T1
+                Grid.AEC_HelpMsgTxt(Flg_Col, 0) = Mes_T1
                 Grid.Columns(Flg_Col).DefaultCellStyle.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
             Next Flg_Col
         End With
         '----------------------------------------------------------------------------
         'グリッド　ヘルプメッセージ設定
-        Grid.GARDENIA_HelpMsgCtl = ToolStripStatusLabel1
-        Grid.GARDENIA_HelpMsgFlag = True
+        Grid.AEC_HelpMsgCtl = ToolStripStatusLabel1
+        Grid.AEC_HelpMsgFlag = True
         '----------------------------------------------------------------------------
         Widths = Widths + (Grid.Columns(0).Width * Grid.Columns.Count)
         ' All columns are taken to share the width of column 0. With two columns and five rows
@@ -178,7 +178,7 @@ Partial Public Class FrmM_CalJkn
         End Try
     End Sub
 
-    Private Sub Set_Grid_CaseName_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_CaseName_Data(ByVal Grid As AEC_GRID)
         Dim Flg_Col As Integer
         Dim Flg_Row As Integer
 
@@ -189,7 +189,7 @@ Partial Public Class FrmM_CalJkn
             Next Flg_Row
         Next Flg_Col
     End Sub
-    Private Sub Get_Grid_CaseName_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Get_Grid_CaseName_Data(ByVal Grid As AEC_GRID)
         Dim Flg_Col As Integer
         Dim Flg_Row As Integer
 
@@ -202,7 +202,7 @@ Partial Public Class FrmM_CalJkn
         Next Flg_Col
     End Sub
 
-    Private Sub Set_Grid_KuiSeko(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_KuiSeko(ByVal Grid As AEC_GRID)
         Dim Flg_Col, Flg_Row As Integer
         Dim Widths As Single
         Dim Height As Single
@@ -293,12 +293,12 @@ Partial Public Class FrmM_CalJkn
             Grid.Set_KetaMoji(Flg_Col, Flg_Row, "##0.0", True)    'N   
             Flg_Row += 1
             'ヘルプを表示
-            Grid.GARDENIA_HelpMsgTxt(Flg_Col, 0) = Mes_T1
+            Grid.AEC_HelpMsgTxt(Flg_Col, 0) = Mes_T1
         Next
 
         'グリッド　ヘルプメッセージ設定
-        Grid.GARDENIA_HelpMsgCtl = ToolStripStatusLabel1
-        Grid.GARDENIA_HelpMsgFlag = True
+        Grid.AEC_HelpMsgCtl = ToolStripStatusLabel1
+        Grid.AEC_HelpMsgFlag = True
 
     End Sub
 
@@ -307,7 +307,7 @@ Partial Public Class FrmM_CalJkn
     ''' 1, case p), then sizes the grid to them. Index 0 or 3 shows rows 0 to 2. Index 1 shows rows
     ''' 3-4, 5, 6 or 7 for p = 0, 1, 2 or 5. Index 2 shows rows 8-9, and Index 4 shows row 10.
     ''' </summary>
-    Private Sub Set_Grid_KuiSeko(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer, ByVal p As Integer, ByVal sw As Boolean)
+    Private Sub Set_Grid_KuiSeko(ByVal Grid As AEC_GRID, ByVal Index As Integer, ByVal p As Integer, ByVal sw As Boolean)
         Dim RowTextCount As Integer
         Dim Flg_Row As Integer
         Dim Widths As Single
@@ -423,7 +423,7 @@ Partial Public Class FrmM_CalJkn
     End Sub
 
     'Set_Grid_KuiSeko_Data     Grid更新処理
-    Public Sub Set_Grid_KuiSeko_Data(ByVal Grid As GARDENIA_GRID)
+    Public Sub Set_Grid_KuiSeko_Data(ByVal Grid As AEC_GRID)
         Dim Flg_Row As Integer
         Dim Flg_Col As Integer
         Dim Kui As Integer
@@ -478,7 +478,7 @@ Partial Public Class FrmM_CalJkn
     End Sub
 
     'Get_Grid_KuiSeko_Data            Grid更新 〜 データ取得
-    Public Sub Get_Grid_KuiSeko_Data(ByVal Grid As GARDENIA_GRID)
+    Public Sub Get_Grid_KuiSeko_Data(ByVal Grid As AEC_GRID)
         Dim Flg_Row As Integer
         Dim Flg_Col As Integer
         Dim Kui As Integer

@@ -53,7 +53,7 @@ Partial Class FrmM_GnkJkn
         Me.Lbl_gm1104 = New System.Windows.Forms.Label
         Me.Bt_Help1100 = New System.Windows.Forms.Button
         Me.Gpb_gm1100 = New System.Windows.Forms.GroupBox
-        Me.GridofGnk0 = New TALLALOR.GARDENIA_GRID
+        Me.GridofGnk0 = New TALLALOR.AEC_GRID
         Me.Gpb_gm1104 = New System.Windows.Forms.GroupBox
         Me.Txt_gm1323 = New System.Windows.Forms.TextBox
         Me.Txt_gm1322 = New System.Windows.Forms.TextBox

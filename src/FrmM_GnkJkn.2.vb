@@ -521,7 +521,7 @@ Partial Public Class FrmM_GnkJkn
     ''' give 145+5*75 = 520 pixels of width. Changing RowCount, heights or widths requires these
     ''' sums to follow.
     ''' </summary>
-    Private Sub Set_Grid_Gnk_Lst(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_Gnk_Lst(ByVal Grid As AEC_GRID)
         Dim Ci, Ri As Integer
         Dim wsum, hsum As Single
 
@@ -580,19 +580,19 @@ Partial Public Class FrmM_GnkJkn
         Grid.Columns(4).HeaderText = "塩化物" & vbCr & "イオン" & vbCr & "濃度"
 
         '   ****** ヘルプ設定用
-        Grid.GARDENIA_HelpMsgTxt(0, 0) = "終局限界状態に対する検討を行うかどうかを選択します"
-        Grid.GARDENIA_HelpMsgTxt(1, 0) = "使用限界状態に対する検討を行うかどうかを選択します"
-        Grid.GARDENIA_HelpMsgTxt(2, 0) = "疲労限界状態に対する検討を行うかどうかを選択します"
-        Grid.GARDENIA_HelpMsgTxt(3, 0) = "中性化に対する検討を行うかどうかを選択します"
-        Grid.GARDENIA_HelpMsgTxt(4, 0) = "塩化物イオン濃度に対する検討を行うかどうかを選択します"
+        Grid.AEC_HelpMsgTxt(0, 0) = "終局限界状態に対する検討を行うかどうかを選択します"
+        Grid.AEC_HelpMsgTxt(1, 0) = "使用限界状態に対する検討を行うかどうかを選択します"
+        Grid.AEC_HelpMsgTxt(2, 0) = "疲労限界状態に対する検討を行うかどうかを選択します"
+        Grid.AEC_HelpMsgTxt(3, 0) = "中性化に対する検討を行うかどうかを選択します"
+        Grid.AEC_HelpMsgTxt(4, 0) = "塩化物イオン濃度に対する検討を行うかどうかを選択します"
 
 
         ' ****** ヘルプメッセージを表示する場合 *********
-        Grid.GARDENIA_HelpMsgCtl = ToolStripStatusLabel1
-        Grid.GARDENIA_HelpMsgFlag = True
+        Grid.AEC_HelpMsgCtl = ToolStripStatusLabel1
+        Grid.AEC_HelpMsgFlag = True
         ' ****** セルに色ツケル場合 *********
-        Grid.GARDENIA_Gyo_CFlg = True
-        Grid.GARDENIA_SelectCellColor_Flg = True
+        Grid.AEC_Gyo_CFlg = True
+        Grid.AEC_SelectCellColor_Flg = True
         ' ****** カレントセル設定 *********
         Grid.CurrentCell = Grid(0, 0)
         Grid.CurrentCell.Selected = False
@@ -604,7 +604,7 @@ Partial Public Class FrmM_GnkJkn
     ''' Stores each grid cell as 0 or 1 in Cal_Gk(Ri, Ci). The ranges 0-3 and 0-4 must match the
     ''' four rows and five headed columns set up in Set_Grid_Gnk_Lst.
     ''' </summary>
-    Private Sub Get_Grid_Gnk_Lst_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Get_Grid_Gnk_Lst_Data(ByVal Grid As AEC_GRID)
         Dim Ri, Ci As Integer
         For Ri = 0 To 3
             For Ci = 0 To 4

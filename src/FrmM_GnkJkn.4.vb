@@ -2,7 +2,7 @@ Partial Public Class FrmM_GnkJkn
     ''' <summary>
     ''' Shows Cal_Gk(Ri, Ci) as ticks, the reverse of Get_Grid_Gnk_Lst_Data.
     ''' </summary>
-    Private Sub Set_Grid_Gnk_Lst_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_Gnk_Lst_Data(ByVal Grid As AEC_GRID)
         Dim Ri, Ci As Integer
         For Ri = 0 To 3
             For Ci = 0 To 4

@@ -45,7 +45,7 @@ Partial Class FrmM_KuiSun
         Me.Gpb_gm0101 = New System.Windows.Forms.GroupBox()
         Me.Opt_gm0102 = New System.Windows.Forms.RadioButton()
         Me.Opt_gm0103 = New System.Windows.Forms.RadioButton()
-        Me.GridofKuiSun = New TALLALOR.GARDENIA_GRID()
+        Me.GridofKuiSun = New TALLALOR.AEC_GRID()
         Me.Tab_P011 = New System.Windows.Forms.TabPage()
         Me.Chk_gm0101 = New System.Windows.Forms.CheckBox()
         Me.Pnl_gm0101 = New System.Windows.Forms.Panel()
@@ -53,7 +53,7 @@ Partial Class FrmM_KuiSun
         Me.Gpb_gm0102 = New System.Windows.Forms.GroupBox()
         Me.Opt_gm0104 = New System.Windows.Forms.RadioButton()
         Me.Opt_gm0105 = New System.Windows.Forms.RadioButton()
-        Me.GridofKuiHky = New TALLALOR.GARDENIA_GRID()
+        Me.GridofKuiHky = New TALLALOR.AEC_GRID()
         Me.Tab_P012 = New System.Windows.Forms.TabPage()
         Me.Chk_gm0102 = New System.Windows.Forms.CheckBox()
         Me.Pnl_gm0102 = New System.Windows.Forms.Panel()
@@ -68,7 +68,7 @@ Partial Class FrmM_KuiSun
         Me.Txt_gm0101 = New System.Windows.Forms.TextBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Txt_gm0102 = New System.Windows.Forms.TextBox()
-        Me.GridofKuiFsk0 = New TALLALOR.GARDENIA_GRID()
+        Me.GridofKuiFsk0 = New TALLALOR.AEC_GRID()
         Me.Gpb_gm0104 = New System.Windows.Forms.GroupBox()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Txt_gm0103 = New System.Windows.Forms.TextBox()
@@ -76,7 +76,7 @@ Partial Class FrmM_KuiSun
         Me.Txt_gm0104 = New System.Windows.Forms.TextBox()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Txt_gm0105 = New System.Windows.Forms.TextBox()
-        Me.GridofKuiFsk1 = New TALLALOR.GARDENIA_GRID()
+        Me.GridofKuiFsk1 = New TALLALOR.AEC_GRID()
         Me.Tab_C001.SuspendLayout()
         Me.Tab_P010.SuspendLayout()
         Me.Pnl_gm0100.SuspendLayout()
@@ -232,30 +232,30 @@ Partial Class FrmM_KuiSun
         '
         'GridofKuiSun
         '
-        Me.GridofKuiSun.GARDENIA_Cell_Col_Flg = True
-        Me.GridofKuiSun.GARDENIA_Cell_EditFlg = True
-        Me.GridofKuiSun.GARDENIA_Cell_MAX_Value = 0.0R
-        Me.GridofKuiSun.GARDENIA_Cell_MIN_Value = 0.0R
-        Me.GridofKuiSun.GARDENIA_CellBackColorNotEdit = System.Drawing.Color.LightGray
-        Me.GridofKuiSun.GARDENIA_CellColorCheckOn = System.Drawing.Color.LightGreen
-        Me.GridofKuiSun.GARDENIA_CellForeColorNotEdit = System.Drawing.Color.Black
-        Me.GridofKuiSun.GARDENIA_CellPst_ReadOnlyFlg = False
-        Me.GridofKuiSun.GARDENIA_EnterFlg = False
-        Me.GridofKuiSun.GARDENIA_GridName = ""
-        Me.GridofKuiSun.GARDENIA_Gyo_CFlg = False
-        Me.GridofKuiSun.GARDENIA_Gyo_Nmax = 0
-        Me.GridofKuiSun.GARDENIA_HelpMsgCtl = Nothing
-        Me.GridofKuiSun.GARDENIA_HelpMsgFlag = False
-        Me.GridofKuiSun.Gardenia_Img_Click_Flg = True
-        Me.GridofKuiSun.GARDENIA_Img_Enb_Change = 0
-        Me.GridofKuiSun.GARDENIA_KeyCmdDelFlg = False
-        Me.GridofKuiSun.GARDENIA_LeaveEv_Flg = 0
-        Me.GridofKuiSun.GARDENIA_LineMenuFlag = False
-        Me.GridofKuiSun.GARDENIA_LineNoFlag = False
-        Me.GridofKuiSun.GARDENIA_ReadOnly_Flg = False
-        Me.GridofKuiSun.GARDENIA_RowCount = 0
-        Me.GridofKuiSun.GARDENIA_SelectCellColor_Flg = False
-        Me.GridofKuiSun.GARDENIA_Txt_Enb_Change = 0
+        Me.GridofKuiSun.AEC_Cell_Col_Flg = True
+        Me.GridofKuiSun.AEC_Cell_EditFlg = True
+        Me.GridofKuiSun.AEC_Cell_MAX_Value = 0.0R
+        Me.GridofKuiSun.AEC_Cell_MIN_Value = 0.0R
+        Me.GridofKuiSun.AEC_CellBackColorNotEdit = System.Drawing.Color.LightGray
+        Me.GridofKuiSun.AEC_CellColorCheckOn = System.Drawing.Color.LightGreen
+        Me.GridofKuiSun.AEC_CellForeColorNotEdit = System.Drawing.Color.Black
+        Me.GridofKuiSun.AEC_CellPst_ReadOnlyFlg = False
+        Me.GridofKuiSun.AEC_EnterFlg = False
+        Me.GridofKuiSun.AEC_GridName = ""
+        Me.GridofKuiSun.AEC_Gyo_CFlg = False
+        Me.GridofKuiSun.AEC_Gyo_Nmax = 0
+        Me.GridofKuiSun.AEC_HelpMsgCtl = Nothing
+        Me.GridofKuiSun.AEC_HelpMsgFlag = False
+        Me.GridofKuiSun.Aec_Img_Click_Flg = True
+        Me.GridofKuiSun.AEC_Img_Enb_Change = 0
+        Me.GridofKuiSun.AEC_KeyCmdDelFlg = False
+        Me.GridofKuiSun.AEC_LeaveEv_Flg = 0
+        Me.GridofKuiSun.AEC_LineMenuFlag = False
+        Me.GridofKuiSun.AEC_LineNoFlag = False
+        Me.GridofKuiSun.AEC_ReadOnly_Flg = False
+        Me.GridofKuiSun.AEC_RowCount = 0
+        Me.GridofKuiSun.AEC_SelectCellColor_Flg = False
+        Me.GridofKuiSun.AEC_Txt_Enb_Change = 0
         Me.GridofKuiSun.AllowUserToAddRows = False
         Me.GridofKuiSun.AllowUserToDeleteRows = False
         Me.GridofKuiSun.AllowUserToResizeColumns = False
@@ -380,30 +380,30 @@ Partial Class FrmM_KuiSun
         '
         'GridofKuiHky
         '
-        Me.GridofKuiHky.GARDENIA_Cell_Col_Flg = True
-        Me.GridofKuiHky.GARDENIA_Cell_EditFlg = True
-        Me.GridofKuiHky.GARDENIA_Cell_MAX_Value = 0.0R
-        Me.GridofKuiHky.GARDENIA_Cell_MIN_Value = 0.0R
-        Me.GridofKuiHky.GARDENIA_CellBackColorNotEdit = System.Drawing.Color.LightGray
-        Me.GridofKuiHky.GARDENIA_CellColorCheckOn = System.Drawing.Color.LightGreen
-        Me.GridofKuiHky.GARDENIA_CellForeColorNotEdit = System.Drawing.Color.Black
-        Me.GridofKuiHky.GARDENIA_CellPst_ReadOnlyFlg = False
-        Me.GridofKuiHky.GARDENIA_EnterFlg = False
-        Me.GridofKuiHky.GARDENIA_GridName = ""
-        Me.GridofKuiHky.GARDENIA_Gyo_CFlg = False
-        Me.GridofKuiHky.GARDENIA_Gyo_Nmax = 0
-        Me.GridofKuiHky.GARDENIA_HelpMsgCtl = Nothing
-        Me.GridofKuiHky.GARDENIA_HelpMsgFlag = False
-        Me.GridofKuiHky.Gardenia_Img_Click_Flg = True
-        Me.GridofKuiHky.GARDENIA_Img_Enb_Change = 0
-        Me.GridofKuiHky.GARDENIA_KeyCmdDelFlg = False
-        Me.GridofKuiHky.GARDENIA_LeaveEv_Flg = 0
-        Me.GridofKuiHky.GARDENIA_LineMenuFlag = False
-        Me.GridofKuiHky.GARDENIA_LineNoFlag = False
-        Me.GridofKuiHky.GARDENIA_ReadOnly_Flg = False
-        Me.GridofKuiHky.GARDENIA_RowCount = 0
-        Me.GridofKuiHky.GARDENIA_SelectCellColor_Flg = False
-        Me.GridofKuiHky.GARDENIA_Txt_Enb_Change = 0
+        Me.GridofKuiHky.AEC_Cell_Col_Flg = True
+        Me.GridofKuiHky.AEC_Cell_EditFlg = True
+        Me.GridofKuiHky.AEC_Cell_MAX_Value = 0.0R
+        Me.GridofKuiHky.AEC_Cell_MIN_Value = 0.0R
+        Me.GridofKuiHky.AEC_CellBackColorNotEdit = System.Drawing.Color.LightGray
+        Me.GridofKuiHky.AEC_CellColorCheckOn = System.Drawing.Color.LightGreen
+        Me.GridofKuiHky.AEC_CellForeColorNotEdit = System.Drawing.Color.Black
+        Me.GridofKuiHky.AEC_CellPst_ReadOnlyFlg = False
+        Me.GridofKuiHky.AEC_EnterFlg = False
+        Me.GridofKuiHky.AEC_GridName = ""
+        Me.GridofKuiHky.AEC_Gyo_CFlg = False
+        Me.GridofKuiHky.AEC_Gyo_Nmax = 0
+        Me.GridofKuiHky.AEC_HelpMsgCtl = Nothing
+        Me.GridofKuiHky.AEC_HelpMsgFlag = False
+        Me.GridofKuiHky.Aec_Img_Click_Flg = True
+        Me.GridofKuiHky.AEC_Img_Enb_Change = 0
+        Me.GridofKuiHky.AEC_KeyCmdDelFlg = False
+        Me.GridofKuiHky.AEC_LeaveEv_Flg = 0
+        Me.GridofKuiHky.AEC_LineMenuFlag = False
+        Me.GridofKuiHky.AEC_LineNoFlag = False
+        Me.GridofKuiHky.AEC_ReadOnly_Flg = False
+        Me.GridofKuiHky.AEC_RowCount = 0
+        Me.GridofKuiHky.AEC_SelectCellColor_Flg = False
+        Me.GridofKuiHky.AEC_Txt_Enb_Change = 0
         Me.GridofKuiHky.AllowUserToAddRows = False
         Me.GridofKuiHky.AllowUserToDeleteRows = False
         Me.GridofKuiHky.AllowUserToResizeColumns = False
@@ -616,30 +616,30 @@ Partial Class FrmM_KuiSun
         '
         'GridofKuiFsk0
         '
-        Me.GridofKuiFsk0.GARDENIA_Cell_Col_Flg = True
-        Me.GridofKuiFsk0.GARDENIA_Cell_EditFlg = True
-        Me.GridofKuiFsk0.GARDENIA_Cell_MAX_Value = 0.0R
-        Me.GridofKuiFsk0.GARDENIA_Cell_MIN_Value = 0.0R
-        Me.GridofKuiFsk0.GARDENIA_CellBackColorNotEdit = System.Drawing.Color.LightGray
-        Me.GridofKuiFsk0.GARDENIA_CellColorCheckOn = System.Drawing.Color.LightGreen
-        Me.GridofKuiFsk0.GARDENIA_CellForeColorNotEdit = System.Drawing.Color.Black
-        Me.GridofKuiFsk0.GARDENIA_CellPst_ReadOnlyFlg = False
-        Me.GridofKuiFsk0.GARDENIA_EnterFlg = False
-        Me.GridofKuiFsk0.GARDENIA_GridName = ""
-        Me.GridofKuiFsk0.GARDENIA_Gyo_CFlg = False
-        Me.GridofKuiFsk0.GARDENIA_Gyo_Nmax = 0
-        Me.GridofKuiFsk0.GARDENIA_HelpMsgCtl = Nothing
-        Me.GridofKuiFsk0.GARDENIA_HelpMsgFlag = False
-        Me.GridofKuiFsk0.Gardenia_Img_Click_Flg = True
-        Me.GridofKuiFsk0.GARDENIA_Img_Enb_Change = 0
-        Me.GridofKuiFsk0.GARDENIA_KeyCmdDelFlg = False
-        Me.GridofKuiFsk0.GARDENIA_LeaveEv_Flg = 0
-        Me.GridofKuiFsk0.GARDENIA_LineMenuFlag = False
-        Me.GridofKuiFsk0.GARDENIA_LineNoFlag = False
-        Me.GridofKuiFsk0.GARDENIA_ReadOnly_Flg = False
-        Me.GridofKuiFsk0.GARDENIA_RowCount = 0
-        Me.GridofKuiFsk0.GARDENIA_SelectCellColor_Flg = False
-        Me.GridofKuiFsk0.GARDENIA_Txt_Enb_Change = 0
+        Me.GridofKuiFsk0.AEC_Cell_Col_Flg = True
+        Me.GridofKuiFsk0.AEC_Cell_EditFlg = True
+        Me.GridofKuiFsk0.AEC_Cell_MAX_Value = 0.0R
+        Me.GridofKuiFsk0.AEC_Cell_MIN_Value = 0.0R
+        Me.GridofKuiFsk0.AEC_CellBackColorNotEdit = System.Drawing.Color.LightGray
+        Me.GridofKuiFsk0.AEC_CellColorCheckOn = System.Drawing.Color.LightGreen
+        Me.GridofKuiFsk0.AEC_CellForeColorNotEdit = System.Drawing.Color.Black
+        Me.GridofKuiFsk0.AEC_CellPst_ReadOnlyFlg = False
+        Me.GridofKuiFsk0.AEC_EnterFlg = False
+        Me.GridofKuiFsk0.AEC_GridName = ""
+        Me.GridofKuiFsk0.AEC_Gyo_CFlg = False
+        Me.GridofKuiFsk0.AEC_Gyo_Nmax = 0
+        Me.GridofKuiFsk0.AEC_HelpMsgCtl = Nothing
+        Me.GridofKuiFsk0.AEC_HelpMsgFlag = False
+        Me.GridofKuiFsk0.Aec_Img_Click_Flg = True
+        Me.GridofKuiFsk0.AEC_Img_Enb_Change = 0
+        Me.GridofKuiFsk0.AEC_KeyCmdDelFlg = False
+        Me.GridofKuiFsk0.AEC_LeaveEv_Flg = 0
+        Me.GridofKuiFsk0.AEC_LineMenuFlag = False
+        Me.GridofKuiFsk0.AEC_LineNoFlag = False
+        Me.GridofKuiFsk0.AEC_ReadOnly_Flg = False
+        Me.GridofKuiFsk0.AEC_RowCount = 0
+        Me.GridofKuiFsk0.AEC_SelectCellColor_Flg = False
+        Me.GridofKuiFsk0.AEC_Txt_Enb_Change = 0
         Me.GridofKuiFsk0.AllowUserToAddRows = False
         Me.GridofKuiFsk0.AllowUserToDeleteRows = False
         Me.GridofKuiFsk0.AllowUserToResizeColumns = False
@@ -739,30 +739,30 @@ Partial Class FrmM_KuiSun
         '
         'GridofKuiFsk1
         '
-        Me.GridofKuiFsk1.GARDENIA_Cell_Col_Flg = True
-        Me.GridofKuiFsk1.GARDENIA_Cell_EditFlg = True
-        Me.GridofKuiFsk1.GARDENIA_Cell_MAX_Value = 0.0R
-        Me.GridofKuiFsk1.GARDENIA_Cell_MIN_Value = 0.0R
-        Me.GridofKuiFsk1.GARDENIA_CellBackColorNotEdit = System.Drawing.Color.LightGray
-        Me.GridofKuiFsk1.GARDENIA_CellColorCheckOn = System.Drawing.Color.LightGreen
-        Me.GridofKuiFsk1.GARDENIA_CellForeColorNotEdit = System.Drawing.Color.Black
-        Me.GridofKuiFsk1.GARDENIA_CellPst_ReadOnlyFlg = False
-        Me.GridofKuiFsk1.GARDENIA_EnterFlg = False
-        Me.GridofKuiFsk1.GARDENIA_GridName = ""
-        Me.GridofKuiFsk1.GARDENIA_Gyo_CFlg = False
-        Me.GridofKuiFsk1.GARDENIA_Gyo_Nmax = 0
-        Me.GridofKuiFsk1.GARDENIA_HelpMsgCtl = Nothing
-        Me.GridofKuiFsk1.GARDENIA_HelpMsgFlag = False
-        Me.GridofKuiFsk1.Gardenia_Img_Click_Flg = True
-        Me.GridofKuiFsk1.GARDENIA_Img_Enb_Change = 0
-        Me.GridofKuiFsk1.GARDENIA_KeyCmdDelFlg = False
-        Me.GridofKuiFsk1.GARDENIA_LeaveEv_Flg = 0
-        Me.GridofKuiFsk1.GARDENIA_LineMenuFlag = False
-        Me.GridofKuiFsk1.GARDENIA_LineNoFlag = False
-        Me.GridofKuiFsk1.GARDENIA_ReadOnly_Flg = False
-        Me.GridofKuiFsk1.GARDENIA_RowCount = 0
-        Me.GridofKuiFsk1.GARDENIA_SelectCellColor_Flg = False
-        Me.GridofKuiFsk1.GARDENIA_Txt_Enb_Change = 0
+        Me.GridofKuiFsk1.AEC_Cell_Col_Flg = True
+        Me.GridofKuiFsk1.AEC_Cell_EditFlg = True
+        Me.GridofKuiFsk1.AEC_Cell_MAX_Value = 0.0R
+        Me.GridofKuiFsk1.AEC_Cell_MIN_Value = 0.0R
+        Me.GridofKuiFsk1.AEC_CellBackColorNotEdit = System.Drawing.Color.LightGray
+        Me.GridofKuiFsk1.AEC_CellColorCheckOn = System.Drawing.Color.LightGreen
+        Me.GridofKuiFsk1.AEC_CellForeColorNotEdit = System.Drawing.Color.Black
+        Me.GridofKuiFsk1.AEC_CellPst_ReadOnlyFlg = False
+        Me.GridofKuiFsk1.AEC_EnterFlg = False
+        Me.GridofKuiFsk1.AEC_GridName = ""
+        Me.GridofKuiFsk1.AEC_Gyo_CFlg = False
+        Me.GridofKuiFsk1.AEC_Gyo_Nmax = 0
+        Me.GridofKuiFsk1.AEC_HelpMsgCtl = Nothing
+        Me.GridofKuiFsk1.AEC_HelpMsgFlag = False
+        Me.GridofKuiFsk1.Aec_Img_Click_Flg = True
+        Me.GridofKuiFsk1.AEC_Img_Enb_Change = 0
+        Me.GridofKuiFsk1.AEC_KeyCmdDelFlg = False
+        Me.GridofKuiFsk1.AEC_LeaveEv_Flg = 0
+        Me.GridofKuiFsk1.AEC_LineMenuFlag = False
+        Me.GridofKuiFsk1.AEC_LineNoFlag = False
+        Me.GridofKuiFsk1.AEC_ReadOnly_Flg = False
+        Me.GridofKuiFsk1.AEC_RowCount = 0
+        Me.GridofKuiFsk1.AEC_SelectCellColor_Flg = False
+        Me.GridofKuiFsk1.AEC_Txt_Enb_Change = 0
         Me.GridofKuiFsk1.AllowUserToAddRows = False
         Me.GridofKuiFsk1.AllowUserToDeleteRows = False
         Me.GridofKuiFsk1.AllowUserToResizeColumns = False
@@ -849,7 +849,7 @@ Partial Class FrmM_KuiSun
     Friend WithEvents Gpb_gm0101 As System.Windows.Forms.GroupBox
     Friend WithEvents Opt_gm0102 As System.Windows.Forms.RadioButton
     Friend WithEvents Opt_gm0103 As System.Windows.Forms.RadioButton
-    Friend WithEvents GridofKuiSun As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofKuiSun As TALLALOR.AEC_GRID
     Friend WithEvents Tab_P011 As System.Windows.Forms.TabPage
     Friend WithEvents Chk_gm0101 As System.Windows.Forms.CheckBox
     Friend WithEvents Pnl_gm0101 As System.Windows.Forms.Panel
@@ -857,7 +857,7 @@ Partial Class FrmM_KuiSun
     Friend WithEvents Gpb_gm0102 As System.Windows.Forms.GroupBox
     Friend WithEvents Opt_gm0104 As System.Windows.Forms.RadioButton
     Friend WithEvents Opt_gm0105 As System.Windows.Forms.RadioButton
-    Friend WithEvents GridofKuiHky As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofKuiHky As TALLALOR.AEC_GRID
     Friend WithEvents Tab_P012 As System.Windows.Forms.TabPage
     Friend WithEvents Chk_gm0102 As System.Windows.Forms.CheckBox
     Friend WithEvents Pnl_gm0102 As System.Windows.Forms.Panel
@@ -872,7 +872,7 @@ Partial Class FrmM_KuiSun
     Friend WithEvents Txt_gm0101 As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Txt_gm0102 As System.Windows.Forms.TextBox
-    Friend WithEvents GridofKuiFsk0 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofKuiFsk0 As TALLALOR.AEC_GRID
     Friend WithEvents Gpb_gm0104 As System.Windows.Forms.GroupBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Txt_gm0103 As System.Windows.Forms.TextBox
@@ -880,5 +880,5 @@ Partial Class FrmM_KuiSun
     Friend WithEvents Txt_gm0104 As System.Windows.Forms.TextBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Txt_gm0105 As System.Windows.Forms.TextBox
-    Friend WithEvents GridofKuiFsk1 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofKuiFsk1 As TALLALOR.AEC_GRID
 End Class

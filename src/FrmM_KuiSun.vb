@@ -284,7 +284,7 @@ Public Class FrmM_KuiSun
     ''' One column per perpendicular pile (n列目, the name the data check reports) and one row per
     ''' field of the pile, for the parallel row chosen in Cmb_gm0100.
     ''' </summary>
-    Private Sub Set_Grid_KuiSun(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_KuiSun(ByVal Grid As AEC_GRID)
         Dim Hdr() As String = {"杭種類（接合より上）", "杭種類（接合より下）", "杭全長 (m)", "傾斜角 (度)", "杭径 (mm)",
                                "肉厚－接合より上 (mm)", "肉厚－接合より下 (mm)", "断面変化位置 (m)", "カタログ値の使用",
                                "鋼管杭のヤング係数 (kN/mm²)", "充填材のヤング係数 (kN/mm²)", "杭自重の算定方法",
@@ -309,13 +309,13 @@ Public Class FrmM_KuiSun
                 Grid.Set_KetaMoji(c, Hdr.Length + 2 * k, "##0.000", True)
                 Grid.Set_KetaMoji(c, Hdr.Length + 2 * k + 1, "0", True)
             Next
-            Grid.GARDENIA_HelpMsgTxt(c, 0) = "杭寸法に関する諸元を入力します（充填箇所は上から順に標高を入力します）"
+            Grid.AEC_HelpMsgTxt(c, 0) = "杭寸法に関する諸元を入力します（充填箇所は上から順に標高を入力します）"
         Next
-        Grid.GARDENIA_HelpMsgCtl = Me.ToolStripStatusLabel1
-        Grid.GARDENIA_HelpMsgFlag = True
+        Grid.AEC_HelpMsgCtl = Me.ToolStripStatusLabel1
+        Grid.AEC_HelpMsgFlag = True
     End Sub
 
-    Private Sub Set_Grid_KuiHky(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_KuiHky(ByVal Grid As AEC_GRID)
         Dim Hdr() As String = {"補修の有無", "補修位置－上限 (m)", "補修位置－下限 (m)", "版厚－コンクリート (mm)",
                                "版厚－鉄板 (mm)", "鉄板径の指定", "鉄板径 (mm)", "補強材のヤング係数 (kN/mm²)", "補強材自重"}
         Dim r As Integer, c As Integer
@@ -330,14 +330,14 @@ Public Class FrmM_KuiSun
             For r = 0 To Hdr.Length - 1
                 Grid.Set_KetaMoji(c, r, Fmt_KuiHky(r), True)
             Next
-            Grid.GARDENIA_HelpMsgTxt(c, 0) = "鋼管杭の補強に関する諸元を入力します"
+            Grid.AEC_HelpMsgTxt(c, 0) = "鋼管杭の補強に関する諸元を入力します"
         Next
-        Grid.GARDENIA_HelpMsgCtl = Me.ToolStripStatusLabel1
-        Grid.GARDENIA_HelpMsgFlag = True
+        Grid.AEC_HelpMsgCtl = Me.ToolStripStatusLabel1
+        Grid.AEC_HelpMsgFlag = True
     End Sub
 
     ' Twenty pile columns, as in the pile-driving grid of panel 8.
-    Private Sub Set_Grid_KuiCol(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_KuiCol(ByVal Grid As AEC_GRID)
         Dim c As Integer
 
         Grid.Set_GridofRowCount_TxtAll(20)
@@ -355,10 +355,10 @@ Public Class FrmM_KuiSun
         Grid.BorderStyle = BorderStyle.None
     End Sub
 
-    Private Sub Set_Grid_KuiFsk(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_KuiFsk(ByVal Grid As AEC_GRID)
         Dim i As Integer
 
-        Grid.GARDENIA_LineMenuFlag = True
+        Grid.AEC_LineMenuFlag = True
         Grid.Set_GridofRowCount_TxtAll(4)
         ' These texts must match the ones written in Set_Grid_KuiFsk_Data and read in
         ' Get_Grid_KuiFsk_Data.
@@ -389,17 +389,17 @@ Public Class FrmM_KuiSun
         Grid.BorderStyle = BorderStyle.None
         Grid.Set_KetaMoji(0, "#0.000", True)
         Grid.Set_KetaMoji(1, "#0.000", True)
-        Grid.GARDENIA_HelpMsgTxt(0, 0) = "腐食を設定する範囲の上限の標高を入力します（上から順に入力します）"
-        Grid.GARDENIA_HelpMsgTxt(1, 0) = "範囲ごとの腐食量を入力します"
-        Grid.GARDENIA_HelpMsgTxt(2, 0) = "範囲ごとに電気防食の有無を指定します"
-        Grid.GARDENIA_HelpMsgTxt(3, 0) = "範囲上限を標高で与えるか地表面とするかを指定します"
-        Grid.GARDENIA_HelpMsgCtl = Me.ToolStripStatusLabel1
-        Grid.GARDENIA_HelpMsgFlag = True
-        Grid.GARDENIA_LineNoFlag = True
-        Grid.GARDENIA_EnterFlg = True
+        Grid.AEC_HelpMsgTxt(0, 0) = "腐食を設定する範囲の上限の標高を入力します（上から順に入力します）"
+        Grid.AEC_HelpMsgTxt(1, 0) = "範囲ごとの腐食量を入力します"
+        Grid.AEC_HelpMsgTxt(2, 0) = "範囲ごとに電気防食の有無を指定します"
+        Grid.AEC_HelpMsgTxt(3, 0) = "範囲上限を標高で与えるか地表面とするかを指定します"
+        Grid.AEC_HelpMsgCtl = Me.ToolStripStatusLabel1
+        Grid.AEC_HelpMsgFlag = True
+        Grid.AEC_LineNoFlag = True
+        Grid.AEC_EnterFlg = True
     End Sub
 
-    Private Sub Set_Grid_KuiSun_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_KuiSun_Data(ByVal Grid As AEC_GRID)
         Dim m As Integer = KuHNum(0)
         Dim r As Integer, k As Integer, Kui As Integer
 
@@ -434,7 +434,7 @@ Public Class FrmM_KuiSun
         Grid.HighlightGridErrorBackColor()
     End Sub
 
-    Private Sub Get_Grid_KuiSun_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Get_Grid_KuiSun_Data(ByVal Grid As AEC_GRID)
         Dim m As Integer = KuHNum(0)
         Dim c As Integer, k As Integer, Kui As Integer
         Dim r As Integer = Fmt_KuiSun.Length
@@ -471,7 +471,7 @@ Public Class FrmM_KuiSun
         Next
     End Sub
 
-    Private Sub Set_Grid_KuiHky_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_KuiHky_Data(ByVal Grid As AEC_GRID)
         Dim m As Integer = KuHNum(1)
         Dim r As Integer, Kui As Integer
 
@@ -493,7 +493,7 @@ Public Class FrmM_KuiSun
         Grid.HighlightGridErrorBackColor()
     End Sub
 
-    Private Sub Get_Grid_KuiHky_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Get_Grid_KuiHky_Data(ByVal Grid As AEC_GRID)
         Dim m As Integer = KuHNum(1)
         Dim c As Integer, Kui As Integer
 
@@ -516,7 +516,7 @@ Public Class FrmM_KuiSun
     ''' <summary>
     ''' Shows Fsk(k) of the pile chosen in Cmb_gm0102 and Cmb_gm0103, one row per range.
     ''' </summary>
-    Private Sub Set_Grid_KuiFsk_Data(ByVal Grid As GARDENIA_GRID, ByVal k As Integer)
+    Private Sub Set_Grid_KuiFsk_Data(ByVal Grid As AEC_GRID, ByVal k As Integer)
         Dim m As Integer = KuHNum(2), n As Integer = kuiNum(2)
         Dim i As Integer, j As Integer
 
@@ -537,13 +537,13 @@ Public Class FrmM_KuiSun
             Next
         Next
         Grid.Set_GridofCellEditData()
-        Grid.GARDENIA_RowCount = Pile(m).KRow(n).Fsk(k).Np
+        Grid.AEC_RowCount = Pile(m).KRow(n).Fsk(k).Np
         Grid.Dsp_Grid_IdxC = m
         Grid.Dsp_Grid_IdxR = n
         Grid.HighlightGridErrorBackColor()
     End Sub
 
-    Private Sub Get_Grid_KuiFsk_Data(ByVal Grid As GARDENIA_GRID, ByVal k As Integer)
+    Private Sub Get_Grid_KuiFsk_Data(ByVal Grid As AEC_GRID, ByVal k As Integer)
         Dim m As Integer = KuHNum(2), n As Integer = kuiNum(2)
         Dim i As Integer, Np As Integer
 

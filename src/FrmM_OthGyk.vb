@@ -24,7 +24,7 @@ Partial Public Class FrmM_OthGyk
     Friend WithEvents Label257 As System.Windows.Forms.Label
     Friend WithEvents Label258 As System.Windows.Forms.Label
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
-    Friend WithEvents GridofDMN11 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofDMN11 As TALLALOR.AEC_GRID
     Friend WithEvents Gpb_gm0611 As System.Windows.Forms.GroupBox
     Friend WithEvents Label134 As System.Windows.Forms.Label
     Friend WithEvents Label135 As System.Windows.Forms.Label
@@ -39,7 +39,7 @@ Partial Public Class FrmM_OthGyk
     Friend WithEvents Label187 As System.Windows.Forms.Label
     Friend WithEvents Label188 As System.Windows.Forms.Label
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
-    Friend WithEvents GridofDMN10 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofDMN10 As TALLALOR.AEC_GRID
     ''' <summary>
     ''' The Menu_TK items below are reachable by the user only through this strip, once it is
     ''' attached to a control.
@@ -68,7 +68,7 @@ Partial Public Class FrmM_OthGyk
     ''' form's own control tree. Clearing or replacing the array does not remove the grids from the
     ''' form.
     ''' </summary>
-    Private GridofDMN(,) As GARDENIA_GRID                            ' グリッド配列          'SUB_50*2009.04.17
+    Private GridofDMN(,) As AEC_GRID                            ' グリッド配列          'SUB_50*2009.04.17
     ''' <summary>
     ''' This field is separate from ImageList1. Assigning one does not change the other.
     ''' </summary>

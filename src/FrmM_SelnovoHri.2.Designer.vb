@@ -17,7 +17,7 @@ Partial Class FrmM_SelnovoHri
     Friend WithEvents Bt_Help0301 As System.Windows.Forms.Button
     Friend WithEvents Pic_gm0301 As System.Windows.Forms.PictureBox
     Friend WithEvents Gpb_gm0303 As System.Windows.Forms.GroupBox
-    Friend WithEvents GridofHoroLen As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofHoroLen As TALLALOR.AEC_GRID
     Friend WithEvents Btn_gm0304 As System.Windows.Forms.Button
     Friend WithEvents Chk_gm0300 As System.Windows.Forms.CheckBox
     Friend WithEvents Tab_P032 As System.Windows.Forms.TabPage
@@ -46,9 +46,9 @@ Partial Class FrmM_SelnovoHri
     Friend WithEvents Label167 As System.Windows.Forms.Label
     Friend WithEvents Label171 As System.Windows.Forms.Label
     Friend WithEvents Label173 As System.Windows.Forms.Label
-    Friend WithEvents GridofSykPC As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofSykPC As TALLALOR.AEC_GRID
     Friend WithEvents Panel116 As System.Windows.Forms.Panel
     Friend WithEvents Label523 As System.Windows.Forms.Label
-    Friend WithEvents Cmb_TK0301 As TALLALOR.GARDENIA_ComboBox
-    Friend WithEvents Cmb_TK0300 As TALLALOR.GARDENIA_ComboBox
+    Friend WithEvents Cmb_TK0301 As TALLALOR.AEC_ComboBox
+    Friend WithEvents Cmb_TK0300 As TALLALOR.AEC_ComboBox
 End Class

@@ -127,7 +127,7 @@ Partial Public Class FrmM_SelnovoHri
     '///</param>
     '///<returns>なし</returns>
     '/*******************************************************/
-    Private Sub Set_Grid_Horo(ByVal Grid As GARDENIA_GRID, ByVal sw As Integer)
+    Private Sub Set_Grid_Horo(ByVal Grid As AEC_GRID, ByVal sw As Integer)
         ' Builds a one-column, eight-row read-only table of section properties. sw 0 and 2 give
         ' the "c" row labels, any other value the "e" labels. Column headers are hidden, so the
         ' height counts only the rows.
@@ -212,7 +212,7 @@ Partial Public Class FrmM_SelnovoHri
     '/*  機能      ：グリッドにデータをセット
     '/*  返り値    ：なし
     '/********************************************************************************************/
-    Public Sub Set_Grid_Horo_Data(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal Index As Integer, ByVal sw As Integer)
+    Public Sub Set_Grid_Horo_Data(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal Index As Integer, ByVal sw As Integer)
         ' Fills the table built by Set_Grid_Horo, which must already have eight rows. sw 0 takes
         ' Horo(n); any other sw takes Horo_T and ignores n. Index picks the entry shown. Example:
         ' "#,##0.0" shows 12345.67 as 12,345.7.
@@ -257,7 +257,7 @@ Partial Public Class FrmM_SelnovoHri
 
     End Sub
 
-    Private Sub Set_Grid_HoroLen(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_HoroLen(ByVal Grid As AEC_GRID)
 
         ' Sets up the span table: 14 columns, of which 3 and 4 (connection condition) and 5
         ' (cross-beam count) are combo boxes. Here those combos are addressed as COL3-1..COL5-1,
@@ -351,30 +351,30 @@ Partial Public Class FrmM_SelnovoHri
         Grid.Columns(13).Visible = False
 
         '-- ヘルプメツセージテキスト ---
-        Grid.set_GARDENIA_HelpMsgTxt(0, 0, "")
-        Grid.set_GARDENIA_HelpMsgTxt(1, 0, "")
-        Grid.set_GARDENIA_HelpMsgTxt(2, 0, "")
-        Grid.set_GARDENIA_HelpMsgTxt(3, 0, "ホロー桁の左端部と連結部の結合条件を設定します")
-        Grid.set_GARDENIA_HelpMsgTxt(4, 0, "ホロー桁の右端部と連結部の結合条件を設定します")
+        Grid.set_AEC_HelpMsgTxt(0, 0, "")
+        Grid.set_AEC_HelpMsgTxt(1, 0, "")
+        Grid.set_AEC_HelpMsgTxt(2, 0, "")
+        Grid.set_AEC_HelpMsgTxt(3, 0, "ホロー桁の左端部と連結部の結合条件を設定します")
+        Grid.set_AEC_HelpMsgTxt(4, 0, "ホロー桁の右端部と連結部の結合条件を設定します")
 
 
-        Grid.set_GARDENIA_HelpMsgTxt(5, 0, "横桁数を入力します")
-        Grid.set_GARDENIA_HelpMsgTxt(6, 0, "L1（m）を入力します")
-        Grid.set_GARDENIA_HelpMsgTxt(7, 0, "L2（m）を入力します")
-        Grid.set_GARDENIA_HelpMsgTxt(8, 0, "P1（m）を入力します")
+        Grid.set_AEC_HelpMsgTxt(5, 0, "横桁数を入力します")
+        Grid.set_AEC_HelpMsgTxt(6, 0, "L1（m）を入力します")
+        Grid.set_AEC_HelpMsgTxt(7, 0, "L2（m）を入力します")
+        Grid.set_AEC_HelpMsgTxt(8, 0, "P1（m）を入力します")
 
 
-        Grid.set_GARDENIA_HelpMsgTxt(9, 0, "P2（m）を入力します")
-        Grid.set_GARDENIA_HelpMsgTxt(10, 0, "Q1（m）を入力します")
-        Grid.set_GARDENIA_HelpMsgTxt(11, 0, "Q2（m）を入力します")
-        Grid.set_GARDENIA_HelpMsgTxt(12, 0, "")
-        Grid.set_GARDENIA_HelpMsgTxt(13, 0, "")
+        Grid.set_AEC_HelpMsgTxt(9, 0, "P2（m）を入力します")
+        Grid.set_AEC_HelpMsgTxt(10, 0, "Q1（m）を入力します")
+        Grid.set_AEC_HelpMsgTxt(11, 0, "Q2（m）を入力します")
+        Grid.set_AEC_HelpMsgTxt(12, 0, "")
+        Grid.set_AEC_HelpMsgTxt(13, 0, "")
 
-        Grid.GARDENIA_HelpMsgCtl = ToolStripStatusLabel1
-        Grid.GARDENIA_HelpMsgFlag = True
+        Grid.AEC_HelpMsgCtl = ToolStripStatusLabel1
+        Grid.AEC_HelpMsgFlag = True
         '--------------------------
         '-- F2キーでのコントロールの有効不能の制御 ---
-        Grid.GARDENIA_Cell_EditFlg = False
+        Grid.AEC_Cell_EditFlg = False
 
         Grid.Columns(COL1 - 1).Selected = False
         Grid.Columns(COL2 - 1).Selected = False
@@ -409,7 +409,7 @@ Partial Public Class FrmM_SelnovoHri
     ''' other Index from Num(1). This local SCnt hides the field of the same name. Num must be at
     ''' least 2: the row count is SCnt - 1 and Rows(0) is read for the height.
     ''' </summary>
-    Private Sub Set_Grid_HoroLen_Data(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer)
+    Private Sub Set_Grid_HoroLen_Data(ByVal Grid As AEC_GRID, ByVal Index As Integer)
         Dim i As Integer
         Dim j As Integer
         Dim RowHeight As Integer
@@ -493,24 +493,24 @@ Partial Public Class FrmM_SelnovoHri
         '--------------------------------
         RowHeight = Grid.ColumnHeadersHeight + (Grid.Rows(0).Height * 5)
         '-- ヘルプメツセージテキスト ---
-        Grid.set_GARDENIA_HelpMsgTxt(0, 0, "")
+        Grid.set_AEC_HelpMsgTxt(0, 0, "")
         ' Same help texts as in Set_Grid_HoroLen; change both together.
-        Grid.set_GARDENIA_HelpMsgTxt(1, 0, "")
-        Grid.set_GARDENIA_HelpMsgTxt(2, 0, "")
-        Grid.set_GARDENIA_HelpMsgTxt(3, 0, "ホロー桁の左端部と連結部の結合条件を設定します")
-        Grid.set_GARDENIA_HelpMsgTxt(4, 0, "ホロー桁の右端部と連結部の結合条件を設定します")
+        Grid.set_AEC_HelpMsgTxt(1, 0, "")
+        Grid.set_AEC_HelpMsgTxt(2, 0, "")
+        Grid.set_AEC_HelpMsgTxt(3, 0, "ホロー桁の左端部と連結部の結合条件を設定します")
+        Grid.set_AEC_HelpMsgTxt(4, 0, "ホロー桁の右端部と連結部の結合条件を設定します")
 
 
-        Grid.set_GARDENIA_HelpMsgTxt(5, 0, "横桁数を入力します")
-        Grid.set_GARDENIA_HelpMsgTxt(6, 0, "L1（m）を入力します")
-        Grid.set_GARDENIA_HelpMsgTxt(7, 0, "L2（m）を入力します")
-        Grid.set_GARDENIA_HelpMsgTxt(8, 0, "P1（m）を入力します")
+        Grid.set_AEC_HelpMsgTxt(5, 0, "横桁数を入力します")
+        Grid.set_AEC_HelpMsgTxt(6, 0, "L1（m）を入力します")
+        Grid.set_AEC_HelpMsgTxt(7, 0, "L2（m）を入力します")
+        Grid.set_AEC_HelpMsgTxt(8, 0, "P1（m）を入力します")
 
 
-        Grid.set_GARDENIA_HelpMsgTxt(9, 0, "P2（m）を入力します")
-        Grid.set_GARDENIA_HelpMsgTxt(10, 0, "Q1（m）を入力します")
-        Grid.set_GARDENIA_HelpMsgTxt(11, 0, "Q2（m）を入力します")
-        Grid.GARDENIA_RowCount = Grid.RowCount                               ' 現行行数(削除等で減少)
+        Grid.set_AEC_HelpMsgTxt(9, 0, "P2（m）を入力します")
+        Grid.set_AEC_HelpMsgTxt(10, 0, "Q1（m）を入力します")
+        Grid.set_AEC_HelpMsgTxt(11, 0, "Q2（m）を入力します")
+        Grid.AEC_RowCount = Grid.RowCount                               ' 現行行数(削除等で減少)
 
 
         ' Shows the header and five rows: 63 + 21 × 5 = 168.
@@ -531,7 +531,7 @@ Partial Public Class FrmM_SelnovoHri
 
     End Sub
 
-    Private Sub Get_Grid_HoroLen_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Get_Grid_HoroLen_Data(ByVal Grid As AEC_GRID)
         ' Writes columns 3-11 of each row back to Blgdata.Horo(1..HNum). HNum must not exceed the
         ' row count set from Num in Set_Grid_HoroLen_Data. Any text other than "剛結" counts as pin
         ' (1). An empty count reads 0, which the next load replaces with its default.

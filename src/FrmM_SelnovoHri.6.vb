@@ -16,7 +16,7 @@ Partial Public Class FrmM_SelnovoHri
         Dim GNum, Ckei, n As Integer
         Dim S As String
         Dim i, j As Integer
-        Dim Grid As GARDENIA_GRID
+        Dim Grid As AEC_GRID
         Dim myleft, mytop As Integer
 
         Grid = sender
@@ -71,7 +71,7 @@ Partial Public Class FrmM_SelnovoHri
     ''' <remarks></remarks>
     Private Sub GridofSdn_Hky00_CellEndEdit(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridofSdn_Hky11.CellEndEdit, GridofSdn_Hky10.CellEndEdit
 
-        Dim Grid As GARDENIA_GRID
+        Dim Grid As AEC_GRID
         Grid = sender
         ' The type cell stays read-only so it can only change through the overlay combo. It is set
         ' again on every end-edit, enter and value change.
@@ -92,7 +92,7 @@ Partial Public Class FrmM_SelnovoHri
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub GridofSdn_Hky00_CellEnter(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridofSdn_Hky11.CellEnter, GridofSdn_Hky10.CellEnter
-        Dim Grid As GARDENIA_GRID
+        Dim Grid As AEC_GRID
         Grid = sender
         Grid.Rows(0).Cells(0).ReadOnly = True
         '描画
@@ -108,7 +108,7 @@ Partial Public Class FrmM_SelnovoHri
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub GridofSdn_Hky_CellValueChanged(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridofSdn_Hky11.CellValueChanged, GridofSdn_Hky10.CellValueChanged
-        Dim Grid As GARDENIA_GRID
+        Dim Grid As AEC_GRID
         Grid = sender
         Grid.Rows(0).Cells(0).ReadOnly = True
         '描画
@@ -117,7 +117,7 @@ Partial Public Class FrmM_SelnovoHri
         Draw_BK.DrawHr_Syk(Pic_bm(2), Pic_gm(2), GridofTKNm_Syk(0), GridofTKNm_Syk(1), GridofSdnHky_S(0), Cmb_Hr.Text)
     End Sub
 
-    Public Sub Set_Grid_TKNum_Rn_Data(Grid As GARDENIA_GRID, p As Integer, sw As Integer)
+    Public Sub Set_Grid_TKNum_Rn_Data(Grid As AEC_GRID, p As Integer, sw As Integer)
         Dim i, HGNo As Integer
         Dim GNo As Integer = 1     '0ならTOP 1ならBOTTOM
         ' HRNm(GNo).p maps the combo's selected position to the index in Hr.
@@ -149,7 +149,7 @@ Partial Public Class FrmM_SelnovoHri
         For i = Blgdata.Jobuko.PC.RC(GNo).Hr(HGNo).TKDan(p) To Grid.Rows.Count - 1
             Grid.Rows(i).Cells(1).Value = ""
         Next
-        Grid.GARDENIA_RowCount = Blgdata.Jobuko.PC.RC(GNo).Hr(HGNo).TKDan(p)
+        Grid.AEC_RowCount = Blgdata.Jobuko.PC.RC(GNo).Hr(HGNo).TKDan(p)
 
         ' Column 1 is read-only in every row, including the blanked ones.
         For i = 0 To Grid.Rows.Count - 1
@@ -162,7 +162,7 @@ Partial Public Class FrmM_SelnovoHri
         Grid.HighlightGridErrorBackColor()
 
     End Sub
-    Public Sub Get_Grid_TKNum_Rn_Data(Grid As GARDENIA_GRID, p As Integer)
+    Public Sub Get_Grid_TKNum_Rn_Data(Grid As AEC_GRID, p As Integer)
         Dim i, j, HGNo, CNT As Integer
 
         Dim GNo As Integer = 1     '0ならTOP 1ならBOTTOM
@@ -508,14 +508,14 @@ Partial Public Class FrmM_SelnovoHri
         End Try
     End Sub
 
-    Private Sub SetChk_Grid_HoroLen_Data(Grid As GARDENIA_GRID)
+    Private Sub SetChk_Grid_HoroLen_Data(Grid As AEC_GRID)
         Set_Grid_HoroLen_Data(Grid, Blgdata.Kihon.UkehariPos)
         Set_Grid_HoroLen_Chk_Data(Grid)
         Set_Grid_HoroLen_Width(Grid)
         Draw_PCData.DrawHoroLength(1, 1, Grid, Pic_bm(1), Pic_gm(1))
     End Sub
 
-    Private Sub Set_Grid_HoroLen_Width(Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_HoroLen_Width(Grid As AEC_GRID)
         Dim k As Integer
         ' Columns 12 and 13 follow Chk_gm0300.
         Grid.Columns(12).Visible = Chk_gm0300.Checked
@@ -544,7 +544,7 @@ Partial Public Class FrmM_SelnovoHri
         End If
     End Sub
 
-    Public Sub Set_Grid_Sdn_Hky_Data(Grid As GARDENIA_GRID, Index As Integer, p As Integer)
+    Public Sub Set_Grid_Sdn_Hky_Data(Grid As AEC_GRID, Index As Integer, p As Integer)
         Dim H As Integer
 
         Select Case Index
@@ -571,7 +571,7 @@ Partial Public Class FrmM_SelnovoHri
 
     End Sub
 
-    Public Sub Get_Grid_Sdn_Hky_Data(Grid As GARDENIA_GRID, Index As Integer, p As Integer)
+    Public Sub Get_Grid_Sdn_Hky_Data(Grid As AEC_GRID, Index As Integer, p As Integer)
         Dim H, j1 As Integer
 
         Grid.EndEdit()

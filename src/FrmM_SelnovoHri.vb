@@ -60,9 +60,9 @@ Partial Public Class FrmM_SelnovoHri
     ''' </summary>
     Dim Cmb_TKK() As System.Windows.Forms.ComboBox
     Dim Cmb_HTK() As System.Windows.Forms.ComboBox
-    Dim GridofTKNm_Syk() As GARDENIA_GRID
+    Dim GridofTKNm_Syk() As AEC_GRID
 
-    Dim GridofSdnHky_S() As GARDENIA_GRID
+    Dim GridofSdnHky_S() As AEC_GRID
     ''' <summary>
     ''' This and the next line are plain fields, not WithEvents, so a control stored here reaches no
     ''' Handles clause. Its events must be attached with AddHandler, and they stay on the old
@@ -86,7 +86,7 @@ Partial Public Class FrmM_SelnovoHri
     ''' does not change what GridofHoro0 to GridofHoro3 refer to. Handles clauses on those fields
     ''' stay bound to whatever grid each field holds.
     ''' </summary>
-    Public GridofHoro() As GARDENIA_GRID
+    Public GridofHoro() As AEC_GRID
     ''' <summary>
     ''' Each Graphics in this array holds GDI+ resources until it is disposed. Anything drawn
     ''' through a Graphics taken from a control is lost the next time that control repaints.

@@ -10,7 +10,7 @@ Partial Class FrmM_SelnovoUke
     Friend WithEvents Gpb_gm0815 As System.Windows.Forms.GroupBox
     Friend WithEvents Opt_gm0842 As System.Windows.Forms.RadioButton
     Friend WithEvents Opt_gm0841 As System.Windows.Forms.RadioButton
-    Friend WithEvents GridofPil_Mode As GARDENIA_GRID
+    Friend WithEvents GridofPil_Mode As AEC_GRID
     Friend WithEvents Gpb_gm0200 As System.Windows.Forms.GroupBox
 
     Friend WithEvents Pnl_gm0201 As System.Windows.Forms.Panel
@@ -18,7 +18,7 @@ Partial Class FrmM_SelnovoUke
     Friend WithEvents Label293 As System.Windows.Forms.Label
     Friend WithEvents Txt_gm0207 As System.Windows.Forms.TextBox
     Friend WithEvents Label294 As System.Windows.Forms.Label
-    Friend WithEvents GridofPCJBK_Uke As GARDENIA_GRID
+    Friend WithEvents GridofPCJBK_Uke As AEC_GRID
     Friend WithEvents Pnl_gm0200 As System.Windows.Forms.Panel
     Friend WithEvents Label34 As System.Windows.Forms.Label
     Friend WithEvents Txt_gm0200 As System.Windows.Forms.TextBox

@@ -16,11 +16,11 @@ Partial Class FrmM_SelnovoUke
     Friend WithEvents Label275 As System.Windows.Forms.Label
     Friend WithEvents Txt_gm0224 As System.Windows.Forms.TextBox
     Friend WithEvents Txt_gm0226 As System.Windows.Forms.TextBox
-    Friend WithEvents GridofGLength As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGLength As TALLALOR.AEC_GRID
     Friend WithEvents Pic_gm0200 As System.Windows.Forms.PictureBox
     Friend WithEvents Tab_P021 As System.Windows.Forms.TabPage
     Friend WithEvents Gpb_gm0204 As System.Windows.Forms.GroupBox
-    Friend WithEvents GridofUkSKj As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofUkSKj As TALLALOR.AEC_GRID
     Friend WithEvents Bt_Help0201 As System.Windows.Forms.Button
     Friend WithEvents Gpb_gm0205 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox40 As System.Windows.Forms.GroupBox
@@ -28,8 +28,8 @@ Partial Class FrmM_SelnovoUke
     Friend WithEvents Btn_gm0205 As System.Windows.Forms.Button
     Friend WithEvents Btn_gm0206 As System.Windows.Forms.Button
     Friend WithEvents Gpb_gm0213 As System.Windows.Forms.GroupBox
-    Friend WithEvents Cmb_TK0204 As TALLALOR.GARDENIA_ComboBox
-    Friend WithEvents GridofSdn_Hky01 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents Cmb_TK0204 As TALLALOR.AEC_ComboBox
+    Friend WithEvents GridofSdn_Hky01 As TALLALOR.AEC_GRID
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Label472 As System.Windows.Forms.Label
     Friend WithEvents Label479 As System.Windows.Forms.Label
@@ -47,9 +47,9 @@ Partial Class FrmM_SelnovoUke
     Friend WithEvents Label105 As System.Windows.Forms.Label
     Friend WithEvents Label107 As System.Windows.Forms.Label
     Friend WithEvents Label395 As System.Windows.Forms.Label
-    Friend WithEvents Cmb_TK0202 As TALLALOR.GARDENIA_ComboBox
-    Friend WithEvents GridofTKNum02 As TALLALOR.GARDENIA_GRID
-    Friend WithEvents Cmb_TK0201 As TALLALOR.GARDENIA_ComboBox
-    Friend WithEvents Cmb_TK0200 As TALLALOR.GARDENIA_ComboBox
-    Friend WithEvents GridofTKNum01 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents Cmb_TK0202 As TALLALOR.AEC_ComboBox
+    Friend WithEvents GridofTKNum02 As TALLALOR.AEC_GRID
+    Friend WithEvents Cmb_TK0201 As TALLALOR.AEC_ComboBox
+    Friend WithEvents Cmb_TK0200 As TALLALOR.AEC_ComboBox
+    Friend WithEvents GridofTKNum01 As TALLALOR.AEC_GRID
 End Class

@@ -181,7 +181,7 @@ Module Msg_Lst
 
     ''' <summary>
     ''' Maps a control to the type code used as sw by Disp_Msg and every Dsp_Msg_* function: 0
-    ''' TextBox, 1 RadioButton, 2 ComboBox, 3 CheckBox, 4 GroupBox, 5 Button, 6 GARDENIA_GRID. The
+    ''' TextBox, 1 RadioButton, 2 ComboBox, 3 CheckBox, 4 GroupBox, 5 Button, 6 AEC_GRID. The
     ''' tests run in order and the first match wins.
     ''' </summary>
     Public Function Set_Type_Number(ByVal sender As Object) As Integer
@@ -203,7 +203,7 @@ Module Msg_Lst
             j = 4       ''  グループボックス
         ElseIf TypeOf sender Is Button Then
             j = 5       ''  ボタン
-        ElseIf TypeOf sender Is GARDENIA_GRID Then
+        ElseIf TypeOf sender Is AEC_GRID Then
             j = 6       ''  グリッド
         End If
         Return (j)

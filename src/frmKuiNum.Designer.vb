@@ -30,7 +30,7 @@ Partial Class frmKuiNum
         Me.Lbl_gm = New System.Windows.Forms.Label()
         Me.Bt_OK = New System.Windows.Forms.Button()
         Me.Bt_Cancel = New System.Windows.Forms.Button()
-        Me.GridofKuiNum = New GARDENIA_GRID()
+        Me.GridofKuiNum = New AEC_GRID()
         CType(Me.GridofKuiNum, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -79,30 +79,30 @@ Partial Class frmKuiNum
         '
         'GridofKuiNum
         '
-        Me.GridofKuiNum.GARDENIA_Cell_Col_Flg = True
-        Me.GridofKuiNum.GARDENIA_Cell_EditFlg = True
-        Me.GridofKuiNum.GARDENIA_Cell_MAX_Value = 0
-        Me.GridofKuiNum.GARDENIA_Cell_MIN_Value = 0
-        Me.GridofKuiNum.GARDENIA_CellBackColorNotEdit = System.Drawing.Color.LightGray
-        Me.GridofKuiNum.GARDENIA_CellColorCheckOn = System.Drawing.Color.LightGreen
-        Me.GridofKuiNum.GARDENIA_CellForeColorNotEdit = System.Drawing.Color.Black
-        Me.GridofKuiNum.GARDENIA_CellPst_ReadOnlyFlg = False
-        Me.GridofKuiNum.GARDENIA_EnterFlg = False
-        Me.GridofKuiNum.GARDENIA_GridName = ""
-        Me.GridofKuiNum.GARDENIA_Gyo_CFlg = False
-        Me.GridofKuiNum.GARDENIA_Gyo_Nmax = 0
-        Me.GridofKuiNum.GARDENIA_HelpMsgCtl = Nothing
-        Me.GridofKuiNum.GARDENIA_HelpMsgFlag = False
-        Me.GridofKuiNum.Gardenia_Img_Click_Flg = True
-        Me.GridofKuiNum.GARDENIA_Img_Enb_Change = 0
-        Me.GridofKuiNum.GARDENIA_KeyCmdDelFlg = False
-        Me.GridofKuiNum.GARDENIA_LeaveEv_Flg = 0
-        Me.GridofKuiNum.GARDENIA_LineMenuFlag = False
-        Me.GridofKuiNum.GARDENIA_LineNoFlag = False
-        Me.GridofKuiNum.GARDENIA_ReadOnly_Flg = False
-        Me.GridofKuiNum.GARDENIA_RowCount = 0
-        Me.GridofKuiNum.GARDENIA_SelectCellColor_Flg = False
-        Me.GridofKuiNum.GARDENIA_Txt_Enb_Change = 0
+        Me.GridofKuiNum.AEC_Cell_Col_Flg = True
+        Me.GridofKuiNum.AEC_Cell_EditFlg = True
+        Me.GridofKuiNum.AEC_Cell_MAX_Value = 0
+        Me.GridofKuiNum.AEC_Cell_MIN_Value = 0
+        Me.GridofKuiNum.AEC_CellBackColorNotEdit = System.Drawing.Color.LightGray
+        Me.GridofKuiNum.AEC_CellColorCheckOn = System.Drawing.Color.LightGreen
+        Me.GridofKuiNum.AEC_CellForeColorNotEdit = System.Drawing.Color.Black
+        Me.GridofKuiNum.AEC_CellPst_ReadOnlyFlg = False
+        Me.GridofKuiNum.AEC_EnterFlg = False
+        Me.GridofKuiNum.AEC_GridName = ""
+        Me.GridofKuiNum.AEC_Gyo_CFlg = False
+        Me.GridofKuiNum.AEC_Gyo_Nmax = 0
+        Me.GridofKuiNum.AEC_HelpMsgCtl = Nothing
+        Me.GridofKuiNum.AEC_HelpMsgFlag = False
+        Me.GridofKuiNum.Aec_Img_Click_Flg = True
+        Me.GridofKuiNum.AEC_Img_Enb_Change = 0
+        Me.GridofKuiNum.AEC_KeyCmdDelFlg = False
+        Me.GridofKuiNum.AEC_LeaveEv_Flg = 0
+        Me.GridofKuiNum.AEC_LineMenuFlag = False
+        Me.GridofKuiNum.AEC_LineNoFlag = False
+        Me.GridofKuiNum.AEC_ReadOnly_Flg = False
+        Me.GridofKuiNum.AEC_RowCount = 0
+        Me.GridofKuiNum.AEC_SelectCellColor_Flg = False
+        Me.GridofKuiNum.AEC_Txt_Enb_Change = 0
         Me.GridofKuiNum.AllowUserToAddRows = False
         Me.GridofKuiNum.AllowUserToDeleteRows = False
         Me.GridofKuiNum.AllowUserToResizeColumns = False
@@ -171,5 +171,5 @@ Partial Class frmKuiNum
     Friend WithEvents Lbl_gm As System.Windows.Forms.Label
     Friend WithEvents Bt_OK As System.Windows.Forms.Button
     Friend WithEvents Bt_Cancel As System.Windows.Forms.Button
-    Friend WithEvents GridofKuiNum As GARDENIA_GRID
+    Friend WithEvents GridofKuiNum As AEC_GRID
 End Class

@@ -14,7 +14,7 @@ Public Class frmKuiNum
         Set_Grid_KuiNum_Data(GridofKuiNum)
     End Sub
 
-    Private Sub Set_Grid_KuiNum(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_KuiNum(ByVal Grid As AEC_GRID)
         Dim RowLngth As Single
         Dim HaigoLngth As Single
         Dim I As Integer
@@ -67,7 +67,7 @@ Public Class frmKuiNum
 
     End Sub
 
-    Private Sub Set_Grid_KuiNum_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_KuiNum_Data(ByVal Grid As AEC_GRID)
         Dim Ct As Integer
         Dim KNum As Integer
 
@@ -95,7 +95,7 @@ Public Class frmKuiNum
         Next
     End Sub
 
-    Private Sub Get_Grid_KuiNum_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Get_Grid_KuiNum_Data(ByVal Grid As AEC_GRID)
         Dim Ct As Integer
 
         If Blgdata.Kihon.UkehariPos = 0 Then

@@ -29,7 +29,7 @@ Partial Class FrmM_KuiDos
         Me.Tab_P050 = New System.Windows.Forms.TabPage()
         Me.Pnl_gm0503 = New System.Windows.Forms.Panel()
         Me.Txt_gm0502 = New System.Windows.Forms.TextBox()
-        Me.GridofDoso = New TALLALOR.GARDENIA_GRID()
+        Me.GridofDoso = New TALLALOR.AEC_GRID()
         Me.Label110 = New System.Windows.Forms.Label()
         Me.Gpb_gm0501 = New System.Windows.Forms.GroupBox()
         Me.Label264 = New System.Windows.Forms.Label()
@@ -128,30 +128,30 @@ Partial Class FrmM_KuiDos
         '
         'GridofDoso
         '
-        Me.GridofDoso.GARDENIA_Cell_Col_Flg = True
-        Me.GridofDoso.GARDENIA_Cell_EditFlg = True
-        Me.GridofDoso.GARDENIA_Cell_MAX_Value = 0.0R
-        Me.GridofDoso.GARDENIA_Cell_MIN_Value = 0.0R
-        Me.GridofDoso.GARDENIA_CellBackColorNotEdit = System.Drawing.Color.LightGray
-        Me.GridofDoso.GARDENIA_CellColorCheckOn = System.Drawing.Color.LightGreen
-        Me.GridofDoso.GARDENIA_CellForeColorNotEdit = System.Drawing.Color.Black
-        Me.GridofDoso.GARDENIA_CellPst_ReadOnlyFlg = False
-        Me.GridofDoso.GARDENIA_EnterFlg = False
-        Me.GridofDoso.GARDENIA_GridName = ""
-        Me.GridofDoso.GARDENIA_Gyo_CFlg = False
-        Me.GridofDoso.GARDENIA_Gyo_Nmax = 0
-        Me.GridofDoso.GARDENIA_HelpMsgCtl = Nothing
-        Me.GridofDoso.GARDENIA_HelpMsgFlag = False
-        Me.GridofDoso.Gardenia_Img_Click_Flg = True
-        Me.GridofDoso.GARDENIA_Img_Enb_Change = 0
-        Me.GridofDoso.GARDENIA_KeyCmdDelFlg = False
-        Me.GridofDoso.GARDENIA_LeaveEv_Flg = 0
-        Me.GridofDoso.GARDENIA_LineMenuFlag = False
-        Me.GridofDoso.GARDENIA_LineNoFlag = False
-        Me.GridofDoso.GARDENIA_ReadOnly_Flg = False
-        Me.GridofDoso.GARDENIA_RowCount = 0
-        Me.GridofDoso.GARDENIA_SelectCellColor_Flg = False
-        Me.GridofDoso.GARDENIA_Txt_Enb_Change = 0
+        Me.GridofDoso.AEC_Cell_Col_Flg = True
+        Me.GridofDoso.AEC_Cell_EditFlg = True
+        Me.GridofDoso.AEC_Cell_MAX_Value = 0.0R
+        Me.GridofDoso.AEC_Cell_MIN_Value = 0.0R
+        Me.GridofDoso.AEC_CellBackColorNotEdit = System.Drawing.Color.LightGray
+        Me.GridofDoso.AEC_CellColorCheckOn = System.Drawing.Color.LightGreen
+        Me.GridofDoso.AEC_CellForeColorNotEdit = System.Drawing.Color.Black
+        Me.GridofDoso.AEC_CellPst_ReadOnlyFlg = False
+        Me.GridofDoso.AEC_EnterFlg = False
+        Me.GridofDoso.AEC_GridName = ""
+        Me.GridofDoso.AEC_Gyo_CFlg = False
+        Me.GridofDoso.AEC_Gyo_Nmax = 0
+        Me.GridofDoso.AEC_HelpMsgCtl = Nothing
+        Me.GridofDoso.AEC_HelpMsgFlag = False
+        Me.GridofDoso.Aec_Img_Click_Flg = True
+        Me.GridofDoso.AEC_Img_Enb_Change = 0
+        Me.GridofDoso.AEC_KeyCmdDelFlg = False
+        Me.GridofDoso.AEC_LeaveEv_Flg = 0
+        Me.GridofDoso.AEC_LineMenuFlag = False
+        Me.GridofDoso.AEC_LineNoFlag = False
+        Me.GridofDoso.AEC_ReadOnly_Flg = False
+        Me.GridofDoso.AEC_RowCount = 0
+        Me.GridofDoso.AEC_SelectCellColor_Flg = False
+        Me.GridofDoso.AEC_Txt_Enb_Change = 0
         Me.GridofDoso.AllowUserToAddRows = False
         Me.GridofDoso.AllowUserToDeleteRows = False
         Me.GridofDoso.AllowUserToResizeColumns = False
@@ -619,7 +619,7 @@ Partial Class FrmM_KuiDos
     Friend WithEvents Tab_P050 As System.Windows.Forms.TabPage
     Friend WithEvents Pnl_gm0503 As System.Windows.Forms.Panel
     Friend WithEvents Txt_gm0502 As System.Windows.Forms.TextBox
-    Friend WithEvents GridofDoso As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofDoso As TALLALOR.AEC_GRID
     Friend WithEvents Label110 As System.Windows.Forms.Label
     Friend WithEvents Gpb_gm0501 As System.Windows.Forms.GroupBox
     Friend WithEvents Label264 As System.Windows.Forms.Label

@@ -269,9 +269,9 @@ Public Class FrmM_KuiDos
         End If
 
     End Sub
-    Private Sub Set_Grid_Doso(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_Doso(ByVal Grid As AEC_GRID)
 
-        Grid.GARDENIA_LineMenuFlag = True
+        Grid.AEC_LineMenuFlag = True
         Grid.Set_GridofRowCount_TxtAll(9)
         ' "○|×" must match the strings written in Set_Grid_Doso_Data and read in
         ' Get_Grid_Doso_Data.
@@ -337,17 +337,17 @@ Public Class FrmM_KuiDos
         ' 50 + 9·75 = 725, the width the designer gives the grid.
         Grid.Width = Grid.RowHeadersWidth + Grid.ColumnCount * 75 + 0
         Grid.Height = Grid.ColumnHeadersHeight + Grid.RowCount * 21 + 0
-        Grid.GARDENIA_HelpMsgTxt(0, 0) = "土層の上限の標高を入力します"
-        Grid.GARDENIA_HelpMsgTxt(1, 0) = "粘土層の粘着基準線での粘着力（kN/m²）を入力します"
-        Grid.GARDENIA_HelpMsgTxt(2, 0) = "粘土層の粘着勾配(kN/m³)を入力します"
-        Grid.GARDENIA_HelpMsgTxt(3, 0) = "粘土層の粘着力基準高（m）を入力します"
-        Grid.GARDENIA_HelpMsgTxt(4, 0) = "支持力の検討、負の周面摩擦の検討時の周面摩擦の作用を指定します"
-        Grid.GARDENIA_HelpMsgTxt(5, 0) = "地盤反力係数の計算方法を指定します"
-        Grid.GARDENIA_HelpMsgTxt(6, 0) = "土層のN値を入力します"
-        Grid.GARDENIA_HelpMsgTxt(7, 0) = "横方向地盤反力係数（kN/m³）を入力します（Kh値直接入力を指定した場合に使用）"
-        Grid.GARDENIA_HelpMsgTxt(8, 0) = "地盤の変形係数（kN/m²）を入力します（E0→Kh値（道路橋示方書）を指定した場合に使用）"
-        Grid.GARDENIA_HelpMsgCtl = Me.ToolStripStatusLabel1
-        Grid.GARDENIA_HelpMsgFlag = True
+        Grid.AEC_HelpMsgTxt(0, 0) = "土層の上限の標高を入力します"
+        Grid.AEC_HelpMsgTxt(1, 0) = "粘土層の粘着基準線での粘着力（kN/m²）を入力します"
+        Grid.AEC_HelpMsgTxt(2, 0) = "粘土層の粘着勾配(kN/m³)を入力します"
+        Grid.AEC_HelpMsgTxt(3, 0) = "粘土層の粘着力基準高（m）を入力します"
+        Grid.AEC_HelpMsgTxt(4, 0) = "支持力の検討、負の周面摩擦の検討時の周面摩擦の作用を指定します"
+        Grid.AEC_HelpMsgTxt(5, 0) = "地盤反力係数の計算方法を指定します"
+        Grid.AEC_HelpMsgTxt(6, 0) = "土層のN値を入力します"
+        Grid.AEC_HelpMsgTxt(7, 0) = "横方向地盤反力係数（kN/m³）を入力します（Kh値直接入力を指定した場合に使用）"
+        Grid.AEC_HelpMsgTxt(8, 0) = "地盤の変形係数（kN/m²）を入力します（E0→Kh値（道路橋示方書）を指定した場合に使用）"
+        Grid.AEC_HelpMsgCtl = Me.ToolStripStatusLabel1
+        Grid.AEC_HelpMsgFlag = True
 
         ' Keep these formats in step with those used in Set_Grid_Doso_Data.
         Grid.Set_KetaMoji(0, "#0.000", True)
@@ -373,11 +373,11 @@ Public Class FrmM_KuiDos
         Grid.Set_CellTVal(8, 5, "4")
         Grid.Set_CellTVal(8, 5, "6")
 
-        Grid.GARDENIA_LineNoFlag = True
-        Grid.GARDENIA_EnterFlg = True
+        Grid.AEC_LineNoFlag = True
+        Grid.AEC_EnterFlg = True
 
     End Sub
-    Private Sub Set_Grid_Doso_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_Doso_Data(ByVal Grid As AEC_GRID)
         Dim i As Integer, n As Integer
 
         ' Layer i goes into grid row i − 1.
@@ -421,14 +421,14 @@ Public Class FrmM_KuiDos
         Grid.CurrentCell = Grid(0, 0)
         Grid.CurrentCell.Selected = False
         Grid.CurrentRow.Selected = False
-        Grid.GARDENIA_RowCount = Pile(KuHNum(3)).KRow(KuiNum(3)).Doso.Np
+        Grid.AEC_RowCount = Pile(KuHNum(3)).KRow(KuiNum(3)).Doso.Np
         Grid.Dsp_Grid_IdxC = KuHNum(3)
         Grid.Dsp_Grid_IdxR = KuiNum(3)
         Grid.HighlightGridErrorBackColor()
 
 
     End Sub
-    Private Sub Get_Grid_Doso_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Get_Grid_Doso_Data(ByVal Grid As AEC_GRID)
         Dim n As Integer
         Dim Setsu_Mx As Integer
 

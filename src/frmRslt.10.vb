@@ -8,7 +8,7 @@ Partial Public Class frmRslt
     ''' columns and 20-high rows, then sizes the control to fit. Values are filled later by
     ''' Set_Grid_Gk_Rn_Data.
     ''' </summary>
-    Private Sub Set_Grid_Gk_Rn(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer)
+    Private Sub Set_Grid_Gk_Rn(ByVal Grid As AEC_GRID, ByVal Index As Integer)
 
         '------------------
         'グリッド初期設定
@@ -173,7 +173,7 @@ Partial Public Class frmRslt
     ''' Fills grid Index for result set n at position p. The switch test runs first, then the
     ''' check-specific filler is called.
     ''' </summary>
-    Private Sub Set_Grid_Gk_Rn_Data(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer, ByVal n As Integer, ByVal p As Integer)
+    Private Sub Set_Grid_Gk_Rn_Data(ByVal Grid As AEC_GRID, ByVal Index As Integer, ByVal n As Integer, ByVal p As Integer)
         ' Maps each grid index to its switch column in khn.sw_Cal_Gk(3, ·): indices 0–2 use 0, 3–4
         ' use 1, 7–8 use 2, 5 uses 3 and 6 uses 4. An index outside 0–8 throws here before any
         ' cell is touched.
@@ -229,7 +229,7 @@ Partial Public Class frmRslt
 
     End Sub
 
-    Private Sub Set_Grid_Gk_Rn_Data_eg_m(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal p As Integer)
+    Private Sub Set_Grid_Gk_Rn_Data_eg_m(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal p As Integer)
         ' The loop body runs for f = 0 and f = 1, the upper and lower columns.
         Dim f As Integer = 0
         Do
@@ -263,7 +263,7 @@ Partial Public Class frmRslt
         Loop While (f <= 1)
     End Sub
 
-    Private Sub Set_Grid_Gk_Rn_Data_eg_s1(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal p As Integer)
+    Private Sub Set_Grid_Gk_Rn_Data_eg_s1(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal p As Integer)
         Dim f As Integer = 0
         Do
             If Syk.jbp(n).Sk.mdAs(f) <> 0.0 Then
@@ -296,7 +296,7 @@ Partial Public Class frmRslt
         Loop While (f <= 1)
     End Sub
 
-    Private Sub Set_Grid_Gk_Rn_Data_eg_s2(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal p As Integer)
+    Private Sub Set_Grid_Gk_Rn_Data_eg_s2(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal p As Integer)
         Dim f As Integer = 0
         Do
             If Syk.jbp(n).Sk.mdAs(f) <> 0.0 Then
@@ -323,7 +323,7 @@ Partial Public Class frmRslt
         Loop While (f <= 1)
     End Sub
 
-    Private Sub Set_Grid_Gk_Rn_Data_sg_m(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal p As Integer)
+    Private Sub Set_Grid_Gk_Rn_Data_sg_m(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal p As Integer)
         Dim f As Integer = 0
         Do
             ' There is no mdAs test here, so both sides are always filled.
@@ -347,7 +347,7 @@ Partial Public Class frmRslt
         Loop While (f <= 1)
     End Sub
 
-    Private Sub Set_Grid_Gk_Rn_Data_sg_s(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal p As Integer)
+    Private Sub Set_Grid_Gk_Rn_Data_sg_s(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal p As Integer)
         Dim f As Integer = 0
         Do
             Grid.Rows(0).Cells(f).Value = Format(Syk.jbp(n).Hr(p).Rns.m_dSdsg(f), "##0.000")
@@ -411,7 +411,7 @@ Partial Public Class frmRslt
         Loop While (f <= 1)
     End Sub
 
-    Private Sub Set_Grid_Gk_Rn_Data_kg_y(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_Gk_Rn_Data_kg_y(ByVal Grid As AEC_GRID)
         ' Column 2 of the khn arrays is fixed, so this grid does not depend on n or p.
         Dim f As Integer = 2
         Grid.Rows(0).Cells(0).Value = Format(khn.mdYd(f), "##0.000")
@@ -422,7 +422,7 @@ Partial Public Class frmRslt
         Grid.Rows(2).Cells(0).Value = Format(khn.Gi(1, 4) * khn.mdYd(f) / khn.Ylim(f), "##0.000")
     End Sub
 
-    Private Sub Set_Grid_Gk_Rn_Data_kg_c(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal p As Integer)
+    Private Sub Set_Grid_Gk_Rn_Data_kg_c(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal p As Integer)
         Dim f As Integer = 2
         Grid.Rows(0).Cells(0).Value = Format(Syk.jbp(n).Hr(p).Rng.Cd, "##0.000")
         Grid.Rows(1).Cells(0).Value = Format(khn.Clim(f), "##0.000")
@@ -452,7 +452,7 @@ Partial Public Class frmRslt
         End Select
     End Sub
 
-    Private Sub Set_Grid_Gk_Rn_Data_hg_m(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal p As Integer)
+    Private Sub Set_Grid_Gk_Rn_Data_hg_m(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal p As Integer)
         Dim f As Integer = 0
         Do
             ' Sub-index 1 of verdict 6 colours the steel ratio (row 1) and sub-index 2 the
@@ -487,7 +487,7 @@ Partial Public Class frmRslt
         Loop While (f <= 1)
     End Sub
 
-    Private Sub Set_Grid_Gk_Rn_Data_hg_s(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal p As Integer)
+    Private Sub Set_Grid_Gk_Rn_Data_hg_s(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal p As Integer)
         Dim f As Integer = 0
         Do
             ' A positive HTK.Kei shows the f'srd rows and dashes out the Vrcd rows. Otherwise it

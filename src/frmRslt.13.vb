@@ -388,10 +388,10 @@ Partial Public Class frmRslt
         Handles Cmb_EdR100.KeyPress, _
                 Cmb_EdR101.KeyPress
         Dim i As Integer
-        Dim cmb As GARDENIA_ComboBox
+        Dim cmb As AEC_ComboBox
 
 
-        cmb = CType(sender, GARDENIA_ComboBox)
+        cmb = CType(sender, AEC_ComboBox)
 
         i = Val(Mid(cmb.Name, 10, 1))
         If e.KeyChar = vbCr Then
@@ -407,11 +407,11 @@ Partial Public Class frmRslt
         Dim tmRet As Integer
         Dim iRow As Integer
         Dim ikk As Integer
-        Dim Cmb_2 As GARDENIA_ComboBox
+        Dim Cmb_2 As AEC_ComboBox
 
         Dim icurrentRow As Integer
 
-        Cmb_2 = CType(sender, GARDENIA_ComboBox)
+        Cmb_2 = CType(sender, AEC_ComboBox)
         icurrentRow = CInt(Val(Mid(Cmb_2.Name, 10, 1)))
         tmRet = HRet
         iRow = CInt((HGyo - 1) / 2)
@@ -480,9 +480,9 @@ Partial Public Class frmRslt
         Handles Cmb_EdS010.KeyPress, _
                 Cmb_EdS011.KeyPress
         Dim i As Integer
-        Dim cmb As GARDENIA_ComboBox
+        Dim cmb As AEC_ComboBox
 
-        cmb = CType(sender, GARDENIA_ComboBox)
+        cmb = CType(sender, AEC_ComboBox)
 
         i = Val(Mid(cmb.Name, 10, 1))
 
@@ -565,9 +565,9 @@ Partial Public Class frmRslt
         Handles Cmb_EdR110.KeyPress, _
                 Cmb_EdR111.KeyPress
         Dim i As Integer
-        Dim cmb As GARDENIA_ComboBox
+        Dim cmb As AEC_ComboBox
 
-        cmb = CType(sender, GARDENIA_ComboBox)
+        cmb = CType(sender, AEC_ComboBox)
 
         i = Val(Mid(cmb.Name, 10, 1))
 
@@ -584,11 +584,11 @@ Partial Public Class frmRslt
         Dim tmRet As Integer
         Dim iRow As Integer
         Dim ikk As Integer
-        Dim Cmb_2 As GARDENIA_ComboBox
+        Dim Cmb_2 As AEC_ComboBox
 
         Dim icurrentRow As Integer
 
-        Cmb_2 = CType(sender, GARDENIA_ComboBox)
+        Cmb_2 = CType(sender, AEC_ComboBox)
         icurrentRow = CInt(Val(Mid(Cmb_2.Name, 10, 1)))
         tmRet = HRet
         iRow = CInt((HGyo - 1) / 2)
@@ -653,11 +653,11 @@ Partial Public Class frmRslt
         Dim tmRet As Integer
         Dim iRow As Integer
         Dim ikk As Integer
-        Dim Cmb_2 As GARDENIA_ComboBox
+        Dim Cmb_2 As AEC_ComboBox
 
         Dim icurrentRow As Integer
 
-        Cmb_2 = CType(sender, GARDENIA_ComboBox)
+        Cmb_2 = CType(sender, AEC_ComboBox)
         icurrentRow = CInt(Val(Mid(Cmb_2.Name, 10, 1)))
         tmRet = HRet
         iRow = CInt((HGyo - 1) / 2)
@@ -725,9 +725,9 @@ Partial Public Class frmRslt
         Dim ikk As Integer
 
         Dim icurrentRow As Integer
-        Dim cmb As GARDENIA_ComboBox
+        Dim cmb As AEC_ComboBox
 
-        cmb = CType(sender, GARDENIA_ComboBox)
+        cmb = CType(sender, AEC_ComboBox)
 
         icurrentRow = CInt(Val(Mid(cmb.Name, 10, 1)))
         tmRet = HRet
@@ -796,9 +796,9 @@ Partial Public Class frmRslt
         Dim iRow As Integer
         Dim ikk As Integer
         Dim icurrentRow As Integer
-        Dim cmb As GARDENIA_ComboBox
+        Dim cmb As AEC_ComboBox
 
-        cmb = CType(sender, GARDENIA_ComboBox)
+        cmb = CType(sender, AEC_ComboBox)
         icurrentRow = CInt(Val(Mid(cmb.Name, 10, 1)))
         tmRet = HRet
         iRow = CInt((HGyo - 1) / 2)

@@ -3,21 +3,21 @@ Partial Class frmRslt
 
     Friend WithEvents Pic_Hr010 As System.Windows.Forms.PictureBox
     Friend WithEvents Pnl_Hr004 As System.Windows.Forms.Panel
-    Friend WithEvents GridofGnk_Rn005 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Rn005 As TALLALOR.AEC_GRID
     Friend WithEvents Gpb_gm101 As System.Windows.Forms.GroupBox
     Friend WithEvents Pnl_Hr002 As System.Windows.Forms.Panel
-    Friend WithEvents GridofGnk_Rn003 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Rn003 As TALLALOR.AEC_GRID
     Friend WithEvents Pnl_Hr003 As System.Windows.Forms.Panel
-    Friend WithEvents GridofGnk_Rn004 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Rn004 As TALLALOR.AEC_GRID
     Friend WithEvents Gpb_gm100 As System.Windows.Forms.GroupBox
     Friend WithEvents Pnl_Hr000 As System.Windows.Forms.Panel
-    Friend WithEvents GridofGnk_Rn000 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Rn000 As TALLALOR.AEC_GRID
     Friend WithEvents Pnl_Hr001 As System.Windows.Forms.Panel
-    Friend WithEvents GridofGnk_Rn001 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Rn001 As TALLALOR.AEC_GRID
     Friend WithEvents Panel19 As System.Windows.Forms.Panel
-    Friend WithEvents Cmb_EdR010 As TALLALOR.GARDENIA_ComboBox
-    Friend WithEvents Cmb_EdR000 As TALLALOR.GARDENIA_ComboBox
-    Friend WithEvents GridofTK_RnH00 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents Cmb_EdR010 As TALLALOR.AEC_ComboBox
+    Friend WithEvents Cmb_EdR000 As TALLALOR.AEC_ComboBox
+    Friend WithEvents GridofTK_RnH00 As TALLALOR.AEC_GRID
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Txt_EdR000 As System.Windows.Forms.TextBox
     Friend WithEvents Cmb_Rn000 As System.Windows.Forms.ComboBox
@@ -25,17 +25,17 @@ Partial Class frmRslt
     Friend WithEvents Btn_HR101 As System.Windows.Forms.Button
     Friend WithEvents Btn_HR102 As System.Windows.Forms.Button
     Friend WithEvents Btn_HR103 As System.Windows.Forms.Button
-    Friend WithEvents GridofTK_Rn00 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofTK_Rn00 As TALLALOR.AEC_GRID
     Friend WithEvents Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column4 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Gpb_gm113 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents GridofGnk_Rn107 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Rn107 As TALLALOR.AEC_GRID
     Friend WithEvents Panel7 As System.Windows.Forms.Panel
-    Friend WithEvents GridofGnk_Rn108 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Rn108 As TALLALOR.AEC_GRID
     Friend WithEvents Gpb_gm112 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel13 As System.Windows.Forms.Panel
-    Friend WithEvents GridofGnk_Rn106 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Rn106 As TALLALOR.AEC_GRID
     Friend WithEvents Lbl_Hr011 As System.Windows.Forms.Label
     Friend WithEvents Lbl_Cn011 As System.Windows.Forms.Label
     Friend WithEvents Pnl_Cl011 As System.Windows.Forms.Panel
@@ -45,20 +45,20 @@ Partial Class frmRslt
     Friend WithEvents Label176 As System.Windows.Forms.Label
     Friend WithEvents Pic_Hr011 As System.Windows.Forms.PictureBox
     Friend WithEvents Panel27 As System.Windows.Forms.Panel
-    Friend WithEvents GridofGnk_Rn105 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Rn105 As TALLALOR.AEC_GRID
     Friend WithEvents Gpb_gm111 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel47 As System.Windows.Forms.Panel
-    Friend WithEvents GridofGnk_Rn103 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Rn103 As TALLALOR.AEC_GRID
     Friend WithEvents Panel77 As System.Windows.Forms.Panel
-    Friend WithEvents GridofGnk_Rn104 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Rn104 As TALLALOR.AEC_GRID
     Friend WithEvents Gpb_gm110 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel87 As System.Windows.Forms.Panel
-    Friend WithEvents GridofGnk_Rn100 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Rn100 As TALLALOR.AEC_GRID
     Friend WithEvents Panel94 As System.Windows.Forms.Panel
-    Friend WithEvents GridofGnk_Rn101 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Rn101 As TALLALOR.AEC_GRID
     Friend WithEvents Panel103 As System.Windows.Forms.Panel
-    Friend WithEvents Cmb_EdR011 As TALLALOR.GARDENIA_ComboBox
-    Friend WithEvents Cmb_EdR001 As TALLALOR.GARDENIA_ComboBox
-    Friend WithEvents GridofTK_RnH01 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents Cmb_EdR011 As TALLALOR.AEC_ComboBox
+    Friend WithEvents Cmb_EdR001 As TALLALOR.AEC_ComboBox
+    Friend WithEvents GridofTK_RnH01 As TALLALOR.AEC_GRID
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class

@@ -2,7 +2,7 @@ Partial Class frmRslt
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents Panel283 As System.Windows.Forms.Panel
-    Friend WithEvents GridofGnk_Yk000 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Yk000 As TALLALOR.AEC_GRID
     Friend WithEvents Panel278 As System.Windows.Forms.Panel
     Friend WithEvents Cmb_Yk000 As System.Windows.Forms.ComboBox
     Friend WithEvents Btn_HR300 As System.Windows.Forms.Button
@@ -21,21 +21,21 @@ Partial Class frmRslt
     Friend WithEvents Panel282 As System.Windows.Forms.Panel
     Friend WithEvents Label555 As System.Windows.Forms.Label
     Friend WithEvents Label556 As System.Windows.Forms.Label
-    Friend WithEvents GridofTK_Yk00 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofTK_Yk00 As TALLALOR.AEC_GRID
     Friend WithEvents DataGridViewTextBoxColumn15 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn16 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Tab_P031 As System.Windows.Forms.TabPage
     Friend WithEvents Panel290 As System.Windows.Forms.Panel
-    Friend WithEvents GridofGnk_Yk101 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Yk101 As TALLALOR.AEC_GRID
     Friend WithEvents Panel318 As System.Windows.Forms.Panel
-    Friend WithEvents GridofGnk_Yk100 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Yk100 As TALLALOR.AEC_GRID
     Friend WithEvents Panel323 As System.Windows.Forms.Panel
     Friend WithEvents Cmb_Yk001 As System.Windows.Forms.ComboBox
     Friend WithEvents Btn_HR310 As System.Windows.Forms.Button
     Friend WithEvents Btn_HR311 As System.Windows.Forms.Button
     Friend WithEvents Btn_HR312 As System.Windows.Forms.Button
     Friend WithEvents Btn_HR313 As System.Windows.Forms.Button
-    Friend WithEvents GridofTK_Yk01 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofTK_Yk01 As TALLALOR.AEC_GRID
     Friend WithEvents DataGridViewTextBoxColumn14 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Pnl_gmBase As System.Windows.Forms.Panel
@@ -52,14 +52,14 @@ Partial Class frmRslt
     Friend WithEvents Btn_gm011 As System.Windows.Forms.Button
     Friend WithEvents Cmb_gm001 As System.Windows.Forms.ComboBox
     Friend WithEvents Btn_gm010 As System.Windows.Forms.Button
-    Friend WithEvents GridofGnk_Uk002 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Uk002 As TALLALOR.AEC_GRID
     Friend WithEvents Tab_P001 As System.Windows.Forms.TabPage
     Friend WithEvents Gpb_gm013 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel172 As System.Windows.Forms.Panel
-    Friend WithEvents GridofGnk_Uk107 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Uk107 As TALLALOR.AEC_GRID
     Friend WithEvents Panel344 As System.Windows.Forms.Panel
-    Friend WithEvents GridofGnk_Uk108 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Uk108 As TALLALOR.AEC_GRID
     Friend WithEvents Gpb_gm012 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel350 As System.Windows.Forms.Panel
-    Friend WithEvents GridofGnk_Uk106 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofGnk_Uk106 As TALLALOR.AEC_GRID
 End Class

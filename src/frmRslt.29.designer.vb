@@ -1,13 +1,13 @@
 Partial Class frmRslt
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents GridofGnk_Sr003 As GARDENIA_GRID
+    Friend WithEvents GridofGnk_Sr003 As AEC_GRID
     Friend WithEvents Panel414 As Panel
-    Friend WithEvents GridofGnk_Sr004 As GARDENIA_GRID
+    Friend WithEvents GridofGnk_Sr004 As AEC_GRID
     Friend WithEvents Panel420 As Panel
-    Friend WithEvents Cmb_EdR110 As TALLALOR.GARDENIA_ComboBox
-    Friend WithEvents Cmb_EdR100 As TALLALOR.GARDENIA_ComboBox
-    Friend WithEvents GridofTK_SrH00 As GARDENIA_GRID
+    Friend WithEvents Cmb_EdR110 As TALLALOR.AEC_ComboBox
+    Friend WithEvents Cmb_EdR100 As TALLALOR.AEC_ComboBox
+    Friend WithEvents GridofTK_SrH00 As AEC_GRID
     Friend WithEvents DataGridViewTextBoxColumn21 As DataGridViewTextBoxColumn
     Friend WithEvents Txt_EdR100 As TextBox
     Friend WithEvents Cmb_Sr000 As ComboBox
@@ -15,18 +15,18 @@ Partial Class frmRslt
     Friend WithEvents Btn_HR401 As Button
     Friend WithEvents Btn_HR402 As Button
     Friend WithEvents Btn_HR403 As Button
-    Friend WithEvents GridofTK_Sr00 As GARDENIA_GRID
+    Friend WithEvents GridofTK_Sr00 As AEC_GRID
     Friend WithEvents DataGridViewTextBoxColumn22 As DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn23 As DataGridViewTextBoxColumn
     Friend WithEvents Tab_P013 As TabPage
     Friend WithEvents Gpb_gm233 As GroupBox
     Friend WithEvents Panel429 As Panel
-    Friend WithEvents GridofGnk_Sr107 As GARDENIA_GRID
+    Friend WithEvents GridofGnk_Sr107 As AEC_GRID
     Friend WithEvents Panel435 As Panel
-    Friend WithEvents GridofGnk_Sr108 As GARDENIA_GRID
+    Friend WithEvents GridofGnk_Sr108 As AEC_GRID
     Friend WithEvents Gpb_gm232 As GroupBox
     Friend WithEvents Panel441 As Panel
-    Friend WithEvents GridofGnk_Sr106 As GARDENIA_GRID
+    Friend WithEvents GridofGnk_Sr106 As AEC_GRID
     Friend WithEvents Lbl_Hr031 As Label
     Friend WithEvents Lbl_Cn031 As Label
     Friend WithEvents Pnl_Cl031 As Panel
@@ -36,16 +36,16 @@ Partial Class frmRslt
     Friend WithEvents Label861 As Label
     Friend WithEvents Pic_Hr031 As PictureBox
     Friend WithEvents Panel447 As Panel
-    Friend WithEvents GridofGnk_Sr105 As GARDENIA_GRID
+    Friend WithEvents GridofGnk_Sr105 As AEC_GRID
     Friend WithEvents Gpb_gm231 As GroupBox
     Friend WithEvents Panel452 As Panel
-    Friend WithEvents GridofGnk_Sr103 As GARDENIA_GRID
+    Friend WithEvents GridofGnk_Sr103 As AEC_GRID
     Friend WithEvents Panel458 As Panel
-    Friend WithEvents GridofGnk_Sr104 As GARDENIA_GRID
+    Friend WithEvents GridofGnk_Sr104 As AEC_GRID
     Friend WithEvents Panel464 As Panel
-    Friend WithEvents Cmb_EdR111 As GARDENIA_ComboBox
-    Friend WithEvents Cmb_EdR101 As GARDENIA_ComboBox
-    Friend WithEvents GridofTK_SrH01 As GARDENIA_GRID
+    Friend WithEvents Cmb_EdR111 As AEC_ComboBox
+    Friend WithEvents Cmb_EdR101 As AEC_ComboBox
+    Friend WithEvents GridofTK_SrH01 As AEC_GRID
     Friend WithEvents DataGridViewTextBoxColumn24 As DataGridViewTextBoxColumn
     Friend WithEvents Txt_EdR101 As TextBox
     Friend WithEvents Cmb_Sr001 As ComboBox
@@ -53,5 +53,5 @@ Partial Class frmRslt
     Friend WithEvents Btn_HR411 As Button
     Friend WithEvents Btn_HR412 As Button
     Friend WithEvents Btn_HR413 As Button
-    Friend WithEvents GridofTK_Sr01 As GARDENIA_GRID
+    Friend WithEvents GridofTK_Sr01 As AEC_GRID
 End Class

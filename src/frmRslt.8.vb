@@ -176,7 +176,7 @@ Partial Public Class frmRslt
     End Sub
 
 
-    Private Sub Set_Grid_TK_Hr(ByVal Grid As GARDENIA_GRID, ByVal sw As Integer)
+    Private Sub Set_Grid_TK_Hr(ByVal Grid As AEC_GRID, ByVal sw As Integer)
         Dim j As Integer
         Dim h, w As Single
 
@@ -241,7 +241,7 @@ Partial Public Class frmRslt
     ''' <summary>
     ''' This is a one-row grid with no headers. The height is 1+22=23 and each column is 140 wide.
     ''' </summary>
-    Private Sub Set_Grid_TK_Hr_Hky(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_TK_Hr_Hky(ByVal Grid As AEC_GRID)
         Dim j As Integer
         Dim h, w As Single
 
@@ -287,7 +287,7 @@ Partial Public Class frmRslt
     ''' Column 0 is the upper side and column 1 the lower side. Row 0 holds m_dy. Rows 2j+1 and 2j+2
     ''' hold DKEI and TKDN for layer j, so the 7-row grid allows at most 3 layers (TKDan ≤ 3).
     ''' </summary>
-    Private Sub Set_Grid_TK_Uk_Data(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal p As Integer)                                         '解析モデル
+    Private Sub Set_Grid_TK_Uk_Data(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal p As Integer)                                         '解析モデル
 
         Dim j, k As Integer
 
@@ -329,7 +329,7 @@ Partial Public Class frmRslt
 
     End Sub
 
-    Private Sub Set_Grid_TK_Rn_Data(ByVal Grid As GARDENIA_GRID, ByVal n As Integer)                                         '解析モデル
+    Private Sub Set_Grid_TK_Rn_Data(ByVal Grid As AEC_GRID, ByVal n As Integer)                                         '解析モデル
         Dim j, k As Integer
 
         Dim Chk As Integer
@@ -372,7 +372,7 @@ Partial Public Class frmRslt
 
     End Sub
 
-    Private Sub Set_Grid_TK_Sk_Data(ByVal Grid As GARDENIA_GRID, ByVal n As Integer)                                         '解析モデル
+    Private Sub Set_Grid_TK_Sk_Data(ByVal Grid As AEC_GRID, ByVal n As Integer)                                         '解析モデル
         Dim k As Integer
 
         '鉛直部材の構成
@@ -397,7 +397,7 @@ Partial Public Class frmRslt
 
     End Sub
 
-    Private Sub Set_Grid_TK_Sr_Data(ByVal Grid As GARDENIA_GRID, ByVal n As Integer)                                         '解析モデル
+    Private Sub Set_Grid_TK_Sr_Data(ByVal Grid As AEC_GRID, ByVal n As Integer)                                         '解析モデル
 
         Dim k As Integer
         Dim Chk As Integer
@@ -452,7 +452,7 @@ Partial Public Class frmRslt
 
     End Sub
 
-    Private Sub Set_Grid_TK_Yk_Data(ByVal Grid As GARDENIA_GRID, ByVal m As Integer, ByVal n As Integer, ByVal p As Integer)                                         '解析モデル
+    Private Sub Set_Grid_TK_Yk_Data(ByVal Grid As AEC_GRID, ByVal m As Integer, ByVal n As Integer, ByVal p As Integer)                                         '解析モデル
 
         Dim k As Integer
 
@@ -474,7 +474,7 @@ Partial Public Class frmRslt
 
     End Sub
 
-    Private Sub Set_Grid_HTK_Uk_Data(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal p As Integer)  '解析モデル
+    Private Sub Set_Grid_HTK_Uk_Data(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal p As Integer)  '解析モデル
 
         Grid.Rows(0).Cells(0).Value = Format(Uke.jbp(n).Uk(p).HTK.Kei, "##0")
         Grid.Rows(0).Cells(0).ReadOnly = True
@@ -495,7 +495,7 @@ Partial Public Class frmRslt
 
     End Sub
 
-    Private Sub Set_Grid_HTK_Rn_Data(ByVal Grid As GARDENIA_GRID, ByVal n As Integer)  '解析モデル
+    Private Sub Set_Grid_HTK_Rn_Data(ByVal Grid As AEC_GRID, ByVal n As Integer)  '解析モデル
 
         Grid.Rows(0).Cells(0).Value = Format(Syk.jbp(n).Sk.HTK.Kei, "##0")
         Grid.Rows(0).Cells(0).ReadOnly = True
@@ -523,7 +523,7 @@ Partial Public Class frmRslt
     ''' Chkr=(1,0) gives 1, shown as NG. Chks=(0,-1) gives 0, shown as OK. Chks=(-1,-2) gives -3,
     ''' shown in the reference colour.
     ''' </summary>
-    Private Sub Set_Grid_HTK_Sk_Data(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal sw As Integer)  '解析モデル
+    Private Sub Set_Grid_HTK_Sk_Data(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal sw As Integer)  '解析モデル
         Dim j, k As Integer
         Dim Chk As Integer = 0
         Dim Chks(1) As Integer

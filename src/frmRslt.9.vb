@@ -9,7 +9,7 @@ Partial Class frmRslt
     ''' read-only cells. It must run before Set_Grid_Gk_Uk_Data, which writes to rows and cells by
     ''' fixed position.
     ''' </summary>
-    Private Sub Set_Grid_Gk_Uk(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer)
+    Private Sub Set_Grid_Gk_Uk(ByVal Grid As AEC_GRID, ByVal Index As Integer)
         Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
 
@@ -183,7 +183,7 @@ Partial Class frmRslt
     ''' laid out by Set_Grid_Gk_Uk with the same Index, because each routine writes to fixed row
     ''' positions.
     ''' </summary>
-    Private Sub Set_Grid_Gk_Uk_Data(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer, ByVal n As Integer, ByVal p As Integer)
+    Private Sub Set_Grid_Gk_Uk_Data(ByVal Grid As AEC_GRID, ByVal Index As Integer, ByVal n As Integer, ByVal p As Integer)
         Dim i As Integer
         Dim j As Integer
         '
@@ -266,7 +266,7 @@ Partial Class frmRslt
     ''' 1→ 曲げ耐力Mu (kN･m)
     ''' 2→ γi・Md/Mu
     ''' </remarks>
-    Private Sub Set_Grid_Gk_Uk_Data_eg_m(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal p As Integer)
+    Private Sub Set_Grid_Gk_Uk_Data_eg_m(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal p As Integer)
         Dim z As Integer
         Dim j As Integer
         Dim k As Integer
@@ -314,7 +314,7 @@ Partial Class frmRslt
     End Sub
 
     '---------------------------------------------------------------------------------------------------
-    Private Sub Set_Grid_Gk_Uk_Data_eg_s1(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal p As Integer)
+    Private Sub Set_Grid_Gk_Uk_Data_eg_s1(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal p As Integer)
         Dim z As Integer
         Dim j As Integer
         Dim k As Integer
@@ -357,7 +357,7 @@ Partial Class frmRslt
         Next k
     End Sub
     '---------------------------------------------------------------------------------------------------
-    Private Sub Set_Grid_Gk_Uk_Data_eg_s2(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal p As Integer)
+    Private Sub Set_Grid_Gk_Uk_Data_eg_s2(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal p As Integer)
 
         Dim z As Integer
         Dim k As Integer
@@ -387,7 +387,7 @@ Partial Class frmRslt
     End Sub
     '---------------------------------------------------------------------------------------------------
 
-    Private Sub Set_Grid_Gk_Uk_Data_sg_m(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal p As Integer)
+    Private Sub Set_Grid_Gk_Uk_Data_sg_m(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal p As Integer)
         Dim z As Integer
         Dim j As Integer
         Dim k As Integer
@@ -424,7 +424,7 @@ Partial Class frmRslt
     End Sub
 
     '---------------------------------------------------------------------------------------------------
-    Private Sub Set_Grid_Gk_Uk_Data_sg_s(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal p As Integer)
+    Private Sub Set_Grid_Gk_Uk_Data_sg_s(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal p As Integer)
         Dim z As Integer
         Dim j As Integer
         Dim k As Integer
@@ -499,7 +499,7 @@ Partial Class frmRslt
 
     End Sub
 
-    Private Sub Set_Grid_Gk_Uk_Data_kg_y(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_Gk_Uk_Data_kg_y(ByVal Grid As AEC_GRID)
         Dim i As Integer
 
         i = 0
@@ -512,7 +512,7 @@ Partial Class frmRslt
 
     End Sub
 
-    Private Sub Set_Grid_Gk_Uk_Data_kg_c(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal p As Integer)
+    Private Sub Set_Grid_Gk_Uk_Data_kg_c(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal p As Integer)
         Dim i As Integer
         Dim Ret As Integer
 
@@ -552,7 +552,7 @@ Partial Class frmRslt
     End Sub
 
     '---------------------------------------------------------------------------------------------------
-    Private Sub Set_Grid_Gk_Uk_Data_hg_m(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal p As Integer)
+    Private Sub Set_Grid_Gk_Uk_Data_hg_m(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal p As Integer)
 
         Dim k As Integer
         Dim z As Integer
@@ -590,7 +590,7 @@ Partial Class frmRslt
     End Sub
 
     '---------------------------------------------------------------------------------------------------
-    Private Sub Set_Grid_Gk_Uk_Data_hg_s(ByVal Grid As GARDENIA_GRID, ByVal n As Integer, ByVal p As Integer)
+    Private Sub Set_Grid_Gk_Uk_Data_hg_s(ByVal Grid As AEC_GRID, ByVal n As Integer, ByVal p As Integer)
         Dim k As Integer
         Dim z As Integer
 

@@ -353,26 +353,26 @@ Partial Public Class frmRslt
     ''' </summary>
     Private Cmb_HR_gm(,) As ComboBox 'HR_gm|C^z
     ''' <summary>
-    ''' One As clause types all four names, so each is a 1-D GARDENIA_GRID array, Nothing until
+    ''' One As clause types all four names, so each is a 1-D AEC_GRID array, Nothing until
     ''' created.
     ''' </summary>
-    Private GridofTK_Uk(), GridofTK_Rn(), GridofTK_Sr(), GridofTK_Sk() As GARDENIA_GRID
+    Private GridofTK_Uk(), GridofTK_Rn(), GridofTK_Sr(), GridofTK_Sk() As AEC_GRID
     '^[vkOX|C^z(I120, 130, 220, 230)
-    Private GridofTK_Yk(,) As GARDENIA_GRID '^[vkOX|C^z(110, 180, 240, 290)
+    Private GridofTK_Yk(,) As AEC_GRID '^[vkOX|C^z(110, 180, 240, 290)
     ''' <summary>
     ''' These are four H-grid arrays, 1-D and sharing one As clause. There is no Yk member.
     ''' </summary>
-    Private GridofHTK_Uk(), GridofHTK_Rn(), GridofHTK_Sr(), GridofHTK_Sk() As GARDENIA_GRID
+    Private GridofHTK_Uk(), GridofHTK_Rn(), GridofHTK_Sr(), GridofHTK_Sk() As AEC_GRID
     '^[vkO(H)Q|C^z(130, 18, 22, 26)
-    Private GridofGnk_Uk(,), GridofGnk_Rn(,), GridofGnk_Sr(,), GridofGnk_Sk(,) As GARDENIA_GRID
+    Private GridofGnk_Uk(,), GridofGnk_Rn(,), GridofGnk_Sr(,), GridofGnk_Sk(,) As AEC_GRID
     '^[vkO(s)Q|C^zi108, 1013, 1017, 1021j
-    Private GridofGnk_Yk(,,) As GARDENIA_GRID '^[vkO(y)Q|C^zi10, 17, 111, 124)
+    Private GridofGnk_Yk(,,) As AEC_GRID '^[vkO(y)Q|C^zi10, 17, 111, 124)
     ''' <summary>
     ''' These are 1-D TextBox arrays for Uk, Rn, Sr and Sk only, typed by one shared As clause.
     ''' </summary>
     Private Txt_EdtUk(), Txt_EdtRn(), Txt_EdtSr(), Txt_EdtSk() As TextBox
     'sǗpeLXg{bNX|C^^[vkOzԁj(19, 15, 21, 25)
-    Private Cmb_EdtUk(,), Cmb_EdtRn(,), Cmb_EdtSr(,), Cmb_EdtSk(,) As GARDENIA_ComboBox
+    Private Cmb_EdtUk(,), Cmb_EdtRn(,), Cmb_EdtSr(,), Cmb_EdtSk(,) As AEC_ComboBox
     'sǗpR{{bNX|C^^[vkOzs̏z(19, 15, 21, 25)
     Private Lbl_Hr(,), Lbl_Cn(,) As Label, Pic_Hr(,) As PictureBox
     'L\XxɁAPictureBox|C^(1xɕ1)(1)

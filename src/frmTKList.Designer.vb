@@ -50,8 +50,8 @@ Partial Class frmTKList
         Me.Pic_gm00 = New System.Windows.Forms.PictureBox()
         Me.Pic_gm01 = New System.Windows.Forms.PictureBox()
         Me.Panel2 = New System.Windows.Forms.Panel()
-        Me.GridofTKLpc00 = New GARDENIA_GRID()
-        Me.GridofTKLpc01 = New GARDENIA_GRID()
+        Me.GridofTKLpc00 = New AEC_GRID()
+        Me.GridofTKLpc01 = New AEC_GRID()
         Me.Bt_Help0000 = New System.Windows.Forms.Button()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
         Me.GroupBox10 = New System.Windows.Forms.GroupBox()
@@ -103,7 +103,7 @@ Partial Class frmTKList
         Me.Bt_OK1 = New System.Windows.Forms.Button()
         Me.Bt_Cancel1 = New System.Windows.Forms.Button()
         Me.Panel3 = New System.Windows.Forms.Panel()
-        Me.GridofTKLst = New GARDENIA_GRID()
+        Me.GridofTKLst = New AEC_GRID()
         Me.Bt_Help0001 = New System.Windows.Forms.Button()
         Me.Pnl_gm002 = New System.Windows.Forms.Panel()
         Me.GroupBox9 = New System.Windows.Forms.GroupBox()
@@ -321,30 +321,30 @@ Partial Class frmTKList
         '
         'GridofTKLpc00
         '
-        Me.GridofTKLpc00.GARDENIA_Cell_Col_Flg = True
-        Me.GridofTKLpc00.GARDENIA_Cell_EditFlg = True
-        Me.GridofTKLpc00.GARDENIA_Cell_MAX_Value = 0
-        Me.GridofTKLpc00.GARDENIA_Cell_MIN_Value = 0
-        Me.GridofTKLpc00.GARDENIA_CellBackColorNotEdit = System.Drawing.Color.LightGray
-        Me.GridofTKLpc00.GARDENIA_CellColorCheckOn = System.Drawing.Color.LightGreen
-        Me.GridofTKLpc00.GARDENIA_CellForeColorNotEdit = System.Drawing.Color.Black
-        Me.GridofTKLpc00.GARDENIA_CellPst_ReadOnlyFlg = False
-        Me.GridofTKLpc00.GARDENIA_EnterFlg = False
-        Me.GridofTKLpc00.GARDENIA_GridName = ""
-        Me.GridofTKLpc00.GARDENIA_Gyo_CFlg = False
-        Me.GridofTKLpc00.GARDENIA_Gyo_Nmax = 0
-        Me.GridofTKLpc00.GARDENIA_HelpMsgCtl = Nothing
-        Me.GridofTKLpc00.GARDENIA_HelpMsgFlag = False
-        Me.GridofTKLpc00.Gardenia_Img_Click_Flg = True
-        Me.GridofTKLpc00.GARDENIA_Img_Enb_Change = 0
-        Me.GridofTKLpc00.GARDENIA_KeyCmdDelFlg = False
-        Me.GridofTKLpc00.GARDENIA_LeaveEv_Flg = 0
-        Me.GridofTKLpc00.GARDENIA_LineMenuFlag = False
-        Me.GridofTKLpc00.GARDENIA_LineNoFlag = False
-        Me.GridofTKLpc00.GARDENIA_ReadOnly_Flg = False
-        Me.GridofTKLpc00.GARDENIA_RowCount = 0
-        Me.GridofTKLpc00.GARDENIA_SelectCellColor_Flg = False
-        Me.GridofTKLpc00.GARDENIA_Txt_Enb_Change = 0
+        Me.GridofTKLpc00.AEC_Cell_Col_Flg = True
+        Me.GridofTKLpc00.AEC_Cell_EditFlg = True
+        Me.GridofTKLpc00.AEC_Cell_MAX_Value = 0
+        Me.GridofTKLpc00.AEC_Cell_MIN_Value = 0
+        Me.GridofTKLpc00.AEC_CellBackColorNotEdit = System.Drawing.Color.LightGray
+        Me.GridofTKLpc00.AEC_CellColorCheckOn = System.Drawing.Color.LightGreen
+        Me.GridofTKLpc00.AEC_CellForeColorNotEdit = System.Drawing.Color.Black
+        Me.GridofTKLpc00.AEC_CellPst_ReadOnlyFlg = False
+        Me.GridofTKLpc00.AEC_EnterFlg = False
+        Me.GridofTKLpc00.AEC_GridName = ""
+        Me.GridofTKLpc00.AEC_Gyo_CFlg = False
+        Me.GridofTKLpc00.AEC_Gyo_Nmax = 0
+        Me.GridofTKLpc00.AEC_HelpMsgCtl = Nothing
+        Me.GridofTKLpc00.AEC_HelpMsgFlag = False
+        Me.GridofTKLpc00.Aec_Img_Click_Flg = True
+        Me.GridofTKLpc00.AEC_Img_Enb_Change = 0
+        Me.GridofTKLpc00.AEC_KeyCmdDelFlg = False
+        Me.GridofTKLpc00.AEC_LeaveEv_Flg = 0
+        Me.GridofTKLpc00.AEC_LineMenuFlag = False
+        Me.GridofTKLpc00.AEC_LineNoFlag = False
+        Me.GridofTKLpc00.AEC_ReadOnly_Flg = False
+        Me.GridofTKLpc00.AEC_RowCount = 0
+        Me.GridofTKLpc00.AEC_SelectCellColor_Flg = False
+        Me.GridofTKLpc00.AEC_Txt_Enb_Change = 0
         Me.GridofTKLpc00.AllowUserToAddRows = False
         Me.GridofTKLpc00.AllowUserToDeleteRows = False
         Me.GridofTKLpc00.AllowUserToResizeColumns = False
@@ -386,30 +386,30 @@ Partial Class frmTKList
         '
         'GridofTKLpc01
         '
-        Me.GridofTKLpc01.GARDENIA_Cell_Col_Flg = True
-        Me.GridofTKLpc01.GARDENIA_Cell_EditFlg = True
-        Me.GridofTKLpc01.GARDENIA_Cell_MAX_Value = 0
-        Me.GridofTKLpc01.GARDENIA_Cell_MIN_Value = 0
-        Me.GridofTKLpc01.GARDENIA_CellBackColorNotEdit = System.Drawing.Color.LightGray
-        Me.GridofTKLpc01.GARDENIA_CellColorCheckOn = System.Drawing.Color.LightGreen
-        Me.GridofTKLpc01.GARDENIA_CellForeColorNotEdit = System.Drawing.Color.Black
-        Me.GridofTKLpc01.GARDENIA_CellPst_ReadOnlyFlg = False
-        Me.GridofTKLpc01.GARDENIA_EnterFlg = False
-        Me.GridofTKLpc01.GARDENIA_GridName = ""
-        Me.GridofTKLpc01.GARDENIA_Gyo_CFlg = False
-        Me.GridofTKLpc01.GARDENIA_Gyo_Nmax = 0
-        Me.GridofTKLpc01.GARDENIA_HelpMsgCtl = Nothing
-        Me.GridofTKLpc01.GARDENIA_HelpMsgFlag = False
-        Me.GridofTKLpc01.Gardenia_Img_Click_Flg = True
-        Me.GridofTKLpc01.GARDENIA_Img_Enb_Change = 0
-        Me.GridofTKLpc01.GARDENIA_KeyCmdDelFlg = False
-        Me.GridofTKLpc01.GARDENIA_LeaveEv_Flg = 0
-        Me.GridofTKLpc01.GARDENIA_LineMenuFlag = False
-        Me.GridofTKLpc01.GARDENIA_LineNoFlag = False
-        Me.GridofTKLpc01.GARDENIA_ReadOnly_Flg = False
-        Me.GridofTKLpc01.GARDENIA_RowCount = 0
-        Me.GridofTKLpc01.GARDENIA_SelectCellColor_Flg = False
-        Me.GridofTKLpc01.GARDENIA_Txt_Enb_Change = 0
+        Me.GridofTKLpc01.AEC_Cell_Col_Flg = True
+        Me.GridofTKLpc01.AEC_Cell_EditFlg = True
+        Me.GridofTKLpc01.AEC_Cell_MAX_Value = 0
+        Me.GridofTKLpc01.AEC_Cell_MIN_Value = 0
+        Me.GridofTKLpc01.AEC_CellBackColorNotEdit = System.Drawing.Color.LightGray
+        Me.GridofTKLpc01.AEC_CellColorCheckOn = System.Drawing.Color.LightGreen
+        Me.GridofTKLpc01.AEC_CellForeColorNotEdit = System.Drawing.Color.Black
+        Me.GridofTKLpc01.AEC_CellPst_ReadOnlyFlg = False
+        Me.GridofTKLpc01.AEC_EnterFlg = False
+        Me.GridofTKLpc01.AEC_GridName = ""
+        Me.GridofTKLpc01.AEC_Gyo_CFlg = False
+        Me.GridofTKLpc01.AEC_Gyo_Nmax = 0
+        Me.GridofTKLpc01.AEC_HelpMsgCtl = Nothing
+        Me.GridofTKLpc01.AEC_HelpMsgFlag = False
+        Me.GridofTKLpc01.Aec_Img_Click_Flg = True
+        Me.GridofTKLpc01.AEC_Img_Enb_Change = 0
+        Me.GridofTKLpc01.AEC_KeyCmdDelFlg = False
+        Me.GridofTKLpc01.AEC_LeaveEv_Flg = 0
+        Me.GridofTKLpc01.AEC_LineMenuFlag = False
+        Me.GridofTKLpc01.AEC_LineNoFlag = False
+        Me.GridofTKLpc01.AEC_ReadOnly_Flg = False
+        Me.GridofTKLpc01.AEC_RowCount = 0
+        Me.GridofTKLpc01.AEC_SelectCellColor_Flg = False
+        Me.GridofTKLpc01.AEC_Txt_Enb_Change = 0
         Me.GridofTKLpc01.AllowUserToAddRows = False
         Me.GridofTKLpc01.AllowUserToDeleteRows = False
         Me.GridofTKLpc01.AllowUserToResizeColumns = False
@@ -1031,30 +1031,30 @@ Partial Class frmTKList
         '
         'GridofTKLst
         '
-        Me.GridofTKLst.GARDENIA_Cell_Col_Flg = True
-        Me.GridofTKLst.GARDENIA_Cell_EditFlg = True
-        Me.GridofTKLst.GARDENIA_Cell_MAX_Value = 0
-        Me.GridofTKLst.GARDENIA_Cell_MIN_Value = 0
-        Me.GridofTKLst.GARDENIA_CellBackColorNotEdit = System.Drawing.Color.LightGray
-        Me.GridofTKLst.GARDENIA_CellColorCheckOn = System.Drawing.Color.LightGreen
-        Me.GridofTKLst.GARDENIA_CellForeColorNotEdit = System.Drawing.Color.Black
-        Me.GridofTKLst.GARDENIA_CellPst_ReadOnlyFlg = False
-        Me.GridofTKLst.GARDENIA_EnterFlg = False
-        Me.GridofTKLst.GARDENIA_GridName = ""
-        Me.GridofTKLst.GARDENIA_Gyo_CFlg = False
-        Me.GridofTKLst.GARDENIA_Gyo_Nmax = 0
-        Me.GridofTKLst.GARDENIA_HelpMsgCtl = Nothing
-        Me.GridofTKLst.GARDENIA_HelpMsgFlag = False
-        Me.GridofTKLst.Gardenia_Img_Click_Flg = True
-        Me.GridofTKLst.GARDENIA_Img_Enb_Change = 0
-        Me.GridofTKLst.GARDENIA_KeyCmdDelFlg = False
-        Me.GridofTKLst.GARDENIA_LeaveEv_Flg = 0
-        Me.GridofTKLst.GARDENIA_LineMenuFlag = False
-        Me.GridofTKLst.GARDENIA_LineNoFlag = False
-        Me.GridofTKLst.GARDENIA_ReadOnly_Flg = False
-        Me.GridofTKLst.GARDENIA_RowCount = 0
-        Me.GridofTKLst.GARDENIA_SelectCellColor_Flg = False
-        Me.GridofTKLst.GARDENIA_Txt_Enb_Change = 0
+        Me.GridofTKLst.AEC_Cell_Col_Flg = True
+        Me.GridofTKLst.AEC_Cell_EditFlg = True
+        Me.GridofTKLst.AEC_Cell_MAX_Value = 0
+        Me.GridofTKLst.AEC_Cell_MIN_Value = 0
+        Me.GridofTKLst.AEC_CellBackColorNotEdit = System.Drawing.Color.LightGray
+        Me.GridofTKLst.AEC_CellColorCheckOn = System.Drawing.Color.LightGreen
+        Me.GridofTKLst.AEC_CellForeColorNotEdit = System.Drawing.Color.Black
+        Me.GridofTKLst.AEC_CellPst_ReadOnlyFlg = False
+        Me.GridofTKLst.AEC_EnterFlg = False
+        Me.GridofTKLst.AEC_GridName = ""
+        Me.GridofTKLst.AEC_Gyo_CFlg = False
+        Me.GridofTKLst.AEC_Gyo_Nmax = 0
+        Me.GridofTKLst.AEC_HelpMsgCtl = Nothing
+        Me.GridofTKLst.AEC_HelpMsgFlag = False
+        Me.GridofTKLst.Aec_Img_Click_Flg = True
+        Me.GridofTKLst.AEC_Img_Enb_Change = 0
+        Me.GridofTKLst.AEC_KeyCmdDelFlg = False
+        Me.GridofTKLst.AEC_LeaveEv_Flg = 0
+        Me.GridofTKLst.AEC_LineMenuFlag = False
+        Me.GridofTKLst.AEC_LineNoFlag = False
+        Me.GridofTKLst.AEC_ReadOnly_Flg = False
+        Me.GridofTKLst.AEC_RowCount = 0
+        Me.GridofTKLst.AEC_SelectCellColor_Flg = False
+        Me.GridofTKLst.AEC_Txt_Enb_Change = 0
         Me.GridofTKLst.AllowUserToAddRows = False
         Me.GridofTKLst.AllowUserToDeleteRows = False
         Me.GridofTKLst.AllowUserToResizeColumns = False
@@ -1183,7 +1183,7 @@ Partial Class frmTKList
     Friend WithEvents Bt_gm0 As System.Windows.Forms.Button
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
-    Friend WithEvents GridofTKLst As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofTKLst As TALLALOR.AEC_GRID
     Friend WithEvents Tab_C001 As System.Windows.Forms.TabControl
     Friend WithEvents Tab_P000 As System.Windows.Forms.TabPage
     Friend WithEvents Tab_P001 As System.Windows.Forms.TabPage
@@ -1200,7 +1200,7 @@ Partial Class frmTKList
     Friend WithEvents Txt_gm002 As System.Windows.Forms.TextBox
     Friend WithEvents Txt_gm001 As System.Windows.Forms.TextBox
     Friend WithEvents Txt_gm000 As System.Windows.Forms.TextBox
-    Friend WithEvents GridofTKLpc00 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofTKLpc00 As TALLALOR.AEC_GRID
     Friend WithEvents Pic_gm00 As System.Windows.Forms.PictureBox
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents Gpb_gm001 As System.Windows.Forms.GroupBox
@@ -1237,7 +1237,7 @@ Partial Class frmTKList
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents Txt_gm004 As System.Windows.Forms.TextBox
     Friend WithEvents Txt_gm003 As System.Windows.Forms.TextBox
-    Friend WithEvents GridofTKLpc01 As TALLALOR.GARDENIA_GRID
+    Friend WithEvents GridofTKLpc01 As TALLALOR.AEC_GRID
     Friend WithEvents Pnl_gm002 As System.Windows.Forms.Panel
     Friend WithEvents Gpb_gm003 As System.Windows.Forms.GroupBox
     Friend WithEvents Opt_gm011 As System.Windows.Forms.RadioButton

@@ -23,7 +23,7 @@ Public Class frmTKList
     Dim qGyo As Integer
     Dim qRet As Integer
 
-    Dim GridofTKp() As GARDENIA_GRID
+    Dim GridofTKp() As AEC_GRID
     Public Csx As Single
     Public Csy As Single
     Dim ps As Integer = 2
@@ -301,7 +301,7 @@ Public Class frmTKList
         Get_Grid_TKLst_Hr_C_Data(GridofTKp(1), 1)
     End Sub
 
-    Private Sub Set_Grid_TKLst_Hr(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_TKLst_Hr(ByVal Grid As AEC_GRID)
         Dim ii As Integer
         Dim Goukei As Integer
         Dim Gousa As Integer
@@ -353,7 +353,7 @@ Public Class frmTKList
             Gousa = Gousa + Grid.Rows(ii).Height
         Next ii
         Goukei = Goukei + 17
-        Grid.GARDENIA_LineMenuFlag = True
+        Grid.AEC_LineMenuFlag = True
         ' コントロールの高さ幅の設定
         Grid.Width = Goukei + 0
         Grid.Height = Gousa + 0
@@ -362,11 +362,11 @@ Public Class frmTKList
         Grid.CurrentCell.Selected = False
         Grid.CurrentRow.Selected = False
         ' 行番号表示
-        Grid.GARDENIA_LineNoFlag = True
-        Grid.GARDENIA_EnterFlg = True
+        Grid.AEC_LineNoFlag = True
+        Grid.AEC_EnterFlg = True
     End Sub
 
-    Private Sub Set_Grid_TKLst_Hr_Data(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer)
+    Private Sub Set_Grid_TKLst_Hr_Data(ByVal Grid As AEC_GRID, ByVal Index As Integer)
         Dim ii As Integer
         For ii = 0 To Blgdata.TK(TKN).TKh(Index).Ns - 1
             Grid.Rows(ii).HeaderCell.Value = CStr(ii + 1)
@@ -380,7 +380,7 @@ Public Class frmTKList
             Grid.Rows(ii).Cells(0).Value = ""
             Grid.Rows(ii).Cells(1).Value = ""
         Next ii
-        Grid.GARDENIA_RowCount = Blgdata.TK(TKN).TKh(Index).Ns
+        Grid.AEC_RowCount = Blgdata.TK(TKN).TKh(Index).Ns
         ' グリッドの編集状態を初期化
         Grid.Set_GridofCellEditData()
         Grid.Dsp_Grid_IdxC = Index
@@ -388,7 +388,7 @@ Public Class frmTKList
         Grid.HighlightGridErrorBackColor()
     End Sub
 
-    Private Sub Get_Grid_TKLst_Hr_Data(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer)
+    Private Sub Get_Grid_TKLst_Hr_Data(ByVal Grid As AEC_GRID, ByVal Index As Integer)
         Dim ii As Integer
         Dim NumSt As Integer
         NumSt = 0
@@ -409,7 +409,7 @@ Public Class frmTKList
         Next ii
     End Sub
 
-    Private Sub Set_Grid_TKLst_Hr_C(ByVal Index As Integer, ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_TKLst_Hr_C(ByVal Index As Integer, ByVal Grid As AEC_GRID)
         Dim ii As Integer
         Dim Goukei As Integer
         Dim Gousa As Integer
@@ -468,7 +468,7 @@ Public Class frmTKList
             Gousa = Gousa + Grid.Rows(ii).Height
         Next ii
         Goukei = Goukei + 17
-        Grid.GARDENIA_LineMenuFlag = True
+        Grid.AEC_LineMenuFlag = True
         ' コントロールの高さ幅の設定
         Grid.Width = Goukei + 0
         Grid.Height = Gousa + 0
@@ -477,11 +477,11 @@ Public Class frmTKList
         Grid.CurrentCell.Selected = False
         Grid.CurrentRow.Selected = False
         ' 行番号表示
-        Grid.GARDENIA_LineNoFlag = True
-        Grid.GARDENIA_EnterFlg = True
+        Grid.AEC_LineNoFlag = True
+        Grid.AEC_EnterFlg = True
     End Sub
 
-    Private Sub Set_Grid_TKLst_Hr_C_Data(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer)
+    Private Sub Set_Grid_TKLst_Hr_C_Data(ByVal Grid As AEC_GRID, ByVal Index As Integer)
         Dim ii As Integer
         For ii = 0 To Blgdata.TK(TKN).TKp(Index).Ns - 1
             Grid.Rows(ii).HeaderCell.Value = CStr(ii + 1)
@@ -493,7 +493,7 @@ Public Class frmTKList
             Grid.Rows(ii).Cells(0).Value = ""
             Grid.Rows(ii).Cells(1).Value = ""
         Next ii
-        Grid.GARDENIA_RowCount = Blgdata.TK(TKN).TKp(Index).Ns
+        Grid.AEC_RowCount = Blgdata.TK(TKN).TKp(Index).Ns
         ' グリッドの編集状態を初期化
         Grid.Set_GridofCellEditData()
         Grid.Dsp_Grid_IdxC = 0
@@ -501,7 +501,7 @@ Public Class frmTKList
         Grid.HighlightGridErrorBackColor()
     End Sub
 
-    Private Sub Get_Grid_TKLst_Hr_C_Data(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer)
+    Private Sub Get_Grid_TKLst_Hr_C_Data(ByVal Grid As AEC_GRID, ByVal Index As Integer)
         Dim ii As Integer
         Dim NumSt As Integer
         NumSt = 0
@@ -661,7 +661,7 @@ Public Class frmTKList
     End Sub
 
     Private Sub GridofTKLst_CellEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridofTKLst.CellEnter
-        Dim Grid As GARDENIA_GRID
+        Dim Grid As AEC_GRID
         Grid = sender
         qGyo = Grid.CurrentCell.RowIndex
         qRet = Grid.CurrentCell.ColumnIndex
@@ -669,7 +669,7 @@ Public Class frmTKList
     End Sub
 
     Private Sub GridofTKLst_CellLeave(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridofTKLst.CellLeave
-        Dim Grid As GARDENIA_GRID
+        Dim Grid As AEC_GRID
         Grid = sender
         qGyo = Grid.CurrentCell.RowIndex
         qRet = Grid.CurrentCell.ColumnIndex
@@ -678,7 +678,7 @@ Public Class frmTKList
 
     Private Sub GridofTKLpc00_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridofTKLpc00.CellEndEdit, GridofTKLpc01.CellEndEdit
 
-        Dim Grid As GARDENIA_GRID
+        Dim Grid As AEC_GRID
         Dim ii As Integer
         Grid = sender
         ' Characters 12 and 13 of "GridofTKLpc01" give 1, which picks the matching picture box and
@@ -690,7 +690,7 @@ Public Class frmTKList
     End Sub
 
     Private Sub GridofTKLpc00_CellEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridofTKLpc00.CellEnter, GridofTKLpc01.CellEnter
-        Dim Grid As GARDENIA_GRID
+        Dim Grid As AEC_GRID
         Dim ii As Integer
         Grid = sender
         ii = Val(Mid(sender.name, 12, 2))
@@ -701,7 +701,7 @@ Public Class frmTKList
     End Sub
 
     Private Sub GridofTKLpc00_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridofTKLpc00.Leave, GridofTKLpc01.Leave
-        Dim Grid As GARDENIA_GRID
+        Dim Grid As AEC_GRID
         Dim ii As Integer
         Grid = sender
         ii = Val(Mid(sender.name, 12, 2))

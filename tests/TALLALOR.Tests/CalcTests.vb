@@ -144,12 +144,12 @@ Public Class CalcTests
                              listOn = CBool(GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("IsEnabled", BindingFlags.Static Or BindingFlags.NonPublic).Invoke(Nothing, {list.Handle}))
                              ' 主桁の画面で、GridofTK_Sk00 の下側の PC 鋼材本数を 10 本から 13 本に変える
                              CType(Member(f, "ToolBt"), ToolStripButton())(2).Checked = True
-                             Dim sk = CType(Member(f, "GridofTK_Sk"), GARDENIA_GRID())(0)
-                             Dim gnk = CType(Member(f, "GridofGnk_Sk"), GARDENIA_GRID(,))
+                             Dim sk = CType(Member(f, "GridofTK_Sk"), AEC_GRID())(0)
+                             Dim gnk = CType(Member(f, "GridofGnk_Sk"), AEC_GRID(,))
                              before = Cells(gnk(0, 0))
                              sk.CurrentCell = sk(1, 1)
                              Handler(f, "GridofTK_Sk_CellDoubleClick", sk, New DataGridViewCellEventArgs(1, 1))
-                             Dim cmb = CType(Member(f, "Cmb_EdtSk"), GARDENIA_ComboBox(,))(0, 0)
+                             Dim cmb = CType(Member(f, "Cmb_EdtSk"), AEC_ComboBox(,))(0, 0)
                              If cmb.Visible Then
                                  front = cmb.Parent.GetChildAtPoint(cmb.Location + New Size(2, 2)) Is cmb    ' グリッドの上に出ている
                                  cmb.SelectedItem = ValToStr(13, "##0", 4)
