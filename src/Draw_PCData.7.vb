@@ -155,7 +155,7 @@ Partial Module Draw_PCData
         Moji = "断面 " & Index + 1
         ' Longes is public and is set to 3 on every call. It shifts each caption left by
         ' 3/2·14·20/15 = 28 px so the text sits roughly centred on its section line.
-        Longes = CSng(3)
+        Longes = 3
 
         Select Case Index
             Case 0
