@@ -57,7 +57,7 @@ Partial Public Class FrmM_OthGyk
         Next ctr
         Grid.Columns(0).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
         '
-        Grid.RowCount = 50
+        Grid.RowCount = MAXTK
         '
         '行の高さの設定
         For ctr = 0 To Grid.RowCount - 1
@@ -418,7 +418,7 @@ Partial Public Class FrmM_OthGyk
 
             ' The limit of 50 loads matches the 50 rows Set_Grid_TKList allocates. At the limit,
             ' both add and paste are disabled.
-            If Blgdata.TKNum < 50 Then
+            If Blgdata.TKNum < MAXTK Then
                 Menu_TK_Add.Enabled = True
                 Btn_gm0610.Enabled = True   '移動荷重　登録　追加　ボタン
                 ' Paste stays disabled until a copy has set CP_FLG.
@@ -447,7 +447,7 @@ Partial Public Class FrmM_OthGyk
     Public Sub Set_Bt_gm0610_Enabled()
 
         '移動荷重　登録　追加　ボタン
-        If Blgdata.TKNum < 50 Then
+        If Blgdata.TKNum < MAXTK Then
             Btn_gm0610.Enabled = True
         Else
             Btn_gm0610.Enabled = False
@@ -523,7 +523,7 @@ Partial Public Class FrmM_OthGyk
             Get_Grid_TKList_Data(GridofTKList)           'グリッドのデータをグローバル変数へ
             ' When the last slot of a full list (TKN = 50) is deleted, there is nothing below to
             ' shift, and only the count and array are trimmed.
-            If TKN < 50 Then                            'ダミーデータでない場合
+            If TKN < MAXTK Then                        'ダミーデータでない場合
                 For Dat_Chg = TKN To Blgdata.TKNum - 1
                     'データ削除＝＞下のデータを上げてゆきます
                     Blgdata.TK(Dat_Chg) = Blgdata.TK(Dat_Chg + 1)
@@ -582,7 +582,7 @@ Partial Public Class FrmM_OthGyk
         Blgdata.TKNum = Blgdata.TKNum + 1
         If Blgdata.TKNum >= 51 Then
             '荷重数が５０以上確保出来ない為
-            Blgdata.TKNum = 50
+            Blgdata.TKNum = MAXTK
             Set_Bt_gm0610_Enabled()
             Exit Sub
         Else

@@ -654,7 +654,7 @@ Err_Exit:
 
 
         '操作マニュアル 業務連絡2019年4月 対応
-        ieExec = ShellExecute(hnd, c_stpfn, exefilename, c_stppm, c_stpdr, 5)
+        ieExec = ShellExecute(hnd, c_stpfn, exefilename, c_stppm, c_stpdr, SW_SHOW)
 
         If ieExec <= 31 Then
             AS_MSG("pdfファイルに関連づけられたアプリケーションが見つかりません", MsgBoxStyle.Exclamation, "メッセージ", Nothing)
@@ -677,7 +677,7 @@ Err_Exit:
         Dim c_stpdr As String = Nothing
         Dim ieExec As Long
 
-        ieExec = ShellExecute(hnd, c_stpfn, exefilename, c_stppm, c_stpdr, 5)
+        ieExec = ShellExecute(hnd, c_stpfn, exefilename, c_stppm, c_stpdr, SW_SHOW)
 
         If ieExec <= 31 Then
             AS_MSG("pdfファイルに関連づけられたアプリケーションが見つかりません", MsgBoxStyle.Exclamation, "メッセージ", Nothing)
@@ -726,7 +726,7 @@ Err_Exit:
 
 
 
-        ShellExecute(hnd, c_stpfn, strLine, c_stppm, c_stpdr, 5)
+        ShellExecute(hnd, c_stpfn, strLine, c_stppm, c_stpdr, SW_SHOW)
 
 
     End Sub
