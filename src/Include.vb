@@ -334,7 +334,7 @@ Module Include
         ''' </summary>
         Sub Set_Horo_PCK_Sunpo_Data()
             Dim X As Double, Y As Double
-            Dim maxy As Double, nekox As Double
+            Dim maxy As Double
             Dim Mostplussx As Double
 
             Y = 0.0#
@@ -356,7 +356,6 @@ Module Include
             PC(1) = X * 2.0#
             PC(2) = (PC(0) - PC(1)) / 2.0#
 
-            nekox = maxy
             X = 0.0#
             ' Because the search starts at 1000, a lowest Y of 1000 or more is never picked, and
             ' PC(20) then stays 1000.
@@ -399,7 +398,7 @@ Module Include
 
             ' PC(18) is the height above the top tendon row and PC(20) is the lowest Y. PC(19) is
             ' what remains of PC(7) between them.
-            PC(18) = PC(7) - nekox
+            PC(18) = PC(7) - maxy
             PC(20) = Y
             PC(19) = PC(7) - PC(18) - PC(20)
             PC(21) = 0

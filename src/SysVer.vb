@@ -32,15 +32,13 @@ Module SysVer
 
         ' The path comes from the current working directory, not the executable's folder.
         Dim SYS_PATH As String = System.IO.Directory.GetCurrentDirectory '現在のパス
-        Dim SemText As String
 
         ' Any read error is swallowed, and SYSTEM_VER keeps its previous value.
         Try
             Using sr As New System.IO.StreamReader(SYS_PATH & "\SYSVER.DAT", System.Text.Encoding.GetEncoding("Shift-JIS"))
                 ' Only the first line of the file is used.
-                SemText = sr.ReadLine()
                 ' ReadLine returns Nothing on an empty file, and SYSTEM_VER then becomes Nothing.
-                SYSTEM_VER = SemText
+                SYSTEM_VER = sr.ReadLine()
                 sr.Close()
             End Using
         Catch ex As Exception
