@@ -186,10 +186,9 @@ Module Msg_Lst
     ''' </summary>
     Public Function Set_Type_Number(ByVal sender As Object) As Integer
 
-        ' j is declared As Object and boxed, then converted to Integer on return. A sender that
-        ' matches none of the types keeps 0, the same code as a TextBox, so an unrecognised
-        ' control gets text-box guidance.
-        Dim j As Object = 0
+        ' A sender that matches none of the types keeps 0, the same code as a TextBox, so an
+        ' unrecognised control gets text-box guidance.
+        Dim j As Integer = 0
 
         If TypeOf sender Is TextBox Then
             j = 0       ''  テキストボックス
