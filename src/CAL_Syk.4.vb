@@ -172,9 +172,9 @@ Partial Module Cal_Syk
         Dim bsg(2) As Double 'ð‰üŽ@‚ÌŒú‚è‚Á‚Ü‚è‰ñ”
         Dim hh1(1) As Double
         Dim hlimK(1) As Double 'Ã–Ú•Ö€
-        Dim ttT As Double, hh As Double, bb As Double, aa As Double
-        Dim bu As Double
-        Dim poi As Double
+        Dim Lb1 As Double, hh As Double, bb As Double, aa As Double
+        Dim Lb2 As Double
+        Dim Mu As Double
         Dim Bjb As Double, Sjb As Double, ZA As Double, Ag As Double
         Dim jb As Double, Dzn As Double
         Dim cc As Double, cs As Double, fai As Double
@@ -206,12 +206,12 @@ Partial Module Cal_Syk
         m = 0
         Do
             ' The sign of the moment is dropped, so hogging and sagging are checked alike.
-            poi = System.Math.Abs(FILE_IO_Syk.Syk.jbp(n).Hr(m).Rns.m_dMdsg(p)) * 10 ^ 6
+            Mu = System.Math.Abs(FILE_IO_Syk.Syk.jbp(n).Hr(m).Rns.m_dMdsg(p)) * 10 ^ 6
             FILE_IO_Syk.Syk.jbp(n).Hr(m).Rng.kksg(p) = -1 * rnd455(jb * Ag / Bjb * (1 - Math.Sqrt(1 + 2 * Bjb * Sjb / jb / Ag)), 6)
             FILE_IO_Syk.Syk.jbp(n).Hr(m).Rng.jjsg(p) = rnd455(Sjb - FILE_IO_Syk.Syk.jbp(n).Hr(m).Rng.kksg(p) / 3, 6)
 
-            ttT = FILE_IO_Syk.Syk.jbp(n).Hr(m).Rng.kksg(p)
-            bu = FILE_IO_Syk.Syk.jbp(n).Hr(m).Rng.jjsg(p)
+            Lb1 = FILE_IO_Syk.Syk.jbp(n).Hr(m).Rng.kksg(p)
+            Lb2 = FILE_IO_Syk.Syk.jbp(n).Hr(m).Rng.jjsg(p)
 
             hh = 1
             ' With Fcd(0, 1) = 30 this gives 15 / 50 + 0.7 = 1.0.
@@ -270,8 +270,8 @@ Partial Module Cal_Syk
             cc = FILE_IO_Syk.Syk.jbp(n).Hr(m).Rng.Cjsg(p)
             cs = FILE_IO_Syk.Syk.jbp(n).Sk.cfi(p)
             fai = FILE_IO_Syk.Syk.jbp(n).Sk.Kmn(p)
-            FILE_IO_Syk.Syk.jbp(n).Hr(m).Rng.m_dSgck(p) = rnd455(2 * poi / (Bjb * ttT * bu), 3)
-            FILE_IO_Syk.Syk.jbp(n).Hr(m).Rng.m_dSgse(p) = rnd455(jb * FILE_IO_Syk.Syk.jbp(n).Hr(m).Rng.m_dSgck(p) * (Sjb - ttT) / ttT, 3)
+            FILE_IO_Syk.Syk.jbp(n).Hr(m).Rng.m_dSgck(p) = rnd455(2 * Mu / (Bjb * Lb1 * Lb2), 3)
+            FILE_IO_Syk.Syk.jbp(n).Hr(m).Rng.m_dSgse(p) = rnd455(jb * FILE_IO_Syk.Syk.jbp(n).Hr(m).Rng.m_dSgck(p) * (Sjb - Lb1) / Lb1, 3)
             Sgse = FILE_IO_Syk.Syk.jbp(n).Hr(m).Rng.m_dSgse(p)
 
             ' The unit factors cancel: Sgse / 10^3 / (Ess * 10^3 / 10^6) equals Sgse / Ess. With

@@ -21,7 +21,7 @@ Partial Module Cal_Syk
         Dim mm As Double, mm0 As Double, ss As Double
         Dim aa As Double, dd As Double, ff0 As Double, ff1 As Double, ff2 As Double
         Dim gx As Double, gy As Double, gd As Double, kt As Double
-        Dim w111 As Double, wage As Double
+        Dim Lb1 As Double, Lb2 As Double
 
         Dim eet As Double
         Dim Gk1 As Double
@@ -81,8 +81,8 @@ Partial Module Cal_Syk
             ' = 15*(8.226-1) = 108.4, and jjsg = 500 - 108.4/3 = 463.9.
             Syk.jbp(n).Hr(i).Skr.kksg(p) = -1.0# * rnd455(eet * ss / BTK * (1.0# - System.Math.Sqrt(1.0# + 2.0# * BTK * hy1 / eet / ss)), 6)
             Syk.jbp(n).Hr(i).Skr.jjsg(p) = rnd455(hy1 - Syk.jbp(n).Hr(i).Skr.kksg(p) / 3.0#, 6)
-            w111 = Syk.jbp(n).Hr(i).Skr.kksg(p)
-            wage = Syk.jbp(n).Hr(i).Skr.jjsg(p)
+            Lb1 = Syk.jbp(n).Hr(i).Skr.kksg(p)
+            Lb2 = Syk.jbp(n).Hr(i).Skr.jjsg(p)
 
             hh = 1.0#
             ' For m_dFcd(1,1)=30 this gives 15/50 + 0.7 = 1.0.
@@ -139,8 +139,8 @@ Partial Module Cal_Syk
             gx = Syk.jbp(n).Hr(i).Skr.Cjsg(p)
             gy = Syk.jbp(n).Sk.cfi(p)
             gd = Syk.jbp(n).Sk.Kmn(p)
-            Syk.jbp(n).Hr(i).Skr.m_dSgck(p) = rnd455(2.0# * mm0 / (BTK * w111 * wage), 3)
-            Syk.jbp(n).Hr(i).Skr.m_dSgse(p) = rnd455(eet * Syk.jbp(n).Hr(i).Skr.m_dSgck(p) * (hy1 - w111) / w111, 3)
+            Syk.jbp(n).Hr(i).Skr.m_dSgck(p) = rnd455(2.0# * mm0 / (BTK * Lb1 * Lb2), 3)
+            Syk.jbp(n).Hr(i).Skr.m_dSgse(p) = rnd455(eet * Syk.jbp(n).Hr(i).Skr.m_dSgck(p) * (hy1 - Lb1) / Lb1, 3)
 
             Dim mdSgse As Double
             mdSgse = Syk.jbp(n).Hr(i).Skr.m_dSgse(p)

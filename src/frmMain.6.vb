@@ -122,7 +122,7 @@ Partial Public Class frmMain
     '杭位置を決定する
     Public Sub Set_KuiCount_Data(ByVal Index As Integer)
         Dim i, j As Integer
-        Dim ljuy As Integer
+        Dim sw_KeepPos As Integer
         Dim nn As Double
         Dim kankaku As Double
 
@@ -188,19 +188,19 @@ Partial Public Class frmMain
         End If
         ' This normalises the text, for example "05" becomes "5".
         Txt_Pil(Index).Text = Format(Val(Txt_Pil(Index).Text), "#0")
-        ' ljuy is positive only when the count is unchanged and UKEPOS is off. A negative
+        ' sw_KeepPos is positive only when the count is unchanged and UKEPOS is off. A negative
         ' value makes the loops below recompute the positions; a positive one keeps the T_Pos
         ' and Y_Pos values preserved from the last layout.
         If Kui_P(Index) = Val(Txt_Pil(Index).Text) And (UKEPOS = False) Then
-            ljuy = 10
+            sw_KeepPos = 10
         Else
-            ljuy = -10
+            sw_KeepPos = -10
         End If
         If cLength <> length Then
-            ljuy = -10
+            sw_KeepPos = -10
         End If
         If cWidth <> BWidth Then
-            ljuy = -10
+            sw_KeepPos = -10
         End If
 
         ' While loading saved data, the stored count is used instead of the text box.
@@ -235,7 +235,7 @@ Partial Public Class frmMain
                     If cLength <> length Then
                         length = cLength
                     End If
-                    ' Preserve keeps earlier positions, which a positive ljuy relies on. Slots
+                    ' Preserve keeps earlier positions, which a positive sw_KeepPos relies on. Slots
                     ' 1 to count hold the piles.
                     ReDim Preserve T_Pos(Kui_P(Index) + 1)
                     If Kui_P(Index) > 1 Then
@@ -246,7 +246,7 @@ Partial Public Class frmMain
                             'Ｈ１９．９．１１
                             T_Pos(1) = 0
                         Else
-                            If ljuy < 0 Then
+                            If sw_KeepPos < 0 Then
                                 T_Pos(1) = 0.5
                             End If
                         End If
@@ -280,7 +280,7 @@ Partial Public Class frmMain
                         nn = Math.Round(nn, 3)
                         For i = 2 To Kui_P(Index)
                             'Ｈ１９．９．２８
-                            If ljuy < 0 Then
+                            If sw_KeepPos < 0 Then
                                 T_Pos(i) = T_Pos(i - 1) + nn
                             End If
                             ' Rounding up can push a pile past the length, so it is clamped to
@@ -337,7 +337,7 @@ Partial Public Class frmMain
                     ReDim Preserve Y_Pos(Kui_P(Index) + 1)
                     If Kui_P(Index) > 1 Then
                         If Uk_Pos = 0 Then
-                            If ljuy < 0 Then
+                            If sw_KeepPos < 0 Then
                                 Y_Pos(1) = 0.5
                             End If
                         Else
@@ -368,7 +368,7 @@ Partial Public Class frmMain
                         nn = Math.Round(nn, 3)
                         For i = 2 To Kui_P(Index)
                             'Ｈ１９．９．２８
-                            If ljuy < 0 Then
+                            If sw_KeepPos < 0 Then
                                 Y_Pos(i) = Y_Pos(i - 1) + nn
 
                             End If
