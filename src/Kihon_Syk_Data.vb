@@ -87,7 +87,8 @@ Partial Module FILE_IO_Syk
         End Sub
     End Structure
 
-    ' Cal_Syk.8.vb and FILE_IO_Syk.3/.4.vb name Syk's members bare; these lead them to Syk.
+    ' Cal_Syk.PcStressAndCover.vb, FILE_IO_Syk.ReadResults.vb and FILE_IO_Syk.PrintResults.vb name
+    ' Syk's members bare; these lead them to Syk.
     Public ReadOnly Property np As Integer()
         Get
             Return Syk.np

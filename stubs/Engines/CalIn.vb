@@ -1,5 +1,5 @@
 ' Stand-in for the calculation programs: reads the project from PCJ_WIN.CAL as TALLALOR's
-' SaveFileAs (28.FILE_IO.vb) writes it, line by line in the writer's order, fields 11 characters
+' SaveFileAs (FILE_IO.SaveFile.vb) writes it, line by line in the writer's order, fields 11 characters
 ' wide unless noted; each "$" head line the writer puts before a block is looked for by name.
 ' Values are kept by name (the writer's names) in R: R("Fck") holds Fck_u, Fck_s, Fck_y, Ddmax.
 Module CalIn
