@@ -1,4 +1,0 @@
-Partial Class FrmM_GnkJkn
-    Inherits System.Windows.Forms.Form
-
-End Class
