@@ -593,7 +593,7 @@ Module Cal_Uke
                 End If
             End If
             If Uke.jbp(n).Hr.UKG(i).m_dwsg(p) > Uke.jbp(n).Hr.UKG(i).wlim(p) Then sw_WsgLim += 1
-            If 0.7 * Uke.jbp(n).Hr.UKG(i).m_dVcdsg(p) < Uke.jbp(n).Hr.UKS.m_dSdsg(1, p) Then
+            If 0.7 * Uke.jbp(n).Hr.UKG(i).m_dVcdsg(p) < Uke.jbp(n).Hr.UKS.m_dSdsg(2, p) Then
                 If Uke.jbp(n).UK(i).HTK.Kei = 0 Then
                     sw_WsgLim += 1
                 ElseIf Uke.jbp(n).Hr.UKG(i).m_dSgwds(p) > KHN.TKsg Then
@@ -786,10 +786,9 @@ Module Cal_Uke
         Ste = Uke.jbp(n).Hr.UKS.m_dSTTKm(p)
         Sru = Uke.jbp(n).Hr.UKS.m_dSRKjm(p)
         Sgt = Uke.jbp(n).Hr.UKS.m_dSmTKm(p)
-        ' And binds tighter than Or, so this reads (Ste <> 0 And Sgt <> 0) Or Mu <> 0. A nonzero
-        ' variable moment enters the fatigue check even when the repetition data are zero; beams
-        ' always have Mu = 0 here.
-        If Ste <> 0 And Sgt <> 0 Or Mu <> 0 Then
+        ' With Ste or Sgt zero, a nonzero variable moment enters the fatigue check only for the
+        ' load histories that do not divide by them; beams always have Mu = 0 here.
+        If (Ste <> 0 And Sgt <> 0) Or (Mu <> 0 And (Uke.jbp(n).Hr.UKS.m_iSrsm(p) = 3 Or (Uke.jbp(n).Hr.UKS.m_iSrsm(p) = 2 And Ste <> 0))) Then
             Sgp(0) = Uke.jbp(n).Hr.UKG(i).Sgpehg(p)
             Sgc(0) = Uke.jbp(n).Hr.UKG(i).Sgcehg(p)
             Sgp(1) = Uke.jbp(n).Hr.UKG(i).Sgphhg(p)
@@ -919,9 +918,8 @@ Module Cal_Uke
         Ste = Uke.jbp(n).Hr.UKS.m_dSTTKs(p)
         Sru = Uke.jbp(n).Hr.UKS.m_dSRKjs(p)
         Sgt = Uke.jbp(n).Hr.UKS.m_dSmTKs(p)
-        ' Same precedence as the flexural check: (Ste <> 0 And Sgt <> 0) Or Vr <> 0. Beams have Vr
-        ' = 0.
-        If Ste <> 0 And Sgt <> 0 Or Vr <> 0 Then
+        ' The same condition as the flexural check, with Vr. Beams have Vr = 0.
+        If (Ste <> 0 And Sgt <> 0) Or (Vr <> 0 And (Uke.jbp(n).Hr.UKS.m_iSrss(p) = 3 Or (Uke.jbp(n).Hr.UKS.m_iSrss(p) = 2 And Ste <> 0))) Then
             Select Case Uke.jbp(n).Hr.UKS.m_iSrss(p)
                 Case 0
                     Nim = rnd455(KHN.m_dSum(0) / Ste, 0)
@@ -962,7 +960,7 @@ Module Cal_Uke
             Bn = Uke.jbp(n).Hr.UKG(i).m_dBn(p)
             Gb3 = KHN.Gb(1, 3)
             Gi05 = KHN.Gi(0, 5)
-            Uke.jbp(n).Hr.UKG(i).Vcdhg(p) = rnd455(Bd * Bp * Bn * KHN.m_dFvcd(0, 2) * Uke.jbp(n).UK(i).m_dbw * Dx * Gb3 / 10 ^ 3, 3)
+            Uke.jbp(n).Hr.UKG(i).Vcdhg(p) = rnd455(Bd * Bp * Bn * KHN.m_dFvcd(0, 2) * Uke.jbp(n).UK(i).m_dbw * Dx / Gb3 / 10 ^ 3, 3)
             Vca = Uke.jbp(n).Hr.UKG(i).Vcdhg(p)
             Uke.jbp(n).Hr.UKG(i).Nkc(p) = 0
             For k = 0 To Uke.jbp(n).Hr.UKG(i).Nns(p) - 1

@@ -81,6 +81,16 @@ Public Class CalcTests
     End Sub
 
     <Fact>
+    Public Sub CalculateChecksConcreteFatigueOfTheGirderUnderANegativeMoment()
+        Run(Sub()
+                OpenSaved("fatigue")
+                Calculate()
+                Assert.True(Syk.jbp(0).Hr(0).Sks.m_dMhhg(0) < 0)         ' 支点部の変動モーメントは負
+                Assert.True(Syk.jbp(0).Hr(0).Skg.hgSgFcrd(0, 0) > 0)     ' 疲労の照査値は 0 にならない
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CalculateListsAMissingDimensionInTheErrorWindow()
         Run(Sub()
                 Dialog = Sub(f) f.Close()
@@ -134,12 +144,12 @@ Public Class CalcTests
                              listOn = CBool(GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("IsEnabled", BindingFlags.Static Or BindingFlags.NonPublic).Invoke(Nothing, {list.Handle}))
                              ' 主桁の画面で、GridofTK_Sk00 の下側の PC 鋼材本数を 10 本から 13 本に変える
                              CType(Member(f, "ToolBt"), ToolStripButton())(2).Checked = True
-                             Dim sk = CType(Member(f, "GridofTK_Sk"), GARDENIA_GRID())(0)
-                             Dim gnk = CType(Member(f, "GridofGnk_Sk"), GARDENIA_GRID(,))
+                             Dim sk = CType(Member(f, "GridofTK_Sk"), AEC_GRID())(0)
+                             Dim gnk = CType(Member(f, "GridofGnk_Sk"), AEC_GRID(,))
                              before = Cells(gnk(0, 0))
                              sk.CurrentCell = sk(1, 1)
                              Handler(f, "GridofTK_Sk_CellDoubleClick", sk, New DataGridViewCellEventArgs(1, 1))
-                             Dim cmb = CType(Member(f, "Cmb_EdtSk"), GARDENIA_ComboBox(,))(0, 0)
+                             Dim cmb = CType(Member(f, "Cmb_EdtSk"), AEC_ComboBox(,))(0, 0)
                              If cmb.Visible Then
                                  front = cmb.Parent.GetChildAtPoint(cmb.Location + New Size(2, 2)) Is cmb    ' グリッドの上に出ている
                                  cmb.SelectedItem = ValToStr(13, "##0", 4)
@@ -199,6 +209,29 @@ Public Class CalcTests
                 Assert.Equal({"注意:計算が実行されておりません" & vbCr & "計算を行ってから帳票印刷を行って下さい"}, Messages.Distinct())
                 Assert.Equal(2, Messages.Count)
                 Assert.False(Global.TALLALOR.My.MyProject.Forms.frmRslt.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UltimateMomentOfAHeavilyReinforcedBeamTakesTheSteelStressFromItsStrain()
+        Run(Sub()
+                ' 幅 1000、有効高さ 1000、鉄筋 30000 mm² の受梁（Fcd 20、Fyd 345、Es 200000）。鉄筋を降伏させた釣合いでは
+                ' 鉄筋のひずみが降伏ひずみに届かないので、鉄筋の力は Es·εcu·(d − x)/x から求め直す
+                Dim fyd As Double = khn.m_dFyd(0), fcd As Double = khn.m_dFcd(0, 0), es As Double = khn.Ess
+                Try
+                    khn.m_dFyd(0) = 345 : khn.m_dFcd(0, 0) = 20 : khn.Ess = 200000
+                    Dim uk As New Hri_Shgn_Data
+                    uk.Init()
+                    uk.m_db = 1000 : uk.m_dbr = 1000 : uk.m_dh = 1100 : uk.m_dy(0) = 1000 : uk.mdAs(0) = 30000
+                    Dim x, mu, tps As Double
+                    Cal_HR.Cal_revT_Mud(uk, 0, 1.0, x, mu, tps)
+
+                    Assert.True(tps < 30000 * 345 / 1000.0)  ' 降伏した時の力より小さい
+                    Dim t As Double = 30000 * 200000.0 * (1000 - x) / x * khn.m_dEpsu / 1000.0
+                    Assert.InRange(tps, t * 0.99, t * 1.01)
+                Finally
+                    khn.m_dFyd(0) = fyd : khn.m_dFcd(0, 0) = fcd : khn.Ess = es
+                End Try
             End Sub)
     End Sub
 

@@ -151,6 +151,25 @@ Public Class PanelLoadTests
             End Sub)
     End Sub
 
+    ' ジョブ10：保存した桁のホロー桁の種類を変えると、パネルを移るときにデータの変更として扱う
+    <Fact>
+    Public Sub GirderKindChangeMarksTheDataChanged()
+        Run(Sub()
+                NewProjectWithPiles()
+                Main.Tool_Bt03.Checked = True
+                Main.Tool_Bt00.Checked = True
+                ChooseFile(IO.Path.Combine(WorkDir("PanelLoadKind"), "kind.pcz"))
+                Click(Main, "MenuItem_SaveAs_Click")
+                Main.Tool_Bt03.Checked = True
+                Main.Tool_Bt00.Checked = True
+                Assert.Equal(0, FState.Dirty)
+                Main.Tool_Bt03.Checked = True
+                Hri.GridofHoroLen(5, 0).Value = CStr(Blgdata.Horo(1).Ny + 1)
+                Main.Tool_Bt00.Checked = True
+                Assert.Equal(-1, FState.Dirty)
+            End Sub)
+    End Sub
+
     ' ジョブ10：ホロー桁の形状で上幅＋両側のハンチが下幅と合わないと、OK は断って桁を作らない
     <Fact>
     Public Sub GirderShapeWhoseWidthsDisagreeIsRefused()
@@ -223,6 +242,21 @@ Public Class PanelLoadTests
                 Assert.Equal({"データのコピー:選択している杭列での土層データを" & vbCr & "各法線平行方向杭列の土層データにコピーします" & vbCr & "よろしいですか？"}, Messages)
                 Assert.Equal(2, Pile(1).KRow(1).Doso.Np)
                 Assert.Equal(1, Pile(2).KRow(1).Doso.Np)
+            End Sub)
+    End Sub
+
+    ' ジョブ11：地表面計算。背面水深が正面水深より低いと、法勾配の中の鉛直杭の地表面は正面水深から下がる
+    <Fact>
+    Public Sub GroundSurfaceFallsTowardLowerBackDepth()
+        Run(Sub()
+                NewProjectWithPiles()
+                Type(Main, Main.Txt_gm0006, "-5")                                   ' 正面水深
+                Type(Main, Main.Txt_gm0007, "-9")                                   ' 背面水深
+                Type(Main, Main.Txt_gm0008, "-100")                                 ' 法勾配の始点
+                Type(Main, Main.Txt_gm0009, "100")                                  ' 法勾配の終点
+                Main.Tool_Bt05.Checked = True
+                Click(Dos, "Btn_gm0520_Click", Dos.Btn_gm0520)                      ' 地表面計算
+                Assert.Equal(-6.005, Pile(1).KRow(1).Doso.Hyoko(1), 9)              ' 杭位置 0.5：-5 + (-9 + 5) × 100.5 / 200 / 2
             End Sub)
     End Sub
 
@@ -299,6 +333,31 @@ Public Class PanelLoadTests
                 Assert.Equal({"注意:名称を入力して下さい"}, Messages)
                 Assert.Equal(0, Blgdata.TKNum)
                 Assert.Equal(0, UBound(Blgdata.TK))
+            End Sub)
+    End Sub
+
+    ' ジョブ12：荷重一覧で別の行を右クリックして削除すると、右クリックした行の荷重が消える
+    <Fact>
+    Public Sub MovingLoadDeletedIsTheRightClickedRow()
+        Run(Sub()
+                NewProjectWithPiles()
+                Main.Tool_Bt06.Checked = True
+                TKN = 2
+                Blgdata.TKNum = 2
+                ReDim Blgdata.TK(2)
+                For i As Integer = 1 To 2
+                    Blgdata.TK(i).Init()
+                    Blgdata.TK(i).Name = "T" & i
+                Next
+                Gyk.Set_Grid_TKList_Data(Gyk.GridofTKList)
+                Gyk.GridofTKList.CurrentCell = Gyk.GridofTKList(0, 0)
+                Gyk.GetType().GetMethod("GridofTKList_CellMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Gyk,
+                    New Object() {Gyk.GridofTKList, New DataGridViewCellMouseEventArgs(0, 1, 5, 5, New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))})
+                Gyk.GridofTKList.ContextMenuStrip.Close()
+                Answers.Enqueue(DialogResult.OK)
+                Click(Gyk, "Menu_TK_Del_Click")                                     ' 減らす
+                Assert.Equal(1, Blgdata.TKNum)
+                Assert.Equal("T1", Blgdata.TK(1).Name)
             End Sub)
     End Sub
 

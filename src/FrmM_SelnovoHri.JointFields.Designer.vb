@@ -1,0 +1,54 @@
+Partial Class FrmM_SelnovoHri
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0300 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0301 As System.Windows.Forms.TextBox
+    Friend WithEvents Label158 As System.Windows.Forms.Label
+    Friend WithEvents Label159 As System.Windows.Forms.Label
+    Friend WithEvents Label160 As System.Windows.Forms.Label
+    Friend WithEvents Btn_gm0324 As System.Windows.Forms.Button
+    Friend WithEvents Panel117 As System.Windows.Forms.Panel
+    Friend WithEvents Btn_gm0327 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0326 As System.Windows.Forms.Button
+    Friend WithEvents Chk_gm0302 As System.Windows.Forms.CheckBox
+    Friend WithEvents Btn_gm0325 As System.Windows.Forms.Button
+    Friend WithEvents Tab_P031 As System.Windows.Forms.TabPage
+    Friend WithEvents Bt_Help0301 As System.Windows.Forms.Button
+    Friend WithEvents Pic_gm0301 As System.Windows.Forms.PictureBox
+    Friend WithEvents Gpb_gm0303 As System.Windows.Forms.GroupBox
+    Friend WithEvents GridofHoroLen As TALLALOR.AEC_GRID
+    Friend WithEvents Btn_gm0304 As System.Windows.Forms.Button
+    Friend WithEvents Chk_gm0300 As System.Windows.Forms.CheckBox
+    Friend WithEvents Tab_P032 As System.Windows.Forms.TabPage
+    Friend WithEvents Chk_gm0304 As System.Windows.Forms.CheckBox
+    Friend WithEvents Pnl_gm0303 As System.Windows.Forms.Panel
+    Friend WithEvents Pic_gm0304 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pnl_gm0302 As System.Windows.Forms.Panel
+    Friend WithEvents Pic_gm0302 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_gm0303 As System.Windows.Forms.PictureBox
+    Friend WithEvents Gpb_gm0306 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox41 As System.Windows.Forms.GroupBox
+    Friend WithEvents Btn_gm0314 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0317 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0315 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0316 As System.Windows.Forms.Button
+    Friend WithEvents Panel56 As System.Windows.Forms.Panel
+    Friend WithEvents Label165 As System.Windows.Forms.Label
+    Friend WithEvents Label166 As System.Windows.Forms.Label
+    Friend WithEvents Label168 As System.Windows.Forms.Label
+    Friend WithEvents Label169 As System.Windows.Forms.Label
+    Friend WithEvents Label170 As System.Windows.Forms.Label
+    Friend WithEvents Label172 As System.Windows.Forms.Label
+    Friend WithEvents Label174 As System.Windows.Forms.Label
+    Friend WithEvents Label175 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label167 As System.Windows.Forms.Label
+    Friend WithEvents Label171 As System.Windows.Forms.Label
+    Friend WithEvents Label173 As System.Windows.Forms.Label
+    Friend WithEvents GridofSykPC As TALLALOR.AEC_GRID
+    Friend WithEvents Panel116 As System.Windows.Forms.Panel
+    Friend WithEvents Label523 As System.Windows.Forms.Label
+    Friend WithEvents Cmb_TK0301 As TALLALOR.AEC_ComboBox
+    Friend WithEvents Cmb_TK0300 As TALLALOR.AEC_ComboBox
+End Class
