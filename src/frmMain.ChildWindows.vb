@@ -191,7 +191,7 @@ Partial Public Class frmMain
         Login_PW = g_UserPass
 
         'URL
-        p_str = "?imp_Login_ID=" & Uri.EscapeDataString(If(Login_ID, "")) & "&imp_PassWord=" & Uri.EscapeDataString(If(Login_PW, "")) & "&auto"
+        p_str = "?imp_Login_ID=" & Uri.EscapeDataString(If(Login_ID, ""))
         If Login_ID = "" Or Login_PW = "" Then
             p_str = ""
         End If

@@ -268,7 +268,8 @@ Public Class WindowTests
                                         Assert.Contains("商品概説.pdf", got)
                                         Assert.Contains(got, Function(l) l.EndsWith("#page=28") AndAlso New Uri(l).LocalPath = Path.Combine(PCJ_PATH, "操作説明.pdf"))
                                         Assert.Contains("https://www.vendor.example/products/k20/faq.htm", got)
-                                        Assert.Contains("https://license.vendor.example/user/login.jsp?imp_Login_ID=u%201&imp_PassWord=p%26w&auto", got)
+                                        Assert.Contains("https://license.vendor.example/user/login.jsp?imp_Login_ID=u%201", got)
+                                        Assert.DoesNotContain(got, Function(l) l.Contains("p%26w") OrElse l.Contains("PassWord"))
                                         Assert.True(IO.File.Exists(Path.Combine(PCJ_PATH, "操作説明.pdf")))
                                         Assert.True(IO.File.Exists(Path.Combine(PCJ_PATH, "商品概説.pdf")))
                                     Finally
