@@ -352,14 +352,14 @@ File_Open_New_Err:
         Dim ResInt As Integer
 
 
-        ' Returns 0 when there are no changes or after saving, 1 when the user answers No or the
-        ' save result is False, and 2 on Cancel. Callers stop only on 2.
+        ' Returns 0 when there are no changes or after saving, 1 when the user answers No, and 2 on
+        ' Cancel or when the save did not happen. Callers stop only on 2.
         If FState.Dirty = True Then    '元データが旧データの時
             ResInt = AS_MSG("現在開いているデータは更新されています。" & Chr(13) & "保存しますか？", MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.YesNoCancel, "保存確認", Nothing)
 
             If ResInt = vbYes Then
                 If File_Save() = False Then
-                    SaveCheck = 1
+                    SaveCheck = 2
                 Else
                     SaveCheck = 0
 
@@ -453,7 +453,7 @@ File_Open_New_Err:
 
         File_Save = 0
         If frmMain.Text = pcj_newName Then
-            Call File_SaveAs()
+            If File_SaveAs() Then File_Save = 1
             Exit Function
         End If
 
@@ -470,6 +470,7 @@ File_Open_New_Err:
 
         Call File_SaveData(FTitle, sw, ZIP_SW)
         ZIP_SW = 0
+        File_Save = 1
 
     End Function
 

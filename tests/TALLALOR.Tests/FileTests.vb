@@ -178,6 +178,25 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub SaveCheck_YesThenCancelledSaveAsKeepsTheNewDocument()
+        Dim pc3 As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TestData", "TwoRows.pc3")
+        Run(Sub()
+                NewProject()
+                TwoPileRows()
+
+                Answers.Enqueue(DialogResult.Yes)
+                Dialog = Sub(f) f.Close()                  ' 名前を付けて保存を閉じる（キャンセル）
+                Try
+                    Assert.Equal(-1, CInt(File_Open(1, pc3)))
+                Finally
+                    Dialog = Nothing
+                End Try
+                Assert.Equal(pcj_newName, Main.Text)
+                Assert.Equal("二列の桟橋", Main.Txt_gm0000.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Import_PrzFillsPanelsAndRcPierIsRefused()
         Dim dir As String = WorkDir("FileImport")
         Dim prz As String = Path.Combine(dir, "pier.prz"), rc As String = Path.Combine(dir, "rc.prz"), junk As String = Path.Combine(dir, "junk.pr3")
