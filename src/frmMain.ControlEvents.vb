@@ -440,8 +440,8 @@ Partial Public Class frmMain
         blgdata.Kihon.F_Suishin = blgdata.Kihon.F_Suishin - ckr     ' 水心高さ
         blgdata.Kihon.B_Suishin = blgdata.Kihon.B_Suishin - ckr     ' 水心高さ Back側
 
-        ' With one pile or fewer in either direction, only the four base levels above are lowered.
-        If Kui_P(0) > 1 And Kui_P(1) > 1 Then
+        ' With no pile in either direction, only the four base levels above are lowered.
+        If Kui_P(0) > 0 And Kui_P(1) > 0 Then
             For jnp = 1 To Kui_P(0)
                 For knp = 1 To Kui_P(1)
                     For typ = 0 To 1

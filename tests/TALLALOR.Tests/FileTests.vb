@@ -14,8 +14,8 @@ Public Class FileTests
     End Sub
 
     ' 横桟橋の .pr3（L(i) は OpenFileAs_pr3 が読む i+1 行目、空行は 0）：版、名称、種類、検討方向、強度、延長 25 m・幅 12 m、
-    ' 杭二列ずつとその位置、杭の根入れ、荷重ケース数
-    Private Shared Sub WritePr3(ByVal file As String, ByVal name As String, ByVal syurui As Integer)
+    ' 杭二列ずつとその位置、杭の根入れ、荷重ケース数。rows = 1 なら法線直角方向は一列（位置一行と杭二本分の 57 行ずつが減る）
+    Friend Shared Sub WritePr3(ByVal file As String, ByVal name As String, ByVal syurui As Integer, Optional ByVal rows As Integer = 2)
         Dim L(352) As String
         For i As Integer = 0 To L.Length - 1 : L(i) = "" : Next
         L(0) = "20000"
@@ -30,6 +30,7 @@ Public Class FileTests
         L(337) = "7"
         L(350) = String.Format("{0,44}", 1)
         L(352) = String.Format("{0,44}", 1)
+        If rows = 1 Then L(88) = "1" : L(95) = "12.0" : L = L.Take(96).Concat(L.Skip(211)).ToArray()
         IO.File.WriteAllLines(file, L, Text.Encoding.GetEncoding("Shift-JIS"))
     End Sub
 

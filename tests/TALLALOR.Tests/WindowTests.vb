@@ -197,6 +197,26 @@ Public Class WindowTests
             End Sub)
     End Sub
 
+    ' 取り込んだ桟橋（.pr3）は法線直角方向一列でも入り、その杭の土層も沈下で下がる
+    <Fact>
+    Public Sub SettlementLowersPileLevelsOfOneRowImport()
+        Dim file As String = Path.Combine(WorkDir("SettleOneRow"), "onerow.pr3")
+        FileTests.WritePr3(file, "一列の桟橋", 0, 1)
+        Run(Sub()
+                NewProject()
+                Assert.Equal(0, CInt(File_Open_Import(1, file)))
+                Main.Set_FileOpen_Form(1)
+                Pump()
+                Assert.EndsWith(" - onerow", Main.Text)
+                Assert.Equal({2, 1}, Blgdata.Kihon.KuiCount)
+                Assert.Equal(1, Kui_P(1))
+                Assert.Equal(7, Blgdata.KuiSun.KuiUme)      ' 杭の行を読み終えて揃っている
+                Pile(2).KRow(1).Doso.Np = 1 : Pile(2).KRow(1).Doso.Hyoko(1) = -12.0
+                Settle("0.3")
+                Assert.Equal(-12.3, Pile(2).KRow(1).Doso.Hyoko(1), 6)
+            End Sub)
+    End Sub
+
     ''' <summary>沈下量の画面に値を入れ、入力欄を離れて（整えられた値を返す）OK を押す。</summary>
     Private Function Settle(ByVal value As String) As String
         Dim shown As String = Nothing, entered As String = Nothing
