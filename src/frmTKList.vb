@@ -228,10 +228,9 @@ Public Class frmTKList
                 ' becomes 1, which gives "梁作用計算2". A smaller value has 10 removed and is passed
                 ' on: 13 passes 3.
                 If SER(ps).Er_Flg >= 100 Then
-                    ' Er_Flg is changed in place, so the shared value keeps the offset removed
-                    ' after this call.
-                    SER(ps).Er_Flg -= 100
-                    Select Case SER(ps).Er_Flg
+                    ' The offset is removed only where the value is used, so the shared Er_Flg
+                    ' keeps the recorded value and a later call highlights the same grid.
+                    Select Case SER(ps).Er_Flg - 100
                         Case 0
                             ' エラーハイライト
                             SER(ps).Egd.Get_Highlight_Grid_Error("梁作用計算1", "作用位置", 0, 0, 0)
@@ -242,9 +241,8 @@ Public Class frmTKList
                             SER(ps).Egd.HighlightGridErrorBackColor("梁作用計算2")
                     End Select
                 Else
-                    SER(ps).Er_Flg -= 10
                     ' エラーハイライト
-                    SER(ps).Egd.Get_Highlight_Grid_Error("梁作用", "作用位置", 0, SER(ps).Er_Flg, 0)
+                    SER(ps).Egd.Get_Highlight_Grid_Error("梁作用", "作用位置", 0, SER(ps).Er_Flg - 10, 0)
                     SER(ps).Egd.HighlightGridErrorBackColor("梁作用")
                 End If
             End If
