@@ -31,7 +31,7 @@ Public Class frmTKList
     Private Sub Set_Control()
 
         ' The slot order matters: Opt_gm(k) is Opt_gm00k, and Set_TK_Data and Get_Data_TK address
-        ' slots 0, 1, 2, 3, 8, 9, 10 and 11 by number.
+        ' slots 0 to 5 and 8 to 11 by number.
         ReDim Opt_gm(11)
         Dim i As Integer = 0
         Opt_gm(i) = Opt_gm000 : i += 1
@@ -205,13 +205,16 @@ Public Class frmTKList
         Else
             Opt_gm(9).Checked = True
         End If
-        ' Any value other than 0 or 1 checks pattern 3 (Opt_gm(4)).
+        ' 2 checks pattern 3 (Opt_gm(4)), and any value other than 0, 1 or 2 checks pattern 4
+        ' (Opt_gm(5)).
         If Blgdata.TK(TKN).sw_EKptnB = 0 Then
             Opt_gm(2).Checked = True
         ElseIf Blgdata.TK(TKN).sw_EKptnB = 1 Then
             Opt_gm(3).Checked = True
-        Else
+        ElseIf Blgdata.TK(TKN).sw_EKptnB = 2 Then
             Opt_gm(4).Checked = True
+        Else
+            Opt_gm(5).Checked = True
         End If
         Set_Grid_TKLst_Hr_Data(GridofTKLst, Cmb_gm001.SelectedIndex)
         Set_Grid_TKLst_Hr_C_Data(GridofTKp(0), 0)
@@ -284,13 +287,16 @@ Public Class frmTKList
         Else
             Blgdata.TK(TKN).sw_TKptnB = 1
         End If
-        ' The stored value has three states: both pattern 3 and pattern 4 store 2.
+        ' The stored value is the pattern number less one: pattern 3 stores 2 and pattern 4
+        ' stores 3.
         If Opt_gm(2).Checked = True Then
             Blgdata.TK(TKN).sw_EKptnB = 0
         ElseIf Opt_gm(3).Checked = True Then
             Blgdata.TK(TKN).sw_EKptnB = 1
-        Else
+        ElseIf Opt_gm(4).Checked = True Then
             Blgdata.TK(TKN).sw_EKptnB = 2
+        Else
+            Blgdata.TK(TKN).sw_EKptnB = 3
         End If
         ' The grid holds the direction currently chosen in Cmb_gm001, so it is saved under that
         ' index.

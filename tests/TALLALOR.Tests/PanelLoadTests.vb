@@ -390,4 +390,31 @@ Public Class PanelLoadTests
             End Sub)
     End Sub
 
+    ' ジョブ12：割増パターン４を選んで OK した荷重は、開き直してもパターン４
+    <Fact>
+    Public Sub MovingLoadKeepsSurchargePatternFour()
+        Run(Sub()
+                NewProjectWithPiles()
+                Main.Tool_Bt06.Checked = True
+                OnDialog(Of frmTKList)(Sub(f)
+                                           f.Txt_gm000.Text = "T1"
+                                           f.GridofTKLpc01(0, 0).Value = "0.000" : f.GridofTKLpc01(1, 0).Value = "100.000"
+                                           f.GridofTKLpc01(0, 1).Value = "3.000" : f.GridofTKLpc01(1, 1).Value = "100.000"
+                                           f.Opt_gm006.Checked = True          ' 受梁は自動計算
+                                           f.Opt_gm005.Checked = True          ' パターン４
+                                           Click(f, "Bt_OK_Click")
+                                       End Sub)
+                Click(Gyk, "Menu_TK_Add_Click", Gyk.Btn_gm0610)
+                Dim four As Boolean
+                OnDialog(Of frmTKList)(Sub(f)
+                                           four = f.Opt_gm005.Checked
+                                           Click(f, "Bt_Cancel_Click")
+                                       End Sub)
+                Gyk.GridofTKList.CurrentCell = Gyk.GridofTKList(0, 0)
+                Click(Gyk, "Menu_TK_Edt_Click")                                     ' 編集
+                Assert.True(four)
+                Assert.Equal(3, Blgdata.TK(1).sw_EKptnB)
+            End Sub)
+    End Sub
+
 End Class
