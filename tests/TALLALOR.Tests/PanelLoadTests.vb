@@ -361,9 +361,10 @@ Public Class PanelLoadTests
             End Sub)
     End Sub
 
-    ' ジョブ12：データチェックが荷重の基本（梁作用計算2）に記録した誤りは、荷重を開くたびに同じグリッドを黄色にする
+    ' ジョブ12：割増パターン４を選んで OK した荷重は開き直してもパターン４、データチェックが荷重の基本（梁作用計算2）に
+    ' 記録した誤りは開くたびに同じグリッドを黄色にする
     <Fact>
-    Public Sub MovingLoadErrorIsHighlightedOnEveryOpening()
+    Public Sub MovingLoadReopensWithItsPatternAndRecordedError()
         Run(Sub()
                 NewProjectWithPiles()
                 Main.Tool_Bt06.Checked = True
@@ -371,14 +372,17 @@ Public Class PanelLoadTests
                                            f.Txt_gm000.Text = "T1"
                                            f.GridofTKLpc01(0, 0).Value = "0.000" : f.GridofTKLpc01(1, 0).Value = "100.000"
                                            f.Opt_gm006.Checked = True          ' 受梁は自動計算
+                                           f.Opt_gm005.Checked = True          ' パターン４
                                            Click(f, "Bt_OK_Click")
                                        End Sub)
                 Click(Gyk, "Menu_TK_Add_Click", Gyk.Btn_gm0610)
+                Assert.Equal(3, Blgdata.TK(1).sw_EKptnB)
                 Assert.Equal(1, Chk_Data_TK(Blgdata.TK(1), 0, 1))                  ' 作用位置が１つだけ：Er_Flg 101
-                Dim lit As New List(Of Boolean)
+                Dim lit As New List(Of Boolean), four As New List(Of Boolean)
                 For k As Integer = 1 To 2
                     OnDialog(Of frmTKList)(Sub(f)
                                                lit.Add(f.GridofTKLpc01(0, 0).Style.BackColor = Color.Yellow)
+                                               four.Add(f.Opt_gm005.Checked)
                                                Click(f, "Bt_Cancel_Click")
                                            End Sub)
                     Gyk.GridofTKList.CurrentCell = Gyk.GridofTKList(0, 0)
@@ -386,34 +390,8 @@ Public Class PanelLoadTests
                 Next
                 SER(2).Get_Dictionary_Event_CGrid_Flg(0)
                 Assert.Equal({True, True}, lit)
+                Assert.Equal({True, True}, four)
                 Assert.Equal(101, SER(2).Er_Flg)
-            End Sub)
-    End Sub
-
-    ' ジョブ12：割増パターン４を選んで OK した荷重は、開き直してもパターン４
-    <Fact>
-    Public Sub MovingLoadKeepsSurchargePatternFour()
-        Run(Sub()
-                NewProjectWithPiles()
-                Main.Tool_Bt06.Checked = True
-                OnDialog(Of frmTKList)(Sub(f)
-                                           f.Txt_gm000.Text = "T1"
-                                           f.GridofTKLpc01(0, 0).Value = "0.000" : f.GridofTKLpc01(1, 0).Value = "100.000"
-                                           f.GridofTKLpc01(0, 1).Value = "3.000" : f.GridofTKLpc01(1, 1).Value = "100.000"
-                                           f.Opt_gm006.Checked = True          ' 受梁は自動計算
-                                           f.Opt_gm005.Checked = True          ' パターン４
-                                           Click(f, "Bt_OK_Click")
-                                       End Sub)
-                Click(Gyk, "Menu_TK_Add_Click", Gyk.Btn_gm0610)
-                Dim four As Boolean
-                OnDialog(Of frmTKList)(Sub(f)
-                                           four = f.Opt_gm005.Checked
-                                           Click(f, "Bt_Cancel_Click")
-                                       End Sub)
-                Gyk.GridofTKList.CurrentCell = Gyk.GridofTKList(0, 0)
-                Click(Gyk, "Menu_TK_Edt_Click")                                     ' 編集
-                Assert.True(four)
-                Assert.Equal(3, Blgdata.TK(1).sw_EKptnB)
             End Sub)
     End Sub
 
