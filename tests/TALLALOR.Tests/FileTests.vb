@@ -14,8 +14,8 @@ Public Class FileTests
     End Sub
 
     ' 横桟橋の .pr3（L(i) は OpenFileAs_pr3 が読む i+1 行目、空行は 0）：版、名称、種類、検討方向、強度、延長 25 m・幅 12 m、
-    ' 杭二列ずつとその位置、杭の根入れ、荷重ケース数
-    Private Shared Sub WritePr3(ByVal file As String, ByVal name As String, ByVal syurui As Integer)
+    ' 杭二列ずつとその位置、杭の根入れ、荷重ケース数。rows = 1 なら法線直角方向は一列（位置一行と杭二本分の 57 行ずつが減る）
+    Friend Shared Sub WritePr3(ByVal file As String, ByVal name As String, ByVal syurui As Integer, Optional ByVal rows As Integer = 2)
         Dim L(352) As String
         For i As Integer = 0 To L.Length - 1 : L(i) = "" : Next
         L(0) = "20000"
@@ -30,6 +30,7 @@ Public Class FileTests
         L(337) = "7"
         L(350) = String.Format("{0,44}", 1)
         L(352) = String.Format("{0,44}", 1)
+        If rows = 1 Then L(88) = "1" : L(95) = "12.0" : L = L.Take(96).Concat(L.Skip(211)).ToArray()
         IO.File.WriteAllLines(file, L, Text.Encoding.GetEncoding("Shift-JIS"))
     End Sub
 
@@ -174,6 +175,25 @@ Public Class FileTests
                 File_Open(1, file)
                 Main.Set_FileOpen_Form(0)
                 Assert.Equal("22.000", Main.Txt_gm0002.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveCheck_YesThenCancelledSaveAsKeepsTheNewDocument()
+        Dim pc3 As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TestData", "TwoRows.pc3")
+        Run(Sub()
+                NewProject()
+                TwoPileRows()
+
+                Answers.Enqueue(DialogResult.Yes)
+                Dialog = Sub(f) f.Close()                  ' 名前を付けて保存を閉じる（キャンセル）
+                Try
+                    Assert.Equal(-1, CInt(File_Open(1, pc3)))
+                Finally
+                    Dialog = Nothing
+                End Try
+                Assert.Equal(pcj_newName, Main.Text)
+                Assert.Equal("二列の桟橋", Main.Txt_gm0000.Text)
             End Sub)
     End Sub
 
